@@ -396,59 +396,59 @@ Partial Public Class Form_CarDetail
                     Dim mf As Form_CarList = Me.Owner
 
                     '状況
-                    mf.DataGridView_CarList.Item(2, RowNo).Value = ComboBox_状況.Text
+                    mf.DataGridView_CarList.Item(2, CInt(RowNo)).Value = ComboBox_状況.Text
                     '仕入日
-                    mf.DataGridView_CarList.Item(3, RowNo).Value = TextBox_仕入日.Text
+                    mf.DataGridView_CarList.Item(3, CInt(RowNo)).Value = TextBox_仕入日.Text
                     '車両
-                    mf.DataGridView_CarList.Item(4, RowNo).Value = TextBox_車名.Text
+                    mf.DataGridView_CarList.Item(4, CInt(RowNo)).Value = TextBox_車名.Text
                     '色
-                    mf.DataGridView_CarList.Item(5, RowNo).Value = TextBox_色.Text
+                    mf.DataGridView_CarList.Item(5, CInt(RowNo)).Value = TextBox_色.Text
                     '型式
-                    mf.DataGridView_CarList.Item(6, RowNo).Value = TextBox_型式.Text
+                    mf.DataGridView_CarList.Item(6, CInt(RowNo)).Value = TextBox_型式.Text
                     '年式
-                    mf.DataGridView_CarList.Item(7, RowNo).Value = TextBox_年式.Text
+                    mf.DataGridView_CarList.Item(7, CInt(RowNo)).Value = TextBox_年式.Text
                     '売上日
-                    mf.DataGridView_CarList.Item(8, RowNo).Value = TextBox_売上日.Text
+                    mf.DataGridView_CarList.Item(8, CInt(RowNo)).Value = TextBox_売上日.Text
                     '売先
-                    mf.DataGridView_CarList.Item(9, RowNo).Value = TextBox_売先.Text
+                    mf.DataGridView_CarList.Item(9, CInt(RowNo)).Value = TextBox_売先.Text
                     ' Columns 10 and 13 take the Tag of the name boxes, not their Text. The clear
                     ' buttons reset those Tags to "".
-                    mf.DataGridView_CarList.Item(10, RowNo).Value = TextBox_売先.Tag
+                    mf.DataGridView_CarList.Item(10, CInt(RowNo)).Value = TextBox_売先.Tag
                     '車検期限
-                    mf.DataGridView_CarList.Item(11, RowNo).Value = TextBox_車検期限.Text
+                    mf.DataGridView_CarList.Item(11, CInt(RowNo)).Value = TextBox_車検期限.Text
                     '仕入先
-                    mf.DataGridView_CarList.Item(12, RowNo).Value = TextBox_仕入先.Text
-                    mf.DataGridView_CarList.Item(13, RowNo).Value = TextBox_仕入先.Tag
+                    mf.DataGridView_CarList.Item(12, CInt(RowNo)).Value = TextBox_仕入先.Text
+                    mf.DataGridView_CarList.Item(13, CInt(RowNo)).Value = TextBox_仕入先.Tag
                     '仕入価格 車体*(1+消費税)
-                    mf.DataGridView_CarList.Item(14, RowNo).Value = CInt(TextBox_仕入車体価格.Text) * ((CInt(TextBox_仕入消費税率.Text) + 100) / 100)
+                    mf.DataGridView_CarList.Item(14, CInt(RowNo)).Value = CInt(TextBox_仕入車体価格.Text) * ((CInt(TextBox_仕入消費税率.Text) + 100) / 100)
                     '売上価格
-                    mf.DataGridView_CarList.Item(15, RowNo).Value = CInt(TextBox_売上車体価格.Text) * ((CInt(TextBox_売上消費税率.Text) + 100) / 100)
+                    mf.DataGridView_CarList.Item(15, CInt(RowNo)).Value = CInt(TextBox_売上車体価格.Text) * ((CInt(TextBox_売上消費税率.Text) + 100) / 100)
                     '粗利概算
-                    mf.DataGridView_CarList.Item(16, RowNo).Value = TextBox_粗利概算.Text
+                    mf.DataGridView_CarList.Item(16, CInt(RowNo)).Value = TextBox_粗利概算.Text
                     '仕入時走行距離
-                    mf.DataGridView_CarList.Item(17, RowNo).Value = TextBox_仕入時走行距離.Text
+                    mf.DataGridView_CarList.Item(17, CInt(RowNo)).Value = TextBox_仕入時走行距離.Text
                     '仕入時評価点
-                    mf.DataGridView_CarList.Item(18, RowNo).Value = TextBox_仕入時評価点.Text
+                    mf.DataGridView_CarList.Item(18, CInt(RowNo)).Value = TextBox_仕入時評価点.Text
                     '仕入時車検期限
-                    mf.DataGridView_CarList.Item(19, RowNo).Value = TextBox_仕入時車検期限.Text
+                    mf.DataGridView_CarList.Item(19, CInt(RowNo)).Value = TextBox_仕入時車検期限.Text
                     '車体番号
-                    mf.DataGridView_CarList.Item(20, RowNo).Value = TextBox_車体番号.Text
+                    mf.DataGridView_CarList.Item(20, CInt(RowNo)).Value = TextBox_車体番号.Text
                     '仕入時登録番号
-                    mf.DataGridView_CarList.Item(21, RowNo).Value = TextBox_仕入時登録番号.Text
+                    mf.DataGridView_CarList.Item(21, CInt(RowNo)).Value = TextBox_仕入時登録番号.Text
                     '売上時登録番号
-                    mf.DataGridView_CarList.Item(22, RowNo).Value = TextBox_売上時登録番号.Text
+                    mf.DataGridView_CarList.Item(22, CInt(RowNo)).Value = TextBox_売上時登録番号.Text
                     '仕入先住所
-                    mf.DataGridView_CarList.Item(23, RowNo).Value = TextBox_仕入住所.Text
+                    mf.DataGridView_CarList.Item(23, CInt(RowNo)).Value = TextBox_仕入住所.Text
                     '仕入先電話番号
-                    mf.DataGridView_CarList.Item(24, RowNo).Value = TextBox_仕入電話番号.Text
+                    mf.DataGridView_CarList.Item(24, CInt(RowNo)).Value = TextBox_仕入電話番号.Text
                     '仕入先携帯電話
-                    mf.DataGridView_CarList.Item(25, RowNo).Value = TextBox_仕入携帯電話.Text
+                    mf.DataGridView_CarList.Item(25, CInt(RowNo)).Value = TextBox_仕入携帯電話.Text
                     '売先住所
-                    mf.DataGridView_CarList.Item(26, RowNo).Value = TextBox_売先住所.Text
+                    mf.DataGridView_CarList.Item(26, CInt(RowNo)).Value = TextBox_売先住所.Text
                     '売先電話番号
-                    mf.DataGridView_CarList.Item(27, RowNo).Value = TextBox_売先電話番号.Text
+                    mf.DataGridView_CarList.Item(27, CInt(RowNo)).Value = TextBox_売先電話番号.Text
                     '売先携帯電話
-                    mf.DataGridView_CarList.Item(28, RowNo).Value = TextBox_売先携帯電話.Text
+                    mf.DataGridView_CarList.Item(28, CInt(RowNo)).Value = TextBox_売先携帯電話.Text
 
                     CloseSource = "Save"
                     Me.Close()
@@ -464,23 +464,23 @@ Partial Public Class Form_CarDetail
                 MsgBox("車両データは変更されていません。")
                 Dim mf As Form_CarList = Me.Owner
                 '売先
-                mf.DataGridView_CarList.Item(9, RowNo).Value = TextBox_売先.Text
-                mf.DataGridView_CarList.Item(10, RowNo).Value = TextBox_売先.Tag
+                mf.DataGridView_CarList.Item(9, CInt(RowNo)).Value = TextBox_売先.Text
+                mf.DataGridView_CarList.Item(10, CInt(RowNo)).Value = TextBox_売先.Tag
                 '仕入先
-                mf.DataGridView_CarList.Item(12, RowNo).Value = TextBox_仕入先.Text
-                mf.DataGridView_CarList.Item(13, RowNo).Value = TextBox_仕入先.Tag
+                mf.DataGridView_CarList.Item(12, CInt(RowNo)).Value = TextBox_仕入先.Text
+                mf.DataGridView_CarList.Item(13, CInt(RowNo)).Value = TextBox_仕入先.Tag
                 '仕入先住所
-                mf.DataGridView_CarList.Item(23, RowNo).Value = TextBox_仕入住所.Text
+                mf.DataGridView_CarList.Item(23, CInt(RowNo)).Value = TextBox_仕入住所.Text
                 '仕入先電話番号
-                mf.DataGridView_CarList.Item(24, RowNo).Value = TextBox_仕入電話番号.Text
+                mf.DataGridView_CarList.Item(24, CInt(RowNo)).Value = TextBox_仕入電話番号.Text
                 '仕入先携帯電話
-                mf.DataGridView_CarList.Item(25, RowNo).Value = TextBox_仕入携帯電話.Text
+                mf.DataGridView_CarList.Item(25, CInt(RowNo)).Value = TextBox_仕入携帯電話.Text
                 '売先住所
-                mf.DataGridView_CarList.Item(26, RowNo).Value = TextBox_売先住所.Text
+                mf.DataGridView_CarList.Item(26, CInt(RowNo)).Value = TextBox_売先住所.Text
                 '売先電話番号
-                mf.DataGridView_CarList.Item(27, RowNo).Value = TextBox_売先電話番号.Text
+                mf.DataGridView_CarList.Item(27, CInt(RowNo)).Value = TextBox_売先電話番号.Text
                 '売先携帯電話
-                mf.DataGridView_CarList.Item(28, RowNo).Value = TextBox_売先携帯電話.Text
+                mf.DataGridView_CarList.Item(28, CInt(RowNo)).Value = TextBox_売先携帯電話.Text
                 CloseSource = "Save"
                 Me.Close()
         End Select

@@ -87,7 +87,7 @@ Partial Public Class Form_CarDetail
             Dim sfd As New SaveFileDialog
             ' The car name and colour are cut to 30 and 10 characters. The timestamp to the second
             ' keeps repeated saves from colliding.
-            sfd.FileName = Mode & " - " & Left(TextBox_車名.Text, 30) & Left(TextBox_色.Text, 10) & "_" & Now.ToString("yyyy.MM.dd.HH.mm.ss") & ".htm"              'デフォルトでつける名前
+            sfd.FileName = Mode & " - " & Microsoft.VisualBasic.Left(TextBox_車名.Text, 30) & Microsoft.VisualBasic.Left(TextBox_色.Text, 10) & "_" & Now.ToString("yyyy.MM.dd.HH.mm.ss") & ".htm"              'デフォルトでつける名前
             sfd.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
             sfd.Filter = "Webページ (*.htm)|*.htm|すべてのファイル(*.*)|*.*"
             sfd.Title = "保存先のファイルを選択してください"
@@ -183,7 +183,7 @@ Partial Public Class Form_CarDetail
             '保存先を指定して保存
             Try
                 Dim sfd As New SaveFileDialog
-                sfd.FileName = "見積書 - " & Left(TextBox_車名.Text, 30) & Left(TextBox_色.Text, 10) & "_" & Now.ToString("yyyy.MM.dd.HH.mm.ss") & ".xls"              'デフォルトでつける名前
+                sfd.FileName = "見積書 - " & Microsoft.VisualBasic.Left(TextBox_車名.Text, 30) & Microsoft.VisualBasic.Left(TextBox_色.Text, 10) & "_" & Now.ToString("yyyy.MM.dd.HH.mm.ss") & ".xls"              'デフォルトでつける名前
                 sfd.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
                 sfd.Filter = "Microsoft Excel ブック (*.xls)|*.xls|すべてのファイル(*.*)|*.*"
                 sfd.Title = "保存先のファイルを選択してください"

@@ -844,18 +844,18 @@ Public Class Form_CustomerDetail
                         ' Column indexes 5 to 16 must match the column order of
                         ' DataGridView_CustomerList. The company phone fields and 備考 are not
                         ' copied back to the list.
-                        .DataGridView_CustomerList.Item(5, RowNo).Value = ComboBox_区分.Text
-                        .DataGridView_CustomerList.Item(6, RowNo).Value = TextBox_名称.Text
-                        .DataGridView_CustomerList.Item(7, RowNo).Value = TextBox_フリガナ.Text
-                        .DataGridView_CustomerList.Item(8, RowNo).Value = TextBox_電話番号.Text
-                        .DataGridView_CustomerList.Item(9, RowNo).Value = TextBox_携帯電話.Text
-                        .DataGridView_CustomerList.Item(10, RowNo).Value = TextBox_住所.Text
-                        .DataGridView_CustomerList.Item(11, RowNo).Value = TextBox_郵便番号.Text
-                        .DataGridView_CustomerList.Item(12, RowNo).Value = TextBox_敬称.Text
-                        .DataGridView_CustomerList.Item(13, RowNo).Value = TextBox_連名1.Text
-                        .DataGridView_CustomerList.Item(14, RowNo).Value = TextBox_連名1敬称.Text
-                        .DataGridView_CustomerList.Item(15, RowNo).Value = TextBox_連名2.Text
-                        .DataGridView_CustomerList.Item(16, RowNo).Value = TextBox_連名2敬称.Text
+                        .DataGridView_CustomerList.Item(5, CInt(RowNo)).Value = ComboBox_区分.Text
+                        .DataGridView_CustomerList.Item(6, CInt(RowNo)).Value = TextBox_名称.Text
+                        .DataGridView_CustomerList.Item(7, CInt(RowNo)).Value = TextBox_フリガナ.Text
+                        .DataGridView_CustomerList.Item(8, CInt(RowNo)).Value = TextBox_電話番号.Text
+                        .DataGridView_CustomerList.Item(9, CInt(RowNo)).Value = TextBox_携帯電話.Text
+                        .DataGridView_CustomerList.Item(10, CInt(RowNo)).Value = TextBox_住所.Text
+                        .DataGridView_CustomerList.Item(11, CInt(RowNo)).Value = TextBox_郵便番号.Text
+                        .DataGridView_CustomerList.Item(12, CInt(RowNo)).Value = TextBox_敬称.Text
+                        .DataGridView_CustomerList.Item(13, CInt(RowNo)).Value = TextBox_連名1.Text
+                        .DataGridView_CustomerList.Item(14, CInt(RowNo)).Value = TextBox_連名1敬称.Text
+                        .DataGridView_CustomerList.Item(15, CInt(RowNo)).Value = TextBox_連名2.Text
+                        .DataGridView_CustomerList.Item(16, CInt(RowNo)).Value = TextBox_連名2敬称.Text
                     End With
 
                     '車両の編集画面から開いている場合

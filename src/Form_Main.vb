@@ -226,7 +226,7 @@ Public Class Form_Main
                             If _CorpFAX <> "" Then ' 全ての項目が埋まっていれば、設定内容を確認して、問題なければ登録する
                                 ' The terms file opens in its associated program before the
                                 ' confirmation, so the user can read it while answering.
-                                System.Diagnostics.Process.Start("readme.txt")
+                                OpenDocument("readme.txt")
                                 Dim Msg As MsgBoxResult = MsgBox("利用規約に同意した上で、" & vbCr & _
                                                                     "この会社情報で登録してもよろしいですか？" & vbCr & _
                                                                     "いいえを押した場合は会社情報は登録されず、" & vbCr & _
@@ -269,7 +269,7 @@ Public Class Form_Main
 
                             Else '全ての登録がキャンセルされた場合
                                 MsgBox("会社情報の登録がキャンセルされました。試用版として起動します。")
-                                System.Diagnostics.Process.Start("readme.txt")
+                                OpenDocument("readme.txt")
                                 Dim Msg As MsgBoxResult = MsgBox("利用規約に同意ますか？" & vbCr _
                                                  & "いいえを押した場合はソフトウェアの使用を中止します。", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2)
                                 If Msg = MsgBoxResult.No Then '登録しないを押した場合
@@ -278,7 +278,7 @@ Public Class Form_Main
                             End If
                         Else '全ての登録がキャンセルされた場合
                             MsgBox("会社情報の登録がキャンセルされました。試用版として起動します。")
-                            System.Diagnostics.Process.Start("readme.txt")
+                            OpenDocument("readme.txt")
                             Dim Msg As MsgBoxResult = MsgBox("利用規約に同意ますか？" & vbCr _
                                              & "いいえを押した場合はソフトウェアの使用を中止します。", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2)
                             If Msg = MsgBoxResult.No Then '登録しないを押した場合
@@ -288,7 +288,7 @@ Public Class Form_Main
 
                     Else '全ての登録がキャンセルされた場合
                         MsgBox("会社情報の登録がキャンセルされました。試用版として起動します。")
-                        System.Diagnostics.Process.Start("readme.txt")
+                        OpenDocument("readme.txt")
                         Dim Msg As MsgBoxResult = MsgBox("利用規約に同意ますか？" & vbCr _
                                          & "いいえを押した場合はソフトウェアの使用を中止します。", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2)
                         If Msg = MsgBoxResult.No Then '登録しないを押した場合
@@ -298,7 +298,7 @@ Public Class Form_Main
 
                 Else '全ての登録がキャンセルされた場合
                     MsgBox("会社情報の登録がキャンセルされました。試用版として起動します。")
-                    System.Diagnostics.Process.Start("readme.txt")
+                    OpenDocument("readme.txt")
                     Dim Msg As MsgBoxResult = MsgBox("利用規約に同意ますか？" & vbCr _
                                      & "いいえを押した場合はソフトウェアの使用を中止します。", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2)
                     If Msg = MsgBoxResult.No Then '登録しないを押した場合
@@ -307,7 +307,7 @@ Public Class Form_Main
                 End If
             Else '全ての登録がキャンセルされた場合
                 MsgBox("会社情報の登録がキャンセルされました。試用版として起動します。")
-                System.Diagnostics.Process.Start("readme.txt")
+                OpenDocument("readme.txt")
                 Dim Msg As MsgBoxResult = MsgBox("利用規約に同意ますか？" & vbCr _
                                  & "いいえを押した場合はソフトウェアの使用を中止します。", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2)
                 If Msg = MsgBoxResult.No Then '利用規約に同意しないの場合
@@ -320,7 +320,7 @@ Public Class Form_Main
             ' A wrong key and Cancel take the same path, because both leave _LicenseKey different
             ' from the expected key.
             MsgBox("ライセンスキーが間違っているか、キャンセルが押されました。" & vbCr & "試用版として起動します。")
-            System.Diagnostics.Process.Start("readme.txt")
+            OpenDocument("readme.txt")
             Dim Msg As MsgBoxResult = MsgBox("利用規約に同意ますか？" & vbCr _
                              & "いいえを押した場合はソフトウェアの使用を中止します。", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2)
             If Msg = MsgBoxResult.No Then '登録しないを押した場合
@@ -1135,13 +1135,25 @@ Public Class Form_Main
 
         ' Opens the file with its associated program. The relative path resolves against the
         ' current directory.
-        System.Diagnostics.Process.Start("readme.txt")
+        OpenDocument("readme.txt")
 
+    End Sub
+
+    ''' <summary>
+    ''' Opens a document with its associated program. Where the shell cannot open documents
+    ''' itself (Mono on Linux), xdg-open is asked instead.
+    ''' </summary>
+    Private Sub OpenDocument(ByVal Path As String)
+        Try
+            System.Diagnostics.Process.Start(Path)
+        Catch ex As System.ComponentModel.Win32Exception
+            System.Diagnostics.Process.Start("xdg-open", """" & Path.Replace("\", "/") & """")
+        End Try
     End Sub
 
     Private Sub Button_マニュアル_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_マニュアル.Click
 
-        System.Diagnostics.Process.Start("マニュアル\index.htm")
+        OpenDocument("マニュアル\index.htm")
 
     End Sub
 

@@ -1,0 +1,193 @@
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' Runs the program's forms on one UI thread, as the program itself would, and answers the
+''' dialogs they open (message boxes, input boxes, file dialogs and the program's own modal
+''' forms) in the order a test gives. Every dialog's text is kept in Seen.
+''' </summary>
+Public Module Ui
+    Private Host As Form
+    Private ReadOnly Answers As New Queue(Of Func(Of Form, Boolean))
+    Private ReadOnly Handled As New HashSet(Of Form)
+    Private Misfit As String
+    ''' <summary>The caption and text of every dialog answered since the last Reset.</summary>
+    Public ReadOnly Seen As New List(Of String)
+
+    ''' <summary>The folder beside the program, where Data\ and Default\ are.</summary>
+    Public ReadOnly Property AppDir As String
+        Get
+            Return Path.GetDirectoryName(GetType(Form_Main).Assembly.Location)
+        End Get
+    End Property
+
+    Private Sub EnsureStarted()
+        If Host IsNot Nothing Then Return
+        Dim ready As New ManualResetEvent(False)
+        Dim t As New Thread(Sub()
+                                Host = New Form With {.ShowInTaskbar = False, .Opacity = 0}
+                                AddHandler Host.Load, Sub() ready.Set()
+                                Application.Run(Host)
+                            End Sub)
+        t.IsBackground = True
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        ready.WaitOne()
+    End Sub
+
+    ''' <summary>Closes every form of the program and lays Data\ anew from Default\.</summary>
+    Public Sub Reset()
+        EnsureStarted()
+        [Call](Function()
+                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                       If f IsNot Host Then f.Dispose()
+                   Next
+                   Return 0
+               End Function)
+        Seen.Clear()
+        Answers.Clear()
+        Handled.Clear()
+        Directory.SetCurrentDirectory(AppDir)
+        If Directory.Exists(Path.Combine(AppDir, "Data")) Then Directory.Delete(Path.Combine(AppDir, "Data"), True)
+        Directory.CreateDirectory(Path.Combine(AppDir, "Data"))
+        For Each f In Directory.GetFiles(Path.Combine(AppDir, "Default"))
+            File.Copy(f, Path.Combine(AppDir, "Data", Path.GetFileName(f)))
+        Next
+    End Sub
+
+    ''' <summary>Runs f on the UI thread and returns its result.</summary>
+    Public Function [Call](Of T)(f As Func(Of T)) As T
+        Return DirectCast(Host.Invoke(f), T)
+    End Function
+
+    ''' <summary>
+    ''' Runs a on the UI thread, answering each dialog it opens with the next of answers, and
+    ''' waits until it returns. A dialog with no answer left fails the test.
+    ''' </summary>
+    Public Sub Act(a As Action, ParamArray answersInOrder() As Func(Of Form, Boolean))
+        EnsureStarted()
+        For Each x In answersInOrder
+            Answers.Enqueue(x)
+        Next
+        Dim r As IAsyncResult = Host.BeginInvoke(a)
+        Dim limit As Date = Now.AddSeconds(60)
+        Do Until r.IsCompleted
+            Thread.Sleep(50)
+            Dim problem As String = [Call](Function() AnswerOne())
+            If problem IsNot Nothing Then
+                Throw New Exception(problem)
+            End If
+            If Now > limit Then Throw New TimeoutException("still running; seen: " & String.Join(" | ", Seen))
+        Loop
+        Host.EndInvoke(r)
+        If Answers.Count > 0 Then
+            Dim n As Integer = Answers.Count
+            Answers.Clear()
+            Throw New Exception(n & " answer(s) not used; seen: " & String.Join(" | ", Seen))
+        End If
+    End Sub
+
+    ''' <summary>Finds the newest modal dialog not yet answered and answers it.</summary>
+    Private Function AnswerOne() As String
+        Dim dialog As Form = Nothing
+        For Each f As Form In Application.OpenForms
+            If f IsNot Host AndAlso f.Visible AndAlso f.Modal AndAlso Not Handled.Contains(f) Then dialog = f
+        Next
+        If dialog Is Nothing OrElse Misfit IsNot Nothing Then
+            Dim earlier As String = Misfit
+            Misfit = Nothing
+            Return earlier
+        End If
+        Dim text As String = DialogText(dialog)
+        If Answers.Count = 0 Then
+            Return "unexpected dialog: " & text & "; seen: " & String.Join(" | ", Seen)
+        End If
+        Handled.Add(dialog)
+        Seen.Add(text)
+        Dim answer = Answers.Dequeue()
+        ' Answered later on the same thread, so that a dialog the answer opens is answered too.
+        Host.BeginInvoke(Sub()
+                             If Not answer(dialog) Then Misfit = "the answer did not fit the dialog: " & text
+                         End Sub)
+        Dim m As String = Misfit
+        Misfit = Nothing
+        Return m
+    End Function
+
+    ''' <summary>The caption and the message of a dialog (the message box keeps it in a field).</summary>
+    Public Function DialogText(f As Form) As String
+        Dim s As String = f.Text
+        Dim fi = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        If fi IsNot Nothing Then s &= ": " & CStr(fi.GetValue(f))
+        For Each c As Control In AllControls(f)
+            If TypeOf c Is Label Then s &= ": " & c.Text
+        Next
+        Return s
+    End Function
+
+    Public Iterator Function AllControls(parent As Control) As IEnumerable(Of Control)
+        For Each c As Control In parent.Controls
+            Yield c
+            For Each d In AllControls(c)
+                Yield d
+            Next
+        Next
+    End Function
+
+    Private Function ClickButton(f As Form, result As DialogResult) As Boolean
+        For Each c In AllControls(f)
+            Dim b = TryCast(c, Button)
+            If b IsNot Nothing AndAlso b.DialogResult = result Then
+                b.PerformClick()
+                Return True
+            End If
+        Next
+        Return False
+    End Function
+
+    ''' <summary>Answers a message box with the button of that result.</summary>
+    Public Function Msg(result As MsgBoxResult) As Func(Of Form, Boolean)
+        ' The message box's own buttons carry no DialogResult here; closing the form with it
+        ' gives the same answer.
+        Return Function(f)
+                   f.DialogResult = CType(result, DialogResult)
+                   Return True
+               End Function
+    End Function
+
+    ''' <summary>Answers an input box with text, or cancels it when text is Nothing.</summary>
+    Public Function Input(text As String) As Func(Of Form, Boolean)
+        Return Function(f)
+                   If text Is Nothing Then Return ClickButton(f, DialogResult.Cancel)
+                   For Each c In AllControls(f)
+                       If TypeOf c Is TextBox Then c.Text = text
+                   Next
+                   Return ClickButton(f, DialogResult.OK)
+               End Function
+    End Function
+
+    ''' <summary>Answers a save or open file dialog with a full path, or cancels it when Nothing.</summary>
+    Public Function FileName(fullPath As String) As Func(Of Form, Boolean)
+        Return Function(f)
+                   If fullPath Is Nothing Then
+                       f.DialogResult = DialogResult.Cancel
+                       Return True
+                   End If
+                   Dim box = AllControls(f).OfType(Of ComboBox).FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown AndAlso c.GetType() Is GetType(ComboBox))
+                   If box Is Nothing OrElse f.AcceptButton Is Nothing Then Return False
+                   box.Text = fullPath
+                   CType(f.AcceptButton, Button).PerformClick()
+                   Return True
+               End Function
+    End Function
+
+    ''' <summary>Lets the test work a modal form of the program; the test closes it.</summary>
+    Public Function Dialog(Of T As Form)(work As Action(Of T)) As Func(Of Form, Boolean)
+        Return Function(f)
+                   Dim typed = TryCast(f, T)
+                   If typed Is Nothing Then Return False
+                   work(typed)
+                   Return True
+               End Function
+    End Function
+End Module
