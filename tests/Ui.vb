@@ -55,6 +55,18 @@ Public Module Ui
         Next
     End Sub
 
+    ''' <summary>Lays Data\ anew and starts the program as the trial, up to its main menu.</summary>
+    Public Function StartMain() As Form_Main
+        Reset()
+        Dim main As Form_Main = Nothing
+        Act(Sub()
+                main = New Form_Main()
+                main.Show()
+            End Sub, Input(Nothing), Msg(MsgBoxResult.Ok), Msg(MsgBoxResult.Yes))
+        Seen.Clear()
+        Return main
+    End Function
+
     ''' <summary>Runs f on the UI thread and returns its result.</summary>
     Public Function [Call](Of T)(f As Func(Of T)) As T
         Return DirectCast(Host.Invoke(f), T)
