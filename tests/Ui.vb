@@ -67,6 +67,17 @@ Public Module Ui
         Return main
     End Function
 
+    ''' <summary>Clicks a button as a user would: the tab pages that hold it are brought to the front first.</summary>
+    Public Sub Press(b As Button)
+        Dim p As Control = b.Parent
+        Do While p IsNot Nothing
+            Dim page = TryCast(p, TabPage)
+            If page IsNot Nothing Then CType(page.Parent, TabControl).SelectedTab = page
+            p = p.Parent
+        Loop
+        b.PerformClick()
+    End Sub
+
     ''' <summary>Runs f on the UI thread and returns its result.</summary>
     Public Function [Call](Of T)(f As Func(Of T)) As T
         Return DirectCast(Host.Invoke(f), T)
@@ -178,11 +189,17 @@ Public Module Ui
                End Function
     End Function
 
-    ''' <summary>Answers a save or open file dialog with a full path, or cancels it when Nothing.</summary>
+    ''' <summary>Answers a save, open or folder dialog with a full path, or cancels it when Nothing.</summary>
     Public Function FileName(fullPath As String) As Func(Of Form, Boolean)
         Return Function(f)
                    If fullPath Is Nothing Then
                        f.DialogResult = DialogResult.Cancel
+                       Return True
+                   End If
+                   Dim folder = TryCast(f.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f), FolderBrowserDialog)
+                   If folder IsNot Nothing Then
+                       folder.SelectedPath = fullPath
+                       f.DialogResult = DialogResult.OK
                        Return True
                    End If
                    Dim box = AllControls(f).OfType(Of ComboBox).FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown AndAlso c.GetType() Is GetType(ComboBox))
