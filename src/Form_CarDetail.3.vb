@@ -327,8 +327,8 @@ Partial Public Class Form_CarDetail
             ' binding manager they use. EndCurrentEdit pushes a value still being typed in the
             ' focused box into the row; without it that edit would not yet mark the row Modified.
             Dim Bm As BindingManagerBase = Me.BindingContext(Dt)
-            Bm.EndCurrentEdit()
             Dim Car As DataRow = Dt.Rows(0)
+            EndEdit(Bm, Car)
 
             ' After Fill the row is Unchanged, so only an edit made on this screen turns it
             ' Modified. Retyping the original value still counts as a change.
@@ -343,6 +343,31 @@ Partial Public Class Form_CarDetail
                 End If
             End If
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Closing checks no field, as a modal dialog's close does on .NET. Mono's close checks every
+    ''' field first and is silently refused when one fails, such as the box bound to a missing
+    ''' 売先ID, whose empty text is no number.
+    ''' </summary>
+    Public Overrides Function ValidateChildren() As Boolean
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Ends the edit of the bound row with every box's text in it, as .NET's EndCurrentEdit does.
+    ''' Mono's takes only the boxes that were validated, not the text that code put into a box (a
+    ''' customer from the list, a picker's amount, クリア). A box that shows the row's value as
+    ''' bound is left alone, so an unchanged car stays Unchanged.
+    ''' </summary>
+    Private Sub EndEdit(Bm As BindingManagerBase, Car As DataRow)
+        Bm.EndCurrentEdit()
+        For Each b As Binding In Bm.Bindings
+            Dim field As String = b.BindingMemberInfo.BindingField
+            If b.Control.Text <> String.Format("{0:" & b.FormatString & "}", Car(field)) Then
+                Car(field) = If(b.Control.Text = "", CObj(DBNull.Value), b.Control.Text)
+            End If
+        Next
     End Sub
 
     Private Sub Button_Delete_Click(sender As Object, e As System.EventArgs) Handles Button_削除.Click
@@ -385,7 +410,9 @@ Partial Public Class Form_CarDetail
                 ' index of this car's row in that list.
                 Dim LF As Form_CarList = DirectCast(Me.Owner, Form_CarList)
                 '一先ず、行自体を削除する。
-                LF.DataGridView_CarList.Rows.RemoveAt(CInt(RowNo))
+                ' The list's line is taken off through its row in the list's table: Mono's RemoveAt on
+                ' a bound grid takes another line off the view and keeps the row.
+                CType(LF.DataGridView_CarList.Rows(CInt(RowNo)).DataBoundItem, DataRowView).Delete()
                 ' Set before Close so FormClosing_Handler skips the unsaved-change prompt.
                 CloseSource = "Delete"
 

@@ -245,12 +245,12 @@ Partial Public Class Form_CarDetail
         '修正完了する
         tbl = TextBox_ID.DataBindings("Text").DataSource
         bm = Me.BindingContext(tbl)
-        ' EndCurrentEdit pushes a value still being edited in a bound control into the DataTable.
-        ' Without it the last change may be missing from the row, and RowState could still read
-        ' Unchanged.
-        bm.EndCurrentEdit()
         ' The bound table is expected to hold this vehicle as its first row.
         drv = tbl.Rows(0)
+        ' EndEdit pushes a value still being edited in a bound control into the DataTable.
+        ' Without it the last change may be missing from the row, and RowState could still read
+        ' Unchanged.
+        EndEdit(bm, drv)
 
         ' Only Modified and Unchanged are handled. Any other row state ends the method with no
         ' message, and the form stays open.
@@ -397,8 +397,8 @@ Partial Public Class Form_CarDetail
 
                     '状況
                     mf.DataGridView_CarList.Item(2, CInt(RowNo)).Value = ComboBox_状況.Text
-                    '仕入日
-                    mf.DataGridView_CarList.Item(3, CInt(RowNo)).Value = TextBox_仕入日.Text
+                    '仕入日 (the column holds dates: an empty box is written as no date)
+                    mf.DataGridView_CarList.Item(3, CInt(RowNo)).Value = If(TextBox_仕入日.Text = "", CObj(DBNull.Value), TextBox_仕入日.Text)
                     '車両
                     mf.DataGridView_CarList.Item(4, CInt(RowNo)).Value = TextBox_車名.Text
                     '色
@@ -408,7 +408,7 @@ Partial Public Class Form_CarDetail
                     '年式
                     mf.DataGridView_CarList.Item(7, CInt(RowNo)).Value = TextBox_年式.Text
                     '売上日
-                    mf.DataGridView_CarList.Item(8, CInt(RowNo)).Value = TextBox_売上日.Text
+                    mf.DataGridView_CarList.Item(8, CInt(RowNo)).Value = If(TextBox_売上日.Text = "", CObj(DBNull.Value), TextBox_売上日.Text)
                     '売先
                     mf.DataGridView_CarList.Item(9, CInt(RowNo)).Value = TextBox_売先.Text
                     ' Columns 10 and 13 take the Tag of the name boxes, not their Text. The clear

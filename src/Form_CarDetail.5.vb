@@ -87,6 +87,7 @@ Partial Public Class Form_CarDetail
         frm_set_othercost.ShowInTaskbar = False
 
         frm_set_othercost.ShowDialog(Me)
+        frm_set_othercost.Dispose()
 
         ReCalc_All()
         Me.TextBox_売上他法定費用.Focus()

@@ -18,6 +18,9 @@ Partial Public Class Form_CarDetail
 
         'ダイアログを表示する
         ShowDialog = MyBase.ShowDialog(Owner)
+        ' Disposed here, on the UI thread, once closed: under Mono the finalizer of an undisposed
+        ' dialog lays out its owner from the finalizer thread, which can throw and end the program.
+        Me.Dispose()
 
     End Function
 

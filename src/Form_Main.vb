@@ -337,6 +337,8 @@ Public Class Form_Main
         Dim f As Form = New Form_CarList()
         f.ShowInTaskbar = False
         f.ShowDialog(Me)
+        ' Disposed once closed, for the reason given in Form_CarDetail.ShowDialog.
+        f.Dispose()
     End Sub
 
     Private Sub Button_NewCar_Click(sender As System.Object, e As System.EventArgs) Handles Button_NewCar.Click

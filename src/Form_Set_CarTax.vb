@@ -119,7 +119,9 @@ Public Class Form_Set_CarTax
         Mode = Str_Mode
 
         ' Mode is set before this call because ShowDialog blocks until a button closes the form.
-        Return MyBase.ShowDialog(Owner)
+        ShowDialog = MyBase.ShowDialog(Owner)
+        ' Disposed once closed, for the reason given in Form_CarDetail.ShowDialog.
+        Me.Dispose()
 
     End Function
 

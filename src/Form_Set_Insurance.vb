@@ -71,6 +71,8 @@ Public Class Form_Set_Insurance
 
     Public Overloads Function ShowDialog(ByVal Owner As IWin32Window, ByVal Str_ParFormName As String) As DialogResult
         ParFormName = Str_ParFormName
-        Return MyBase.ShowDialog(Owner)
+        ShowDialog = MyBase.ShowDialog(Owner)
+        ' Disposed once closed, for the reason given in Form_CarDetail.ShowDialog.
+        Me.Dispose()
     End Function
 End Class

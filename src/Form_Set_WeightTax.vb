@@ -48,7 +48,9 @@ Public Class Form_Set_WeightTax
                                 ByVal Str_ParFormName As String) As DialogResult
         ' This must be set before showing, because the clicks run inside the modal loop.
         ParFormName = Str_ParFormName
-        Return MyBase.ShowDialog(Owner)
+        ShowDialog = MyBase.ShowDialog(Owner)
+        ' Disposed once closed, for the reason given in Form_CarDetail.ShowDialog.
+        Me.Dispose()
     End Function
 
 
