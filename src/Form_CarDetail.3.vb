@@ -324,14 +324,14 @@ Partial Public Class Form_CarDetail
             'バインドされているデータを取得して、未保存データが有るかどうかチェックする。
             Dim Dt As DataTable = DirectCast(TextBox_ID.DataBindings("Text").DataSource, DataTable)
             ' The controls were bound with the table itself as data source, so this is the same
-            ' binding manager they use. EndCurrentEdit pushes a value still being typed in the
+            ' binding manager they use. EndEdit pushes a value still being typed in the
             ' focused box into the row; without it that edit would not yet mark the row Modified.
             Dim Bm As BindingManagerBase = Me.BindingContext(Dt)
             Dim Car As DataRow = Dt.Rows(0)
             EndEdit(Bm, Car)
 
             ' After Fill the row is Unchanged, so only an edit made on this screen turns it
-            ' Modified. Retyping the original value still counts as a change.
+            ' Modified. Retyping the original value does not count as a change.
             If Car.RowState = DataRowState.Modified Then
                 If e.CloseReason = CloseReason.UserClosing Then ' ユーザーの操作で閉じられる場合（フォームを閉じるボタンでフォームが閉じられるのも含む）は、
                     '確認する。
@@ -355,19 +355,23 @@ Partial Public Class Form_CarDetail
     End Function
 
     ''' <summary>
-    ''' Ends the edit of the bound row with every box's text in it, as .NET's EndCurrentEdit does.
-    ''' Mono's takes only the boxes that were validated, not the text that code put into a box (a
-    ''' customer from the list, a picker's amount, クリア). A box that shows the row's value as
-    ''' bound is left alone, so an unchanged car stays Unchanged.
+    ''' Ends the edit of the bound row with every box's text in it, as .NET's EndCurrentEdit does,
+    ''' and leaves the row Unchanged when every box still shows the loaded value. Mono's
+    ''' EndCurrentEdit takes only the boxes that were validated, not the text that code put into a
+    ''' box (a customer from the list, a picker's amount, クリア), and a box that was only visited
+    ''' marks the row Modified.
     ''' </summary>
     Private Sub EndEdit(Bm As BindingManagerBase, Car As DataRow)
         Bm.EndCurrentEdit()
+        Dim changed As Boolean = False
         For Each b As Binding In Bm.Bindings
             Dim field As String = b.BindingMemberInfo.BindingField
-            If b.Control.Text <> String.Format("{0:" & b.FormatString & "}", Car(field)) Then
+            If b.Control.Text <> String.Format("{0:" & b.FormatString & "}", Car(field, DataRowVersion.Original)) Then
                 Car(field) = If(b.Control.Text = "", CObj(DBNull.Value), b.Control.Text)
+                changed = True
             End If
         Next
+        If Not changed Then Car.RejectChanges()
     End Sub
 
     Private Sub Button_Delete_Click(sender As Object, e As System.EventArgs) Handles Button_削除.Click
