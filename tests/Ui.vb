@@ -142,6 +142,8 @@ Public Module Ui
         Dim s As String = f.Text
         Dim fi = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
         If fi IsNot Nothing Then s &= ": " & CStr(fi.GetValue(f))
+        ' The program's own forms are known by their caption; the input box shows its prompt in a label.
+        If f.GetType().Assembly Is GetType(Form_Main).Assembly Then Return s
         For Each c As Control In AllControls(f)
             If TypeOf c Is Label Then s &= ": " & c.Text
         Next
