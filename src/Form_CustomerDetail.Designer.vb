@@ -27,6 +27,7 @@ Partial Class Form_CustomerDetail
         Me.TextBox_名称 = New System.Windows.Forms.TextBox()
         Me.Label_名称 = New System.Windows.Forms.Label()
         Me.Button_住所郵便番号変換 = New System.Windows.Forms.Button()
+        Me.Button_郵便番号住所変換 = New System.Windows.Forms.Button()
         Me.TextBox_備考 = New System.Windows.Forms.TextBox()
         Me.ComboBox_区分 = New System.Windows.Forms.ComboBox()
         Me.Button_Delete = New System.Windows.Forms.Button()
@@ -106,6 +107,17 @@ Partial Class Form_CustomerDetail
         Me.Button_住所郵便番号変換.TabStop = False
         Me.Button_住所郵便番号変換.Text = "住所→郵便番号"
         Me.Button_住所郵便番号変換.UseVisualStyleBackColor = True
+        '
+        'Button_郵便番号住所変換
+        '
+        Me.Button_郵便番号住所変換.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Button_郵便番号住所変換.Location = New System.Drawing.Point(200, 104)
+        Me.Button_郵便番号住所変換.Name = "Button_郵便番号住所変換"
+        Me.Button_郵便番号住所変換.Size = New System.Drawing.Size(100, 19)
+        Me.Button_郵便番号住所変換.TabIndex = 0
+        Me.Button_郵便番号住所変換.TabStop = False
+        Me.Button_郵便番号住所変換.Text = "郵便番号→住所"
+        Me.Button_郵便番号住所変換.UseVisualStyleBackColor = True
         '
         'TextBox_備考
         '
@@ -484,6 +496,7 @@ Partial Class Form_CustomerDetail
         Me.Controls.Add(Me.Button_Save)
         Me.Controls.Add(Me.Button_Cancel)
         Me.Controls.Add(Me.Button_住所郵便番号変換)
+        Me.Controls.Add(Me.Button_郵便番号住所変換)
         Me.Controls.Add(Me.Button_Delete)
         Me.Controls.Add(Me.ComboBox_区分)
         Me.Controls.Add(Me.Label_名称)
@@ -511,6 +524,7 @@ Partial Class Form_CustomerDetail
     Friend WithEvents Button_Save As System.Windows.Forms.Button
     Friend WithEvents TextBox_備考 As System.Windows.Forms.TextBox
     Friend WithEvents Button_住所郵便番号変換 As System.Windows.Forms.Button
+    Friend WithEvents Button_郵便番号住所変換 As System.Windows.Forms.Button
     Friend WithEvents Label_フリガナ As System.Windows.Forms.Label
     Friend WithEvents TextBox_フリガナ As System.Windows.Forms.TextBox
     Friend WithEvents Label_郵便番号 As System.Windows.Forms.Label

@@ -457,21 +457,8 @@ Public Class Form_CustomerDetail
 
             Else                                '既存顧客データ編集時
 
-                Dim table As DataTable
-                Dim manager As BindingManagerBase
-                Dim row As DataRow
-
-                table = Me.TextBox_ID.DataBindings("Text").DataSource
-                manager = Me.BindingContext(table)
-                ' EndCurrentEdit pushes any pending text from the bound controls into the row.
-                ' Without it, an edit still in the focused box would not yet mark the row
-                ' Modified, and the discard prompt would be skipped.
-                manager.EndCurrentEdit()
-
-                row = table.Rows(0)
-
-                ' Only a Modified row prompts. Unchanged rows close silently.
-                If row.RowState = DataRowState.Modified AndAlso
+                ' Only an edited customer prompts. Unchanged ones close silently.
+                If IsEdited() AndAlso
                     e.CloseReason = CloseReason.UserClosing Then
                     If MsgBox(
                         "顧客データは変更されていますが、元の画面に戻ってよろしいですか？",
@@ -757,20 +744,7 @@ Public Class Form_CustomerDetail
     ''' </summary>
     Private Sub Save_ExistRecord()
 
-        Dim table As DataTable
-        Dim manager As BindingManagerBase
-        Dim row As DataRow
-
-        table = Me.TextBox_ID.DataBindings("Text").DataSource
-        manager = Me.BindingContext(table)
-        ' The same push is needed here, or the last edited field would be missing from the
-        ' RowState test below and an edit could be reported as unchanged.
-        manager.EndCurrentEdit()
-        row = table.Rows(0)     'レコードの状態を調べる
-
-        ' Only the Modified and Unchanged states are handled. A row in any other state leaves the
-        ' form open with no message.
-        If row.RowState = DataRowState.Modified Then
+        If IsEdited() Then
             '変更されているなら更新
             Try
                 Dim connectionstring As String
@@ -897,7 +871,7 @@ Public Class Form_CustomerDetail
                 MsgBox("既存顧客データ更新SQLでエラー発生。")
             End Try
 
-        ElseIf row.RowState = DataRowState.Unchanged Then
+        Else
             '変更されていないとき
             MsgBox("顧客データは変更されていません。")
             ' An unchanged record closes as a save, so no discard prompt appears.
@@ -907,6 +881,22 @@ Public Class Form_CustomerDetail
         End If
     End Sub
 #End Region
+
+    ''' <summary>
+    ''' Whether any bound box shows other text than the customer's loaded row. The row's state
+    ''' cannot say: Mono writes a box back to the row only when the box is validated (text that the
+    ''' post-code lookups put in is never written back), and marks the row Modified when a box that
+    ''' was only visited is validated.
+    ''' </summary>
+    Private Function IsEdited() As Boolean
+        For Each c As Control In Me.Controls
+            For Each b As Binding In c.DataBindings
+                Dim row As DataRow = CType(b.DataSource, DataTable).Rows(0)
+                If c.Text <> ("" & row(b.BindingMemberInfo.BindingField, DataRowVersion.Original)) Then Return True
+            Next
+        Next
+        Return False
+    End Function
 
 #Region "新たに作成された顧客を車両詳細画面に反映させます"
     Private Sub Update_CarDetail_Buy_WithNewID()
@@ -1042,7 +1032,7 @@ Public Class Form_CustomerDetail
 
 #Region "郵便番号から住所機能"
     '郵便番号から住所を自動入力します。
-    Private Sub Button_郵便番号住所変換_Click(sender As Object, e As EventArgs)
+    Private Sub Button_郵便番号住所変換_Click(sender As Object, e As EventArgs) Handles Button_郵便番号住所変換.Click
         Dim FileHandle As StreamReader
         Dim PostalFilePath As String
         Dim TempLine As String
@@ -1145,7 +1135,9 @@ Public Class Form_CustomerDetail
         Me.RowNo = Str_RowNo
         Me.OpenMode = Str_OpenMode
 
-        Return Me.ShowDialog(Owner)
+        ShowDialog = Me.ShowDialog(Owner)
+        ' Disposed once closed, for the reason given in Form_CustomerList.ShowDialog.
+        Me.Dispose()
     End Function
 
 End Class

@@ -436,6 +436,10 @@ Public Class Form_CustomerList
 
     Private Sub ComboBox_顧客区分_SelectedIndexChanged(ByVal sender As System.Object,
                                                     ByVal e As System.EventArgs) Handles ComboBox_区分.SelectedIndexChanged
+        '選択解除時は他の絞り込みを上書きしない
+        If ComboBox_区分.SelectedIndex = -1 Then
+            Exit Sub
+        End If
         Try
             Dim dt As DataTable = DirectCast(DataGridView_CustomerList.DataSource, DataTable)
             Dim dv As DataView = dt.DefaultView
@@ -689,7 +693,12 @@ Public Class Form_CustomerList
     ''' </summary>
     Public Overloads Function ShowDialog(ByVal Owner As IWin32Window, ByVal Str_SourceForm As String) As DialogResult
         SourceForm = Str_SourceForm
-        Return MyBase.ShowDialog(Owner)
+        ShowDialog = MyBase.ShowDialog(Owner)
+        ' Disposed here, on the UI thread, once closed. Under Mono the finalizer of an undisposed
+        ' form parts it from its owner and from the message boxes it owned, laying those forms out
+        ' again from the finalizer thread; once their fonts are finalized too, that throws and
+        ' ends the program.
+        Me.Dispose()
     End Function
 
 
