@@ -263,7 +263,7 @@ Public Class Form_CustomerDetail
             'テキストボックスのデータバインド
             Try
                 ' Every edit-mode field is bound to the single row of this table. FormClosing and
-                ' Save_ExistRecord later find the table again through the binding on TextBox_ID.
+                ' Save_ExistRecord later compare the boxes with this row through the bindings.
                 Me.TextBox_ID.DataBindings.Add("Text", table, "ID")
                 Me.ComboBox_区分.DataBindings.Add("Text", table, "区分")
                 Me.TextBox_名称.DataBindings.Add("Text", table, "名称")

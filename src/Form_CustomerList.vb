@@ -443,8 +443,7 @@ Public Class Form_CustomerList
         Try
             Dim dt As DataTable = DirectCast(DataGridView_CustomerList.DataSource, DataTable)
             Dim dv As DataView = dt.DefaultView
-            ' This is an exact match on 区分. With nothing selected, Text is empty and only rows
-            ' whose 区分 is an empty string remain.
+            ' This is an exact match on 区分.
             dv.RowFilter = "区分 = '" & ComboBox_区分.Text & "'"
             TextBox_Search.Text = ""
             TextBox_Mesage.Text = "区分「" & ComboBox_区分.Text & "」で絞り込み表示されています。"
