@@ -5,7 +5,7 @@ Partial Public Class Form_MaintenanceDetail
     ''' Settings and templates are read before the mode setup below, because the New and Temp setup
     ''' uses Str_TaxRate and the first status item.
     ''' </summary>
-    Private Sub Form_MaintenanceDetail_Load(sender As Object, e As EventArgs)
+    Private Sub Form_MaintenanceDetail_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim stContent As String
 
         'Setting.iniの読み込み
@@ -229,6 +229,9 @@ Partial Public Class Form_MaintenanceDetail
                 ' short date form without a time part.
                 TextBox_受付日.DataBindings.Add("Text", Dat_SQL, "受付日", True, DataSourceUpdateMode.OnValidation, "", "d")
                 TextBox_完了日.DataBindings.Add("Text", Dat_SQL, "完了日", True, DataSourceUpdateMode.OnValidation, "", "d")
+                ' Mono turns an empty date box into 0001/01/01 instead of Null, so the row would read as changed.
+                AddHandler TextBox_受付日.DataBindings("Text").Parse, Sub(s, ev) If "" & ev.Value = "" Then ev.Value = DBNull.Value
+                AddHandler TextBox_完了日.DataBindings("Text").Parse, Sub(s, ev) If "" & ev.Value = "" Then ev.Value = DBNull.Value
             Catch ex As Exception
                 MsgBox("修理データ（日付型）のデータバインドでエラー発生。")
             End Try
@@ -314,7 +317,7 @@ Partial Public Class Form_MaintenanceDetail
     ''' Closes started by Save, Delete or Error never prompt. New and Temp jobs prompt only when the
     ''' user closes the form. An existing job prompts only when its row has been changed.
     ''' </summary>
-    Private Sub FormClosing_Handler(ByVal sender As Object, ByVal e As FormClosingEventArgs)
+    Private Sub FormClosing_Handler(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
         If CloseSource = "Delete" Then
             Exit Sub
         ElseIf CloseSource = "Save" Then
@@ -413,7 +416,8 @@ Partial Public Class Form_MaintenanceDetail
             ' The owner must be a Form_MaintenanceList, and RowNo must be this job's row index in
             ' its grid. The grid row is removed only after the DELETE succeeds, so the list
             ' matches the table without being reloaded.
-            f_Maintenance.DataGridView_MaintenanceList.Rows.RemoveAt(RowNo)
+            ' The bound row itself is deleted: Mono's RemoveAt on a data-bound grid removes another line.
+            f_Maintenance.DataGridView_MaintenanceList.Rows(CInt(RowNo)).DataBoundItem.Delete()
             CloseSource = "Delete"
             Me.Close()
         Catch ex As Exception

@@ -118,6 +118,9 @@ Partial Public Class Form_MaintenanceDetail
         Dim bm As BindingManagerBase = Me.BindingContext(changeTable) '対象をBindingManagerBase変数に割り当て
         ' Pending edits in the bound controls are pushed into the row first. Without this,
         ' RowState would still read Unchanged after typing.
+        ' Mono writes a box to the row only when the box is validated, so values put in by code
+        ' (a template, 参照) are written here first.
+        For Each b As Binding In bm.Bindings : b.WriteValue() : Next
         bm.EndCurrentEdit() '操作のコミット
         ' Only the first row is read, so the bound table is expected to hold just the record being
         ' edited.

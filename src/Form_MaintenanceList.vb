@@ -394,6 +394,10 @@ Public Class Form_MaintenanceList
     End Sub
 
     Private Sub ComboBox_状況_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox_状況.SelectedIndexChanged
+        ' A search clears the selection (-1), which must not replace its filter.
+        If ComboBox_状況.SelectedIndex = -1 Then
+            Exit Sub
+        End If
         Try
             Dim dt As DataTable = DataGridView_MaintenanceList.DataSource
             Dim dv As DataView

@@ -1,0 +1,106 @@
+Imports System.Reflection
+Imports NPOI.HSSF.UserModel
+
+''' <summary>Repairs: the repair screen, the repair list, repair templates and the invoice.</summary>
+<Collection("UI")>
+Public Class RepairTests
+    Private Shared ReadOnly ConnectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Ui.AppDir & "\Data\販売管理.mdb"
+
+    ''' <summary>Runs SQL on Data\販売管理.mdb through the program's own OleDb (the stand-in).</summary>
+    Private Shared Function Sql(text As String, ParamArray values() As Object) As DataTable
+        Dim asm = GetType(Form_Main).Assembly
+        Dim cn As Object = Activator.CreateInstance(asm.GetType("System.Data.OleDb.OleDbConnection"), ConnectionString)
+        Dim cmd As Object = cn.CreateCommand()
+        cmd.CommandText = text
+        For Each v In values
+            cmd.Parameters.AddWithValue("?", v)
+        Next
+        Dim t As New DataTable
+        Activator.CreateInstance(asm.GetType("System.Data.OleDb.OleDbDataAdapter"), cmd).Fill(t)
+        cn.Dispose()
+        Return t
+    End Function
+
+    ''' <summary>A sold car (ID 1) and its buyer (customer ID 1).</summary>
+    Private Shared Sub AddSoldCar()
+        Sql("INSERT INTO テーブル_顧客 (区分, 名称, 住所, 電話番号, 携帯電話) VALUES ('個人', '山田太郎', '東京都千代田区1-1', '03-1111-2222', '090-1111-2222')")
+        Dim amounts = Sql("PRAGMA table_info(テーブル_自動車)").Rows.Cast(Of DataRow).Where(Function(c) c("type").ToString() <> "TEXT" AndAlso Not c("name").ToString().EndsWith("ID") AndAlso Not c("name").ToString().EndsWith("日")).Select(Function(c) c("name").ToString())
+        Sql("INSERT INTO テーブル_自動車 (状況, 車名, 色, 型式, 年式, 売先ID, 売上時登録番号, 仕入日, 売上日, " & String.Join(",", amounts) & ") VALUES ('売約済', 'プリウス', '白', 'ZVW30', 'H22', 1, '品川500あ1234', '2024/01/10', '2024/02/01'" & String.Concat(amounts.Select(Function(a) ",0")) & ")")
+    End Sub
+
+    ''' <summary>A repair row as the program saves one: all twenty lines, unused ones "" and 0.</summary>
+    Private Shared Sub AddRepair(carId As Integer, status As String, received As String, ParamArray lines()() As Object)
+        Dim cols As New List(Of String) From {"CarID", "状況", "受付日"}
+        Dim vals As New List(Of Object) From {carId, status, received}
+        For n = 1 To 20
+            Dim l = If(n <= lines.Length, lines(n - 1), New Object() {"", 0, 0, 0, 0})
+            For k = 0 To 4
+                cols.Add({"項目", "単価", "数量", "工賃", "原価"}(k) & n)
+                vals.Add(l(k))
+            Next
+        Next
+        cols.AddRange({"消費税率", "自賠責保険料", "他法定費用", "重量税", "証紙印紙代", "リサイクル税", "修理備考", "コメント"})
+        vals.AddRange({10, 0, 0, 0, 0, 0, "", ""})
+        Sql("INSERT INTO テーブル_修理 (" & String.Join(",", cols) & ") VALUES (" & String.Join(",", cols.Select(Function(c) "?")) & ")", vals.ToArray())
+    End Sub
+
+    ''' <summary>A grid's cell clicked as the user clicks it.</summary>
+    Private Shared Sub ClickCell(grid As DataGridView, column As Integer, row As Integer)
+        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(column, row)})
+    End Sub
+
+    ''' <summary>Typed as a user types: the box gets the focus, takes the text, and is left.</summary>
+    Private Shared Sub Type(box As Control, text As String, Optional leaveTo As Control = Nothing)
+        box.Focus()
+        box.Text = text
+        If leaveTo Is Nothing Then leaveTo = box.FindForm().Controls.OfType(Of Button).First(Function(b) b.Name = "Button_Save")
+        leaveTo.Focus()
+    End Sub
+
+    Private Shared Function Box(m As Form_MaintenanceDetail, name As String, n As Integer) As Control
+        Return m.TableLayoutPanel_Maintenance.Controls("TextBox_" & name & n)
+    End Function
+
+    Private Shared Sub PickTemplate(m As Form_MaintenanceDetail, name As String)
+        m.ComboBox_テンプレート.SelectedIndex = m.ComboBox_テンプレート.Items.Cast(Of String).ToList().FindIndex(Function(t) t.StartsWith(name & " "))
+    End Sub
+
+    <Fact>
+    Public Sub NewRepairFromCarScreenIsSavedAndListed()
+        Dim main = Ui.StartMain()
+        AddSoldCar()
+        Dim seen As New List(Of String)
+        Ui.Act(Sub() main.Button_Open_CarList.PerformClick(),
+               Ui.Dialog(Of Form_CarList)(Sub(l)
+                                              ClickCell(l.DataGridView_CarList, 0, 0)
+                                              l.Button_Cancel.PerformClick()
+                                          End Sub),
+               Ui.Dialog(Of Form_CarDetail)(Sub(c)
+                                                c.Button_新規修理.PerformClick()
+                                                c.Button_修理リスト.PerformClick()
+                                                ' Closed without its own closing question, which is the car screen's.
+                                                c.DialogResult = DialogResult.Cancel
+                                            End Sub),
+               Ui.Dialog(Of Form_MaintenanceDetail)(Sub(m)
+                                                        seen.AddRange({m.TextBox_ID.Text, m.TextBox_CarID.Text, m.TextBox_車名.Text, m.TextBox_売先.Text, m.TextBox_売先住所.Text, m.TextBox_受付日.Text, m.TextBox_消費税率.Text, m.ComboBox_状況.Text, CStr(m.Button_Delete.Enabled)})
+                                                        Type(Box(m, "項目", 1), "タイヤ")
+                                                        Type(Box(m, "単価", 1), "8000")
+                                                        Type(Box(m, "数量", 1), "4")
+                                                        Type(Box(m, "工賃", 1), "2000")
+                                                        Type(Box(m, "原価", 1), "20000")
+                                                        seen.Add(m.TextBox_支払総額.Text)
+                                                        m.Button_Save.PerformClick()
+                                                    End Sub),
+               Ui.Msg(MsgBoxResult.Ok),
+               Ui.Dialog(Of Form_MaintenanceList)(Sub(l)
+                                                      seen.Add(l.DataGridView_MaintenanceList.Rows.Count & " " & l.DataGridView_MaintenanceList.Rows(0).Cells(13).FormattedValue)
+                                                      l.Button_Cancel.PerformClick()
+                                                  End Sub))
+        Assert.Equal({"New", "1", "プリウス", "山田太郎", "東京都千代田区1-1", Now.ToString("yyyy/MM/dd"), "10", "受付", "False", "37400"}, seen.Take(10))
+        Assert.Contains("新規作成された修理データを保存しました。", Ui.Seen(3))
+        Assert.Equal("1 ￥37,400", seen(10))
+        Dim row = Sql("SELECT * FROM テーブル_修理").Rows(0)
+        Assert.Equal({"1", "受付", "タイヤ", "8000", "4", "2000", "20000", "10"}, {row("CarID"), row("状況"), row("項目1"), row("単価1"), row("数量1"), row("工賃1"), row("原価1"), row("消費税率")}.Select(Function(v) v.ToString()))
+        Assert.Equal(Now.Date, CDate(row("受付日")))
+    End Sub
+End Class
