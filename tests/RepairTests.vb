@@ -55,6 +55,14 @@ Public Class RepairTests
         box.Text = text
         If leaveTo Is Nothing Then leaveTo = box.FindForm().Controls.OfType(Of Button).First(Function(b) b.Name = "Button_Save")
         leaveTo.Focus()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>A button clicked with the mouse: it takes the focus, then clicks.</summary>
+    Private Shared Sub Click(b As Button)
+        b.Focus()
+        Application.DoEvents()
+        b.PerformClick()
     End Sub
 
     Private Shared Function Box(m As Form_MaintenanceDetail, name As String, n As Integer) As Control
@@ -102,5 +110,61 @@ Public Class RepairTests
         Dim row = Sql("SELECT * FROM テーブル_修理").Rows(0)
         Assert.Equal({"1", "受付", "タイヤ", "8000", "4", "2000", "20000", "10"}, {row("CarID"), row("状況"), row("項目1"), row("単価1"), row("数量1"), row("工賃1"), row("原価1"), row("消費税率")}.Select(Function(v) v.ToString()))
         Assert.Equal(Now.Date, CDate(row("受付日")))
+    End Sub
+
+    Private Shared Function Ini(name As String) As String()
+        Return File.ReadAllLines(Path.Combine(Ui.AppDir, "Data", name), Text.Encoding.GetEncoding("Shift_JIS"))
+    End Function
+
+    <Fact>
+    Public Sub WalkInRepairInvoiceAsHtmlCarriesTheScreen()
+        Dim main = Ui.StartMain()
+        Sql("INSERT INTO テーブル_顧客 (区分, 名称, 住所, 電話番号, 携帯電話) VALUES ('個人', '佐藤花子', '大阪府大阪市2-2', '06-3333-4444', '080-5555-6666')")
+        Dim settings = Ini("Settings.ini").Select(Function(l) If(l.StartsWith("HtmlOutput:"), "HtmlOutput:1", l))
+        File.WriteAllLines(Path.Combine(Ui.AppDir, "Data", "Settings.ini"), settings, Text.Encoding.GetEncoding("Shift_JIS"))
+        Dim saved = Path.Combine(Path.GetTempPath(), "repair_" & Guid.NewGuid().ToString("N") & ".htm")
+        Dim seen As New List(Of String)
+        Ui.Act(Sub() Ui.Press(main.Button_NewMaintenance),
+               Ui.Dialog(Of Form_MaintenanceDetail)(Sub(m)
+                                                        seen.AddRange({m.TextBox_ID.Text, CStr(m.Button_Save.Enabled), CStr(m.Button_Delete.Enabled), CStr(m.ComboBox_状況.Enabled)})
+                                                        Type(m.TextBox_車名, "ワゴンR", m.TextBox_年式)
+                                                        Type(m.TextBox_年式, "H25", m.TextBox_型式)
+                                                        Type(m.TextBox_型式, "MH34S", m.TextBox_売上時登録番号)
+                                                        Type(m.TextBox_売上時登録番号, "なにわ580あ12", m.Button_顧客一覧)
+                                                        m.Button_顧客一覧.PerformClick()
+                                                        PickTemplate(m, "オイル交換")
+                                                        m.Button_テンプレートセット.PerformClick()
+                                                        m.Button_重量税参照.PerformClick()
+                                                        m.Button_自賠責保険参照.PerformClick()
+                                                        Type(m.TextBox_証紙印紙代, "1100", m.TextBox_リサイクル税)
+                                                        Type(m.TextBox_リサイクル税, "380", m.TextBox_他法定費用)
+                                                        Type(m.TextBox_他法定費用, "500", m.TextBox_コメント)
+                                                        Type(m.TextBox_コメント, "次回交換は5000km後", m.Button_請求書作成)
+                                                        seen.AddRange({m.TextBox_計1.Text, m.TextBox_部品小計.Text, m.TextBox_工賃小計.Text, m.TextBox_消費税.Text, m.TextBox_法定費用小計.Text, m.TextBox_支払総額.Text, m.TextBox_粗利.Text})
+                                                        Click(m.Button_請求書作成)
+                                                        Click(m.Button_Cancel)
+                                                    End Sub),
+               Ui.Dialog(Of Form_CustomerList)(Sub(c) ClickCell(c.DataGridView_CustomerList, 3, 0)),
+               Ui.Dialog(Of Form_Set_WeightTax)(Sub(w)
+                                                    w.ComboBox_Category.SelectedIndex = 2
+                                                    CType(w.Controls("Button1"), Button).PerformClick()
+                                                End Sub),
+               Ui.Dialog(Of Form_Set_Insurance)(Sub(i)
+                                                    i.ComboBox_Category.SelectedIndex = 0
+                                                    CType(i.Controls("Button23"), Button).PerformClick()
+                                                End Sub),
+               Ui.FileName(saved),
+               Ui.Msg(MsgBoxResult.Yes))
+        Assert.Equal({"Temp", "False", "False", "False"}, seen.Take(4))
+        Dim insurance = CInt(Ini("Insurance.ini")(0).Split(":"c)(1).Split(","c)(23))
+        ' 1200 x 3.5 + 1500 parts, 500 + 500 labour, 10% tax on both; fees untaxed; cost 700 + 800.
+        Dim fees = 16400 + insurance + 1100 + 380 + 500
+        Assert.Equal({"4200", "5700", "1000", "670", CStr(fees), CStr(7370 + fees), CStr(7370 - 1500)}, seen.Skip(4))
+        Assert.Contains("とびこみ修理データを破棄", Ui.Seen.Last())
+        Dim page = File.ReadAllText(saved, Text.Encoding.GetEncoding("Shift_JIS"))
+        Assert.DoesNotMatch("#[^#<>\s]+#", page)
+        For Each v In {"佐藤花子　様", "大阪府大阪市2-2", "06-3333-4444", "080-5555-6666", "ワゴンR", "なにわ580あ12", "H25", "MH34S", "エンジンオイル", "3.5", "4,200", "5,700", "6,700", "670", "16,400", Format(7370 + fees, "#,###"), "次回交換は5000km後", "ObroDorオート（試用版）", Now.ToString("yyyy/MM/dd")}
+            Assert.Contains(v, page)
+        Next
     End Sub
 End Class
