@@ -210,8 +210,9 @@ Partial Public Class Form_MaintenanceDetail
                 ' RowNo is held as text and converted on each use. Only grid columns 3, 4, 5 and
                 ' 13 are refreshed; other edited fields show in the list only after it reloads.
                 Form_Maintenance_List.DataGridView_MaintenanceList.Item(3, CInt(RowNo)).Value = ComboBox_状況.Text
-                Form_Maintenance_List.DataGridView_MaintenanceList.Item(4, CInt(RowNo)).Value = TextBox_受付日.Text
-                Form_Maintenance_List.DataGridView_MaintenanceList.Item(5, CInt(RowNo)).Value = TextBox_完了日.Text
+                ' The date columns are DateTime: an empty date goes in as Null ("" cannot be stored).
+                Form_Maintenance_List.DataGridView_MaintenanceList.Item(4, CInt(RowNo)).Value = If(TextBox_受付日.Text = "", DBNull.Value, TextBox_受付日.Text)
+                Form_Maintenance_List.DataGridView_MaintenanceList.Item(5, CInt(RowNo)).Value = If(TextBox_完了日.Text = "", DBNull.Value, TextBox_完了日.Text)
                 Form_Maintenance_List.DataGridView_MaintenanceList.Item(13, CInt(RowNo)).Value = TextBox_支払総額.Text
 
                 CloseSource = "Save"

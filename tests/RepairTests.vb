@@ -167,4 +167,56 @@ Public Class RepairTests
             Assert.Contains(v, page)
         Next
     End Sub
+
+    <Fact>
+    Public Sub ExistingRepairEditedInvoicedAndDeletedFromTheList()
+        Dim main = Ui.StartMain()
+        AddSoldCar()
+        AddRepair(1, "受付", "2024/05/01", New Object() {"ワイパー", 1500, 2, 300, 1000})
+        AddRepair(1, "完了", "2024/06/01", New Object() {"バッテリー", 12000, 1, 1000, 8000})
+        Dim saved = Path.Combine(Path.GetTempPath(), "repair_" & Guid.NewGuid().ToString("N") & ".xls")
+        Dim seen As New List(Of String)
+        Dim lines = Function(g As DataGridView) String.Join("/", g.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value & " " & r.Cells(3).Value & " " & r.Cells(13).FormattedValue))
+        Ui.Act(Sub() Ui.Press(main.Button_MaintenanceList),
+               Ui.Dialog(Of Form_MaintenanceList)(Sub(l)
+                                                      Dim g = l.DataGridView_MaintenanceList
+                                                      seen.Add(lines(g))
+                                                      l.ComboBox_状況.SelectedItem = "受付"
+                                                      seen.Add(lines(g))
+                                                      l.TextBox_Search.Text = "プリ"
+                                                      l.Button_車名検索.PerformClick()
+                                                      seen.Add(lines(g) & " " & l.TextBox_Mesage.Text)
+                                                      ClickCell(g, 0, 1)
+                                                      seen.Add(lines(g))
+                                                      ClickCell(g, 0, 0)
+                                                      seen.Add(lines(g))
+                                                      l.Button_Cancel.PerformClick()
+                                                  End Sub),
+               Ui.Dialog(Of Form_MaintenanceDetail)(Sub(m)
+                                                        seen.Add(m.TextBox_ID.Text & " " & m.TextBox_車名.Text & " " & m.TextBox_売先.Text & " " & m.TextBox_受付日.Text & " " & m.TextBox_支払総額.Text)
+                                                        PickTemplate(m, "車検基本")
+                                                        m.Button_テンプレートセット.PerformClick()
+                                                        Click(m.Button_請求書作成)
+                                                        Click(m.Button_Save)
+                                                    End Sub),
+               Ui.FileName(saved),
+               Ui.Msg(MsgBoxResult.Ok),
+               Ui.Dialog(Of Form_MaintenanceDetail)(Sub(m) Click(m.Button_Delete)),
+               Ui.Msg(MsgBoxResult.Yes),
+               Ui.Msg(MsgBoxResult.Ok))
+        ' Newest first; the 状況 filter, then a search that replaces it; 総額 with 10% tax.
+        Assert.Equal({"2 完了 ￥14,300/1 受付 ￥3,630", "1 受付 ￥3,630", "2 完了 ￥14,300/1 受付 ￥3,630 車名「プリ」で絞り込み表示されています。",
+                      "1 プリウス 山田太郎 2024/05/01 3630", "2 完了 ￥14,300/1 受付 ￥64,180", "1 受付 ￥64,180"}, seen)
+        Assert.Equal({"修理データを更新しました。", "現在開いている修理データを削除しますか？", "削除しました。"}, Ui.Seen.Where(Function(x) x.StartsWith("かんたん")).Select(Function(x) x.Split({": "}, 2, StringSplitOptions.None)(1)))
+        Dim rows = Sql("SELECT ID, 項目1, 単価2, 重量税, 自賠責保険料, 完了日 FROM テーブル_修理").Rows
+        Assert.Equal(1, rows.Count)
+        Assert.Equal({"1", "車検整備一式", "1800", "24600", "17650", ""}, rows(0).ItemArray.Select(Function(v) v.ToString()))
+        ' The invoice: the screen's values, and the template's own line totals, subtotals, tax and total.
+        Dim sheet = MainMenuTests.ReadSheet(saved)
+        Dim cell = Function(r As Integer, c As Integer) sheet.GetRow(r - 1).GetCell(c - 1)
+        Assert.Equal({"2024/05/01", "山田太郎", "東京都千代田区1-1", "プリウス", "品川500あ1234", "ZVW30", "車検整備一式", "ブレーキフルード"},
+                     {cell(2, 2), cell(6, 2), cell(7, 2), cell(6, 5), cell(7, 5), cell(9, 5), cell(12, 1), cell(13, 1)}.Select(Function(x) x.StringCellValue))
+        Assert.Equal({10.0, 1800, 1800, 1500, 1800, 16500, 18300, 1830, 17650, 24600, 1800, 64180},
+                     {cell(10, 1), cell(13, 4), cell(13, 6), cell(13, 7), cell(32, 6), cell(32, 7), cell(33, 5), cell(34, 5), cell(35, 5), cell(36, 5), cell(37, 5), cell(40, 5)}.Select(Function(x) x.NumericCellValue))
+    End Sub
 End Class
