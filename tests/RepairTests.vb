@@ -4,6 +4,29 @@ Imports NPOI.HSSF.UserModel
 ''' <summary>Repairs: the repair screen, the repair list, repair templates and the invoice.</summary>
 <Collection("UI")>
 Public Class RepairTests
+    Implements IDisposable
+
+    ''' <summary>
+    ''' The program's dialogs are closed, never disposed; left to the finalizer after Ui.Reset has
+    ''' disposed their owner, Mono's Form.Dispose fails there (GDI+) and ends the test run.
+    ''' </summary>
+    Private ReadOnly Worked As New List(Of Form)
+
+    Private Function Dlg(Of T As Form)(work As Action(Of T)) As Func(Of Form, Boolean)
+        Return Ui.Dialog(Of T)(Sub(f)
+                                   Worked.Add(f)
+                                   work(f)
+                               End Sub)
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ui.Call(Function()
+                    For Each f In Enumerable.Reverse(Worked)
+                        f.Dispose()
+                    Next
+                    Return 0
+                End Function)
+    End Sub
     Private Shared ReadOnly ConnectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Ui.AppDir & "\Data\販売管理.mdb"
 
     ''' <summary>Runs SQL on Data\販売管理.mdb through the program's own OleDb (the stand-in).</summary>
@@ -79,17 +102,17 @@ Public Class RepairTests
         AddSoldCar()
         Dim seen As New List(Of String)
         Ui.Act(Sub() main.Button_Open_CarList.PerformClick(),
-               Ui.Dialog(Of Form_CarList)(Sub(l)
+               Dlg(Of Form_CarList)(Sub(l)
                                               ClickCell(l.DataGridView_CarList, 0, 0)
                                               l.Button_Cancel.PerformClick()
                                           End Sub),
-               Ui.Dialog(Of Form_CarDetail)(Sub(c)
+               Dlg(Of Form_CarDetail)(Sub(c)
                                                 c.Button_新規修理.PerformClick()
                                                 c.Button_修理リスト.PerformClick()
                                                 ' Closed without its own closing question, which is the car screen's.
                                                 c.DialogResult = DialogResult.Cancel
                                             End Sub),
-               Ui.Dialog(Of Form_MaintenanceDetail)(Sub(m)
+               Dlg(Of Form_MaintenanceDetail)(Sub(m)
                                                         seen.AddRange({m.TextBox_ID.Text, m.TextBox_CarID.Text, m.TextBox_車名.Text, m.TextBox_売先.Text, m.TextBox_売先住所.Text, m.TextBox_受付日.Text, m.TextBox_消費税率.Text, m.ComboBox_状況.Text, CStr(m.Button_Delete.Enabled)})
                                                         Type(Box(m, "項目", 1), "タイヤ")
                                                         Type(Box(m, "単価", 1), "8000")
@@ -100,7 +123,7 @@ Public Class RepairTests
                                                         m.Button_Save.PerformClick()
                                                     End Sub),
                Ui.Msg(MsgBoxResult.Ok),
-               Ui.Dialog(Of Form_MaintenanceList)(Sub(l)
+               Dlg(Of Form_MaintenanceList)(Sub(l)
                                                       seen.Add(l.DataGridView_MaintenanceList.Rows.Count & " " & l.DataGridView_MaintenanceList.Rows(0).Cells(13).FormattedValue)
                                                       l.Button_Cancel.PerformClick()
                                                   End Sub))
@@ -125,7 +148,7 @@ Public Class RepairTests
         Dim saved = Path.Combine(Path.GetTempPath(), "repair_" & Guid.NewGuid().ToString("N") & ".htm")
         Dim seen As New List(Of String)
         Ui.Act(Sub() Ui.Press(main.Button_NewMaintenance),
-               Ui.Dialog(Of Form_MaintenanceDetail)(Sub(m)
+               Dlg(Of Form_MaintenanceDetail)(Sub(m)
                                                         seen.AddRange({m.TextBox_ID.Text, CStr(m.Button_Save.Enabled), CStr(m.Button_Delete.Enabled), CStr(m.ComboBox_状況.Enabled)})
                                                         Type(m.TextBox_車名, "ワゴンR", m.TextBox_年式)
                                                         Type(m.TextBox_年式, "H25", m.TextBox_型式)
@@ -144,12 +167,12 @@ Public Class RepairTests
                                                         Click(m.Button_請求書作成)
                                                         Click(m.Button_Cancel)
                                                     End Sub),
-               Ui.Dialog(Of Form_CustomerList)(Sub(c) ClickCell(c.DataGridView_CustomerList, 3, 0)),
-               Ui.Dialog(Of Form_Set_WeightTax)(Sub(w)
+               Dlg(Of Form_CustomerList)(Sub(c) ClickCell(c.DataGridView_CustomerList, 3, 0)),
+               Dlg(Of Form_Set_WeightTax)(Sub(w)
                                                     w.ComboBox_Category.SelectedIndex = 2
                                                     CType(w.Controls("Button1"), Button).PerformClick()
                                                 End Sub),
-               Ui.Dialog(Of Form_Set_Insurance)(Sub(i)
+               Dlg(Of Form_Set_Insurance)(Sub(i)
                                                     i.ComboBox_Category.SelectedIndex = 0
                                                     CType(i.Controls("Button23"), Button).PerformClick()
                                                 End Sub),
@@ -178,7 +201,7 @@ Public Class RepairTests
         Dim seen As New List(Of String)
         Dim lines = Function(g As DataGridView) String.Join("/", g.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value & " " & r.Cells(3).Value & " " & r.Cells(13).FormattedValue))
         Ui.Act(Sub() Ui.Press(main.Button_MaintenanceList),
-               Ui.Dialog(Of Form_MaintenanceList)(Sub(l)
+               Dlg(Of Form_MaintenanceList)(Sub(l)
                                                       Dim g = l.DataGridView_MaintenanceList
                                                       seen.Add(lines(g))
                                                       l.ComboBox_状況.SelectedItem = "受付"
@@ -192,7 +215,7 @@ Public Class RepairTests
                                                       seen.Add(lines(g))
                                                       l.Button_Cancel.PerformClick()
                                                   End Sub),
-               Ui.Dialog(Of Form_MaintenanceDetail)(Sub(m)
+               Dlg(Of Form_MaintenanceDetail)(Sub(m)
                                                         seen.Add(m.TextBox_ID.Text & " " & m.TextBox_車名.Text & " " & m.TextBox_売先.Text & " " & m.TextBox_受付日.Text & " " & m.TextBox_支払総額.Text)
                                                         PickTemplate(m, "車検基本")
                                                         m.Button_テンプレートセット.PerformClick()
@@ -201,7 +224,7 @@ Public Class RepairTests
                                                     End Sub),
                Ui.FileName(saved),
                Ui.Msg(MsgBoxResult.Ok),
-               Ui.Dialog(Of Form_MaintenanceDetail)(Sub(m) Click(m.Button_Delete)),
+               Dlg(Of Form_MaintenanceDetail)(Sub(m) Click(m.Button_Delete)),
                Ui.Msg(MsgBoxResult.Yes),
                Ui.Msg(MsgBoxResult.Ok))
         ' Newest first; the 状況 filter, then a search that replaces it; 総額 with 10% tax.
@@ -218,5 +241,83 @@ Public Class RepairTests
                      {cell(2, 2), cell(6, 2), cell(7, 2), cell(6, 5), cell(7, 5), cell(9, 5), cell(12, 1), cell(13, 1)}.Select(Function(x) x.StringCellValue))
         Assert.Equal({10.0, 1800, 1800, 1500, 1800, 16500, 18300, 1830, 17650, 24600, 1800, 64180},
                      {cell(10, 1), cell(13, 4), cell(13, 6), cell(13, 7), cell(32, 6), cell(32, 7), cell(33, 5), cell(34, 5), cell(35, 5), cell(36, 5), cell(37, 5), cell(40, 5)}.Select(Function(x) x.NumericCellValue))
+    End Sub
+
+    <Fact>
+    Public Sub TemplatesAreSavedOverwrittenDeletedAndReset()
+        Dim main = Ui.StartMain()
+        Dim names = Function() Ini("Maintenance.ini").Select(Function(l) l.Split(":"c)(0)).ToArray()
+        Dim seen As New List(Of String)
+        Ui.Act(Sub() Ui.Press(main.Button_NewMaintenance),
+               Dlg(Of Form_MaintenanceDetail)(Sub(m)
+                                                        Type(Box(m, "項目", 1), "点検", Box(m, "単価", 1))
+                                                        Type(Box(m, "単価", 1), "2000", Box(m, "数量", 1))
+                                                        Type(Box(m, "数量", 1), "1.5", m.TextBox_重量税)
+                                                        Type(m.TextBox_重量税, "8200", m.Button_テンプレート保存)
+                                                        m.Button_テンプレート保存.PerformClick()
+                                                        seen.Add(String.Join("|", names()))
+                                                        Type(Box(m, "工賃", 2), "700", m.Button_テンプレート保存)
+                                                        m.Button_テンプレート保存.PerformClick()
+                                                        seen.Add(Ini("Maintenance.ini").Last())
+                                                        PickTemplate(m, "オイル交換")
+                                                        m.Button_テンプレート削除.PerformClick()
+                                                        seen.Add(String.Join("|", names()))
+                                                        PickTemplate(m, "点検")
+                                                        m.Button_テンプレートセット.PerformClick()
+                                                        seen.Add(Box(m, "計", 1).Text & " " & m.TextBox_法定費用小計.Text & " " & m.TextBox_支払総額.Text)
+                                                        Click(m.Button_Cancel)
+                                                    End Sub),
+               Ui.Input("点検"), Ui.Msg(MsgBoxResult.Ok),
+               Ui.Input("点検"), Ui.Msg(MsgBoxResult.Yes), Ui.Msg(MsgBoxResult.Ok),
+               Ui.Msg(MsgBoxResult.Yes), Ui.Msg(MsgBoxResult.Ok),
+               Ui.Msg(MsgBoxResult.Yes))
+        Assert.Equal("オイル交換|車検基本|点検", seen(0))
+        Assert.Equal("点検:点検,2000,1.5,0,0:,0,0,700,0:" & String.Concat(Enumerable.Repeat(",0,0,0,0:", 18)) & "8200:0:0:0:0", seen(1))
+        Assert.Equal("車検基本|点検", seen(2))
+        ' 2000 x 1.5 + labour 700, 10% tax, weight tax untaxed.
+        Assert.Equal("3000 8200 12270", seen(3))
+        Assert.Contains("上書き保存しますか", Ui.Seen(4))
+        Ui.Act(Sub() Ui.Press(main.Button_修理テンプレート初期化), Ui.Msg(MsgBoxResult.Yes), Ui.Msg(MsgBoxResult.Ok))
+        Assert.Equal(File.ReadAllLines(Path.Combine(Ui.AppDir, "Default", "Maintenance.ini"), Text.Encoding.GetEncoding("Shift_JIS")), Ini("Maintenance.ini"))
+    End Sub
+
+    <Fact>
+    Public Sub TrialStopsTheEleventhRepairAndAChangedRepairAsksBeforeClosing()
+        Dim main = Ui.StartMain()
+        AddSoldCar()
+        For i = 1 To 10
+            AddRepair(1, "受付", "2024/05/01")
+        Next
+        Ui.Act(Sub() Ui.Press(main.Button_Open_CarList),
+               Dlg(Of Form_CarList)(Sub(l)
+                                              ClickCell(l.DataGridView_CarList, 0, 0)
+                                              l.Button_Cancel.PerformClick()
+                                          End Sub),
+               Dlg(Of Form_CarDetail)(Sub(c)
+                                                c.Button_新規修理.PerformClick()
+                                                c.DialogResult = DialogResult.Cancel
+                                            End Sub),
+               Dlg(Of Form_MaintenanceDetail)(Sub(m)
+                                                        Click(m.Button_Save)
+                                                        Click(m.Button_Cancel)
+                                                    End Sub),
+               Ui.Msg(MsgBoxResult.Ok), Ui.Msg(MsgBoxResult.Yes))
+        Assert.Contains("試用版は新規に10件までしか保存できません。", Ui.Seen(3))
+        Assert.Contains("新規修理データを破棄して", Ui.Seen(4))
+        Ui.Act(Sub() Ui.Press(main.Button_MaintenanceList),
+               Dlg(Of Form_MaintenanceList)(Sub(l)
+                                                      ClickCell(l.DataGridView_MaintenanceList, 0, 0)
+                                                      l.Button_Cancel.PerformClick()
+                                                  End Sub),
+               Dlg(Of Form_MaintenanceDetail)(Sub(m)
+                                                        Type(m.ComboBox_状況, "作業中", m.TextBox_コメント)
+                                                        Click(m.Button_Cancel)
+                                                        Click(m.Button_Cancel)
+                                                    End Sub),
+               Ui.Msg(MsgBoxResult.No), Ui.Msg(MsgBoxResult.Yes))
+        Assert.Equal(9, Ui.Seen.Count)
+        Assert.Contains("修理データは変更されていますが", Ui.Seen(7))
+        Assert.Contains("修理データは変更されていますが", Ui.Seen(8))
+        Assert.Equal(10, Sql("SELECT ID FROM テーブル_修理 WHERE 状況 = '受付'").Rows.Count)
     End Sub
 End Class
