@@ -1,0 +1,101 @@
+Imports System.Reflection
+
+''' <summary>
+''' Helpers for the car tests: typing into the car screen as a user does (the value is checked
+''' and taken when the field is left), clicking a grid's button cell, and test rows written
+''' straight into Data\販売管理.mdb through the program's OleDb stand-in.
+''' </summary>
+Public Module CarUi
+    ''' <summary>Types text into a box of the car screen and leaves it, as Tab would.</summary>
+    Public Sub Fill(f As Form_CarDetail, box As Control, text As String)
+        box.Focus()
+        box.Text = text
+        f.TextBox_ID.Focus()
+    End Sub
+
+    ''' <summary>Clicks a button as the mouse does: it takes the focus first.</summary>
+    Public Sub Click(button As Button)
+        button.Focus()
+        button.PerformClick()
+    End Sub
+
+    ''' <summary>Clicks the button cell of a grid row (詳細, 仕入先に貼付 ...).</summary>
+    Public Sub ClickCell(grid As DataGridView, column As Integer, row As Integer)
+        Dim onClick = GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance)
+        onClick.Invoke(grid, {New DataGridViewCellEventArgs(column, row)})
+    End Sub
+
+    ''' <summary>Presses Enter in a box.</summary>
+    Public Sub PressEnter(box As Control)
+        Dim onKey = GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance)
+        onKey.Invoke(box, {New KeyPressEventArgs(ChrW(13))})
+    End Sub
+
+    ''' <summary>The grid's visible lines, as the values of one column.</summary>
+    Public Function Column(grid As DataGridView, index As Integer) As List(Of String)
+        Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) "" & r.Cells(index).Value.ToString()).ToList()
+    End Function
+
+    ''' <summary>A connection of the program's own kind (its OleDb stand-in) to Data\販売管理.mdb.</summary>
+    Private Function Connect() As Object
+        Dim t As Type = GetType(Form_Main).Assembly.GetType("System.Data.OleDb.OleDbConnection")
+        Return Activator.CreateInstance(t, "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Path.Combine(Ui.AppDir, "Data", "販売管理.mdb"))
+    End Function
+
+    ''' <summary>Runs a statement on the database.</summary>
+    Public Sub Exec(sql As String)
+        Dim cn = Connect()
+        Dim cm = cn.CreateCommand()
+        cm.CommandText = sql
+        cn.Open()
+        cm.ExecuteNonQuery()
+        cn.Dispose()
+    End Sub
+
+    ''' <summary>The rows of a query.</summary>
+    Public Function Query(sql As String) As DataTable
+        Dim cn = Connect()
+        Dim cm = cn.CreateCommand()
+        cm.CommandText = sql
+        Dim da = Activator.CreateInstance(GetType(Form_Main).Assembly.GetType("System.Data.OleDb.OleDbDataAdapter"), cm)
+        Dim dt As New DataTable
+        da.Fill(dt)
+        cn.Dispose()
+        Return dt
+    End Function
+
+    ''' <summary>One row of テーブル_自動車 by ID.</summary>
+    Public Function CarRow(id As Object) As DataRow
+        Return Query("SELECT * FROM テーブル_自動車 WHERE ID = " & id).Rows(0)
+    End Function
+
+    ''' <summary>
+    ''' Inserts a car with every amount 0 and rates of 10, then the given columns
+    ''' ("車名", "'x'", "仕入車体価格", "100" ...), and returns its ID.
+    ''' </summary>
+    Public Function AddCar(ParamArray columnValue() As String) As Long
+        Dim cols As New Dictionary(Of String, String) From {{"状況", "'在庫'"}, {"仕入消費税率", "10"}, {"売上消費税率", "10"}}
+        For Each c In "仕入車体価格 落札手数料 陸送費 仕入自動車税 仕入リサイクル税 原価自動車税 原価重量税 原価自賠責保険料 損失額 プラス額 原価車検費用 売上車体価格 オプション価格 諸費用1 諸費用2 諸費用3 諸費用4 諸費用5 諸費用6 諸費用7 諸費用8 売上自動車税 売上重量税 売上自賠責保険料 売上リサイクル税 売上検査登録代 売上車庫証紙代 売上ナンバー代 売上取得税 売上他法定費用 割引".Split(" "c)
+            cols(c) = "0"
+        Next
+        For i = 0 To columnValue.Length - 1 Step 2
+            cols(columnValue(i)) = columnValue(i + 1)
+        Next
+        Exec("INSERT INTO テーブル_自動車 (" & String.Join(",", cols.Keys) & ") VALUES (" & String.Join(",", cols.Values) & ")")
+        Return CLng(Query("SELECT MAX(ID) AS n FROM テーブル_自動車").Rows(0)(0))
+    End Function
+
+    ''' <summary>Inserts a customer and returns its ID.</summary>
+    Public Function AddCustomer(name As String, kana As String, Optional address As String = "", Optional tel As String = "") As Long
+        Exec("INSERT INTO テーブル_顧客 (区分, 名称, フリガナ, 住所, 電話番号, 携帯電話) VALUES ('個人', '" & name & "', '" & kana & "', '" & address & "', '" & tel & "', '')")
+        Return CLng(Query("SELECT MAX(ID) AS n FROM テーブル_顧客").Rows(0)(0))
+    End Function
+
+    ''' <summary>Sets one key of Data\Settings.ini (HtmlOutput:1 for HTML output).</summary>
+    Public Sub Setting(key As String, value As String)
+        Dim ini As String = Path.Combine(Ui.AppDir, "Data", "Settings.ini")
+        Dim sjis = System.Text.Encoding.GetEncoding("Shift_JIS")
+        Dim lines = File.ReadAllLines(ini, sjis).Select(Function(l) If(l.StartsWith(key & ":"), key & ":" & value, l))
+        File.WriteAllLines(ini, lines, sjis)
+    End Sub
+End Module
