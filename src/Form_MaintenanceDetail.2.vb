@@ -314,6 +314,13 @@ Partial Public Class Form_MaintenanceDetail
         TextBox_消費税率.Text = Str_TaxRate
     End Sub
     ''' <summary>
+    ''' Closing checks no field, as a modal dialog's close does on .NET. Mono's close checks every
+    ''' field first, which shows the required-field message for a walk-in job's empty 状況.
+    ''' </summary>
+    Public Overrides Function ValidateChildren() As Boolean
+        Return True
+    End Function
+    ''' <summary>
     ''' Closes started by Save, Delete or Error never prompt. New and Temp jobs prompt only when the
     ''' user closes the form. An existing job prompts only when its row has been changed.
     ''' </summary>

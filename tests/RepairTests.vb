@@ -320,4 +320,16 @@ Public Class RepairTests
         Assert.Contains("修理データは変更されていますが", Ui.Seen(8))
         Assert.Equal(10, Sql("SELECT ID FROM テーブル_修理 WHERE 状況 = '受付'").Rows.Count)
     End Sub
+
+    <Fact>
+    Public Sub WalkInClosedFromABoxAsksOnlyToDiscard()
+        Dim main = Ui.StartMain()
+        Ui.Act(Sub() Ui.Press(main.Button_NewMaintenance),
+               Dlg(Of Form_MaintenanceDetail)(Sub(m)
+                                                        m.TextBox_コメント.Focus()
+                                                        m.Close()
+                                                    End Sub),
+               Ui.Msg(MsgBoxResult.Yes))
+        Assert.Contains("とびこみ修理データを破棄して", Ui.Seen(1))
+    End Sub
 End Class
