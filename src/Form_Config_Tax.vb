@@ -24,7 +24,9 @@ Public Class Form_Config_Tax
         ' Mode is set before this call because Form_Load, which reads it, runs inside it.
         Mode = Str_Mode
         Me.Text = Str_Mode
-        Return MyBase.ShowDialog(Owner)
+        ShowDialog = MyBase.ShowDialog(Owner)
+        ' Disposed once closed, for the reason given in Form_CarDetail.ShowDialog.
+        Me.Dispose()
     End Function
 
     Private Sub Form_Load(sender As Object, e As EventArgs) Handles MyBase.Load

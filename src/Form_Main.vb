@@ -364,6 +364,8 @@ Public Class Form_Main
         Dim f As Form = New Form_MaintenanceList()
         f.ShowInTaskbar = False
         f.ShowDialog(Me)
+        ' Disposed once closed, for the reason given in Form_CarDetail.ShowDialog.
+        f.Dispose()
     End Sub
 
     Private Sub Button_NewMaintenance_Click(sender As System.Object, e As System.EventArgs) Handles Button_NewMaintenance.Click
@@ -1016,6 +1018,8 @@ Public Class Form_Main
         Dim af As Form = New Form_Config_Basic()
         af.ShowInTaskbar = False
         af.ShowDialog(Me)
+        ' Disposed once closed, for the reason given in Form_CarDetail.ShowDialog.
+        af.Dispose()
     End Sub
 
     Private Sub Button_Config_Tax_Car_Click(sender As System.Object, e As System.EventArgs) Handles Button_Config_Tax_Car.Click

@@ -178,7 +178,9 @@ Partial Public Class Form_MaintenanceDetail
         MaintenanceID = Str_MentenanceID
         RowNo = Str_RowNo
 
-        Return ShowDialog(Owner)
+        ShowDialog = ShowDialog(Owner)
+        ' Disposed once closed, for the reason given in Form_CarDetail.ShowDialog.
+        Me.Dispose()
     End Function
 
 End Class

@@ -423,6 +423,8 @@ Public Class Form_MaintenanceList
         ByVal Str_CarID As String) _
     As System.Windows.Forms.DialogResult
         Me.CarID = Str_CarID
-        Return MyBase.ShowDialog(Owner)
+        ShowDialog = MyBase.ShowDialog(Owner)
+        ' Disposed once closed, for the reason given in Form_CarDetail.ShowDialog.
+        Me.Dispose()
     End Function
 End Class
