@@ -23,12 +23,12 @@ Public Class CarOutputTests
     ''' <summary>Opens the car from the list, presses a quote or order button and answers 下取車価格 100000.</summary>
     Private Shared Function Export(html As Boolean, button As Func(Of Form_CarDetail, Button)) As String
         Dim main = Ui.StartMain()
-        If html Then Setting("HtmlOutput", "1")
+        If html Then Ui.Setting("HtmlOutput", "1")
         Dim id = SoldCar()
         Dim saved = NewFile(If(html, ".htm", ".xls"))
         Ui.Act(Sub() main.Button_Open_CarList.PerformClick(),
                Ui.Dialog(Of Form_CarList)(Sub(l)
-                                              ClickCell(l.DataGridView_CarList, 0, 0)
+                                              Ui.ClickCell(l.DataGridView_CarList, 0, 0)
                                               l.Close()
                                           End Sub),
                Ui.Dialog(Of Form_CarDetail)(Sub(f)
@@ -99,7 +99,7 @@ Public Class CarOutputTests
     ''' <summary>Presses レポート or 古物台帳 on the list of the cars given and saves the file.</summary>
     Private Shared Function ListExport(html As Boolean, ledger As Boolean, cars As Integer) As String
         Dim main = Ui.StartMain()
-        If html Then Setting("HtmlOutput", "1")
+        If html Then Ui.Setting("HtmlOutput", "1")
         For i = 1 To cars
             AddCar("車名", "'車" & i & "'", "仕入日", "'2024/01/" & i.ToString("00") & "'", "仕入車体価格", (i * 100000).ToString())
         Next

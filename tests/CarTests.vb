@@ -38,7 +38,7 @@ Public Class CarTests
         Assert.Equal({Today.ToString("yyyy/MM/dd"), "10", "10", "車庫証明代行", "希望番号代行", "在庫", "False/False/False",
                       "100000", "1100000", "-1100000", "150000", "1650000", "550000"}, shown)
         Assert.Contains("新規作成された車両データを保存しました。", Ui.Seen.Last())
-        Dim car = Query("SELECT * FROM テーブル_自動車").Rows.Cast(Of DataRow).Single()
+        Dim car = Ui.Sql("SELECT * FROM テーブル_自動車").Rows.Cast(Of DataRow).Single()
         Assert.Equal({"プリウス", "白", "在庫"}, {car("車名"), car("色"), car("状況")})
         Assert.Equal(Today, car("仕入日"))
         Assert.Equal({1000000L, 1500000L}, {car("仕入車体価格"), car("売上車体価格")})
@@ -119,7 +119,7 @@ Public Class CarTests
         Assert.Contains("正の整数を入力してください。", messages(4))
         Assert.Contains("日付を 2000/01/01 のような形式で入力してください。", messages(5))
         Assert.Contains("新規車両データを破棄して", messages(6))
-        Assert.Equal(0, Query("SELECT * FROM テーブル_自動車").Rows.Count)
+        Assert.Equal(0, Ui.Sql("SELECT * FROM テーブル_自動車").Rows.Count)
     End Sub
 
     ''' <summary>The trial saves a tenth car and refuses an eleventh.</summary>
@@ -141,7 +141,7 @@ Public Class CarTests
                          Click(f.Button_キャンセル)
                      End Sub, Ui.Msg(MsgBoxResult.Ok), Ui.Msg(MsgBoxResult.Yes))
         Assert.Contains("試用版は新規に10件までしか保存できません。", Ui.Seen(Ui.Seen.Count - 2))
-        Assert.Equal(10, Query("SELECT * FROM テーブル_自動車").Rows.Count)
+        Assert.Equal(10, Ui.Sql("SELECT * FROM テーブル_自動車").Rows.Count)
     End Sub
 
     ''' <summary>Three cars with their customers, as the list tests use them.</summary>
@@ -182,7 +182,7 @@ Public Class CarTests
                          seen.Add(names())
                          l.ComboBox_状況.SelectedItem = "商談中"
                          seen.Add(names() & " " & l.TextBox_Search.Text)
-                         ClickCell(l.DataGridView_CarList, 0, 0)
+                         Ui.ClickCell(l.DataGridView_CarList, 0, 0)
                          l.Close()
                      End Sub,
                Ui.Dialog(Of Form_CarDetail)(Sub(f)
@@ -224,11 +224,11 @@ Public Class CarTests
         Dim ids = ThreeCars()
         Dim seen As New List(Of String)
         InList(main, Sub(l)
-                         ClickCell(l.DataGridView_CarList, 0, LineOf(l, ids(0)))
+                         Ui.ClickCell(l.DataGridView_CarList, 0, LineOf(l, ids(0)))
                          seen.Add(l.DataGridView_CarList.Item(5, LineOf(l, ids(0))).Value & " " & l.DataGridView_CarList.Item(2, LineOf(l, ids(0))).Value)
-                         ClickCell(l.DataGridView_CarList, 0, LineOf(l, ids(1)))
-                         ClickCell(l.DataGridView_CarList, 0, LineOf(l, ids(1)))
-                         ClickCell(l.DataGridView_CarList, 0, LineOf(l, ids(2)))
+                         Ui.ClickCell(l.DataGridView_CarList, 0, LineOf(l, ids(1)))
+                         Ui.ClickCell(l.DataGridView_CarList, 0, LineOf(l, ids(1)))
+                         Ui.ClickCell(l.DataGridView_CarList, 0, LineOf(l, ids(2)))
                          seen.Add(String.Join(",", Column(l.DataGridView_CarList, 4)))
                          l.Close()
                      End Sub,
@@ -256,14 +256,14 @@ Public Class CarTests
         Assert.Contains("車両データは変更されていますが", messages(3))
         Assert.Contains("削除しますか", messages(4))
         Assert.Contains("削除しました。", messages(5))
-        Dim cars = Query("SELECT 車名, 色, 状況 FROM テーブル_自動車 ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) r(0) & ":" & r(1) & ":" & r(2))
+        Dim cars = Ui.Sql("SELECT 車名, 色, 状況 FROM テーブル_自動車 ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) r(0) & ":" & r(1) & ":" & r(2))
         Assert.Equal({"プリウス:赤:売約済", "アクア::商談中"}, cars)
     End Sub
 
     ''' <summary>Opens an existing car from the list and works its screen.</summary>
     Private Shared Sub InCar(main As Form_Main, id As Long, work As Action(Of Form_CarDetail), ParamArray more() As Func(Of Form, Boolean))
         InList(main, Sub(l)
-                         ClickCell(l.DataGridView_CarList, 0, LineOf(l, id))
+                         Ui.ClickCell(l.DataGridView_CarList, 0, LineOf(l, id))
                          l.Close()
                      End Sub, {Ui.Dialog(work)}.Concat(more).ToArray())
     End Sub
@@ -283,7 +283,7 @@ Public Class CarTests
                             Click(f.Button_仕入先詳細)
                             Click(f.Button_保存)
                         End Sub,
-              Ui.Dialog(Of Form_CustomerList)(Sub(cl) ClickCell(cl.DataGridView_CustomerList, 1, Column(cl.DataGridView_CustomerList, 6).IndexOf("佐藤商会"))),
+              Ui.Dialog(Of Form_CustomerList)(Sub(cl) Ui.ClickCell(cl.DataGridView_CustomerList, 1, Column(cl.DataGridView_CustomerList, 6).IndexOf("佐藤商会"))),
               Ui.Dialog(Of Form_CustomerDetail)(Sub(cd)
                                                     cd.ComboBox_区分.Text = "個人"
                                                     cd.TextBox_名称.Text = "鈴木一郎"
@@ -297,7 +297,7 @@ Public Class CarTests
         Assert.Equal({"佐藤商会 大阪市 06-1111 True", "鈴木一郎 True", "佐藤商会"}, seen)
         Dim car = CarRow(id)
         Assert.Equal(supplier, car("仕入先ID"))
-        Assert.Equal("鈴木一郎", Query("SELECT 名称 FROM テーブル_顧客 WHERE ID = " & car("売先ID").ToString()).Rows(0)(0))
+        Assert.Equal("鈴木一郎", Ui.Sql("SELECT 名称 FROM テーブル_顧客 WHERE ID = " & car("売先ID").ToString()).Rows(0)(0))
 
         InCar(main, id, Sub(f)
                             Click(f.Button_仕入先クリア)
@@ -366,7 +366,7 @@ Public Class CarTests
         Dim main = Ui.StartMain()
         Dim other = AddCar("車名", "'アクア'")
         Dim id = AddCar("車名", "'プリウス'")
-        Exec("INSERT INTO テーブル_修理 (CarID, 状況, 受付日) VALUES (" & id & ", '受付', '2024/05/01'), (" & other & ", '受付', '2024/05/02')")
+        Ui.Sql("INSERT INTO テーブル_修理 (CarID, 状況, 受付日) VALUES (" & id & ", '受付', '2024/05/01'), (" & other & ", '受付', '2024/05/02')")
         Dim seen As New List(Of String)
         Dim repairForms As New List(Of Form)
         InCar(main, id, Sub(f)

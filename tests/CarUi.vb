@@ -19,12 +19,6 @@ Public Module CarUi
         button.PerformClick()
     End Sub
 
-    ''' <summary>Clicks the button cell of a grid row (詳細, 仕入先に貼付 ...).</summary>
-    Public Sub ClickCell(grid As DataGridView, column As Integer, row As Integer)
-        Dim onClick = GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance)
-        onClick.Invoke(grid, {New DataGridViewCellEventArgs(column, row)})
-    End Sub
-
     ''' <summary>Presses Enter in a box.</summary>
     Public Sub PressEnter(box As Control)
         Dim onKey = GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance)
@@ -36,37 +30,9 @@ Public Module CarUi
         Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) "" & r.Cells(index).Value.ToString()).ToList()
     End Function
 
-    ''' <summary>A connection of the program's own kind (its OleDb stand-in) to Data\販売管理.mdb.</summary>
-    Private Function Connect() As Object
-        Dim t As Type = GetType(Form_Main).Assembly.GetType("System.Data.OleDb.OleDbConnection")
-        Return Activator.CreateInstance(t, "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Path.Combine(Ui.AppDir, "Data", "販売管理.mdb"))
-    End Function
-
-    ''' <summary>Runs a statement on the database.</summary>
-    Public Sub Exec(sql As String)
-        Dim cn = Connect()
-        Dim cm = cn.CreateCommand()
-        cm.CommandText = sql
-        cn.Open()
-        cm.ExecuteNonQuery()
-        cn.Dispose()
-    End Sub
-
-    ''' <summary>The rows of a query.</summary>
-    Public Function Query(sql As String) As DataTable
-        Dim cn = Connect()
-        Dim cm = cn.CreateCommand()
-        cm.CommandText = sql
-        Dim da = Activator.CreateInstance(GetType(Form_Main).Assembly.GetType("System.Data.OleDb.OleDbDataAdapter"), cm)
-        Dim dt As New DataTable
-        da.Fill(dt)
-        cn.Dispose()
-        Return dt
-    End Function
-
     ''' <summary>One row of テーブル_自動車 by ID.</summary>
     Public Function CarRow(id As Object) As DataRow
-        Return Query("SELECT * FROM テーブル_自動車 WHERE ID = " & id).Rows(0)
+        Return Ui.Sql("SELECT * FROM テーブル_自動車 WHERE ID = " & id).Rows(0)
     End Function
 
     ''' <summary>
@@ -85,21 +51,14 @@ Public Module CarUi
         For i = 0 To columnValue.Length - 1 Step 2
             cols(columnValue(i)) = columnValue(i + 1)
         Next
-        Exec("INSERT INTO テーブル_自動車 (" & String.Join(",", cols.Keys) & ") VALUES (" & String.Join(",", cols.Values) & ")")
-        Return CLng(Query("SELECT MAX(ID) AS n FROM テーブル_自動車").Rows(0)(0))
+        Ui.Sql("INSERT INTO テーブル_自動車 (" & String.Join(",", cols.Keys) & ") VALUES (" & String.Join(",", cols.Values) & ")")
+        Return CLng(Ui.Sql("SELECT MAX(ID) AS n FROM テーブル_自動車").Rows(0)(0))
     End Function
 
     ''' <summary>Inserts a customer and returns its ID.</summary>
     Public Function AddCustomer(name As String, kana As String, Optional address As String = "", Optional tel As String = "") As Long
-        Exec("INSERT INTO テーブル_顧客 (区分, 名称, フリガナ, 住所, 電話番号, 携帯電話) VALUES ('個人', '" & name & "', '" & kana & "', '" & address & "', '" & tel & "', '')")
-        Return CLng(Query("SELECT MAX(ID) AS n FROM テーブル_顧客").Rows(0)(0))
+        Ui.Sql("INSERT INTO テーブル_顧客 (区分, 名称, フリガナ, 住所, 電話番号, 携帯電話) VALUES ('個人', '" & name & "', '" & kana & "', '" & address & "', '" & tel & "', '')")
+        Return CLng(Ui.Sql("SELECT MAX(ID) AS n FROM テーブル_顧客").Rows(0)(0))
     End Function
 
-    ''' <summary>Sets one key of Data\Settings.ini (HtmlOutput:1 for HTML output).</summary>
-    Public Sub Setting(key As String, value As String)
-        Dim ini As String = Path.Combine(Ui.AppDir, "Data", "Settings.ini")
-        Dim sjis = System.Text.Encoding.GetEncoding("Shift_JIS")
-        Dim lines = File.ReadAllLines(ini, sjis).Select(Function(l) If(l.StartsWith(key & ":"), key & ":" & value, l))
-        File.WriteAllLines(ini, lines, sjis)
-    End Sub
 End Module

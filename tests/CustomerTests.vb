@@ -26,12 +26,6 @@ Public Class CustomerTests
         Assert.True(Ui.Seen.Any(Function(d) d.Contains(text)), text & " not in: " & String.Join(" | ", Ui.Seen))
     End Sub
 
-    ''' <summary>Clicks a cell of a grid's button column.</summary>
-    Private Shared Sub ClickCell(grid As DataGridView, col As Integer, row As Integer)
-        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance) _
-            .Invoke(grid, {New DataGridViewCellEventArgs(col, row)})
-    End Sub
-
     ''' <summary>The main menu's 顧客データの新規作成, filled in and saved.</summary>
     Private Shared Sub NewCustomer(main As Form_Main, category As String, name As String, kana As String, address As String)
         Ui.Act(Sub() Ui.Press(main.Button_NewCustomer),
@@ -104,7 +98,7 @@ Public Class CustomerTests
     Public Sub TrialKeepsTenCustomers()
         Dim main = Ui.StartMain()
         For i = 1 To 10
-            DatabaseTests.Scalar("INSERT INTO テーブル_顧客 (区分, 名称, フリガナ) VALUES ('個人', '客" & i & "', 'キャク')")
+            Ui.Scalar("INSERT INTO テーブル_顧客 (区分, 名称, フリガナ) VALUES ('個人', '客" & i & "', 'キャク')")
         Next
         Ui.Act(Sub() Ui.Press(main.Button_NewCustomer),
                Ui.Dialog(Of Form_CustomerDetail)(Sub(f)
@@ -113,7 +107,7 @@ Public Class CustomerTests
                                                  End Sub),
                Ui.Msg(MsgBoxResult.Ok), Ui.Msg(MsgBoxResult.Yes))
         AssertSeen("試用版は新規に10件までしか保存できません。")
-        Assert.Equal(10L, DatabaseTests.Scalar("SELECT COUNT(*) FROM テーブル_顧客"))
+        Assert.Equal(10L, Ui.Scalar("SELECT COUNT(*) FROM テーブル_顧客"))
     End Sub
 
     <Fact>
@@ -121,13 +115,13 @@ Public Class CustomerTests
         Dim main = Ui.StartMain()
         NewCustomer(main, "個人", "山田太郎", "ヤマダタロウ", "東京都千代田区永田町1-7-1")
         NewCustomer(main, "法人", "鈴木商会", "スズキショウカイ", "大阪府大阪市中央区大阪城1-1")
-        DatabaseTests.Scalar("INSERT INTO テーブル_自動車 (仕入先ID, 仕入日, 車名, 年式, 色) VALUES (1, '2024-04-01', 'プリウス', 'H30', '白')")
-        DatabaseTests.Scalar("INSERT INTO テーブル_自動車 (仕入先ID, 売先ID, 売上日, 車名) VALUES (2, 1, '2024-05-01', 'アクア')")
+        Ui.Scalar("INSERT INTO テーブル_自動車 (仕入先ID, 仕入日, 車名, 年式, 色) VALUES (1, '2024-04-01', 'プリウス', 'H30', '白')")
+        Ui.Scalar("INSERT INTO テーブル_自動車 (仕入先ID, 売先ID, 売上日, 車名) VALUES (2, 1, '2024-05-01', 'アクア')")
         ' Row 1 of the list is 山田太郎 (highest ID first): he sold one car to the shop and bought one.
         WithList(main, Sub(l)
-                           ClickCell(l.DataGridView_CustomerList, 0, 1)
+                           Ui.ClickCell(l.DataGridView_CustomerList, 0, 1)
                            Assert.Equal("100-0014", l.DataGridView_CustomerList.Item(11, 1).Value)
-                           ClickCell(l.DataGridView_CustomerList, 0, 1)
+                           Ui.ClickCell(l.DataGridView_CustomerList, 0, 1)
                            Assert.Equal("鈴木商会,山田太郎", Names(l))
                        End Sub,
                Ui.Dialog(Of Form_CustomerDetail)(Sub(f)
@@ -148,8 +142,8 @@ Public Class CustomerTests
                Ui.Msg(MsgBoxResult.Ok))
         AssertSeen("顧客データを更新しました。")
         AssertSeen("削除対象の顧客が購入／売却した車両があるため、削除できません。")
-        Assert.Equal("100-0014", DatabaseTests.Scalar("SELECT 郵便番号 FROM テーブル_顧客 WHERE ID = 1"))
-        Assert.Equal(2L, DatabaseTests.Scalar("SELECT COUNT(*) FROM テーブル_顧客"))
+        Assert.Equal("100-0014", Ui.Scalar("SELECT 郵便番号 FROM テーブル_顧客 WHERE ID = 1"))
+        Assert.Equal(2L, Ui.Scalar("SELECT COUNT(*) FROM テーブル_顧客"))
     End Sub
 
     <Fact>
@@ -158,14 +152,14 @@ Public Class CustomerTests
         NewCustomer(main, "個人", "山田太郎", "ヤマダタロウ", "")
         NewCustomer(main, "法人", "鈴木商会", "スズキショウカイ", "")
         WithList(main, Sub(l)
-                           ClickCell(l.DataGridView_CustomerList, 0, 1)
+                           Ui.ClickCell(l.DataGridView_CustomerList, 0, 1)
                            Assert.Equal("鈴木商会", Names(l))
                        End Sub,
                Ui.Dialog(Of Form_CustomerDetail)(Sub(f) Click(f.Button_Delete)),
                Ui.Msg(MsgBoxResult.Yes),
                Ui.Msg(MsgBoxResult.Ok))
         Assert.Contains("削除しました。", Ui.Seen.Last())
-        Assert.Equal("鈴木商会", DatabaseTests.Scalar("SELECT group_concat(名称) FROM テーブル_顧客"))
+        Assert.Equal("鈴木商会", Ui.Scalar("SELECT group_concat(名称) FROM テーブル_顧客"))
     End Sub
 
     ''' <summary>The customer screen's two lookups, on a line of Data\ZipCode.csv and on none.</summary>
@@ -227,7 +221,7 @@ Public Class CustomerTests
                         Ui.Act(Sub() Call New Form_CustomerList().ShowDialog(owner, mode),
                                Ui.Dialog(Of Form_CustomerList)(Sub(l)
                                                                    Assert.Equal({col}, l.DataGridView_CustomerList.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible AndAlso c.Index < 4).Select(Function(c) c.Index))
-                                                                   ClickCell(l.DataGridView_CustomerList, col, 0)
+                                                                   Ui.ClickCell(l.DataGridView_CustomerList, col, 0)
                                                                End Sub))
                     End Sub
         paste(car, "Buy", 1)
@@ -280,7 +274,7 @@ Public Class CustomerTests
     Public Sub AddressListAsExcel()
         Dim book = Path.Combine(Path.GetTempPath(), "宛名リスト.xls")
         SaveAddressList("0", book)
-        Dim sheet = MainMenuTests.ReadSheet(book)
+        Dim sheet = Ui.ReadSheet(book)
         Dim cells = Function(r As Integer) Enumerable.Range(0, 10).Select(Function(c) sheet.GetRow(r)?.GetCell(c)?.ToString()).ToArray()
         Assert.Equal({"3", "個人", "田中花子", "様", "", "", "", "", "", "東京都新宿区新宿3-1"}, cells(1))
         Assert.Equal({"1", "個人", "山田太郎", "様", "", "", "", "", "", "東京都千代田区永田町1-7-1"}, cells(2))

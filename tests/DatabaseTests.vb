@@ -1,28 +1,13 @@
 ''' <summary>The database through the program's own connection: the backup with compaction.</summary>
 <Collection("UI")>
 Public Class DatabaseTests
-    Private Shared ReadOnly Connection As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Data\販売管理.mdb"
-
-    ''' <summary>Runs sql through the program's own OleDb classes (System.Data.dll has the same names).</summary>
-    Friend Shared Function Scalar(sql As String) As Object
-        Dim c As Object = Activator.CreateInstance(GetType(Form_Main).Assembly.GetType("System.Data.OleDb.OleDbConnection"), Connection)
-        Try
-            Dim cmd As Object = c.CreateCommand()
-            cmd.CommandText = sql
-            c.Open()
-            Return cmd.ExecuteScalar()
-        Finally
-            c.Dispose()
-        End Try
-    End Function
-
     <Fact>
     Public Sub BackupCopiesDataAndCompactsKeepingRows()
         Dim main = Ui.StartMain()
         For i = 1 To 3
-            Scalar("INSERT INTO テーブル_顧客 (区分, 名称) VALUES ('個人', '顧客" & i & "')")
+            Ui.Scalar("INSERT INTO テーブル_顧客 (区分, 名称) VALUES ('個人', '顧客" & i & "')")
         Next
-        Scalar("DELETE FROM テーブル_顧客 WHERE 名称 = '顧客2'")
+        Ui.Scalar("DELETE FROM テーブル_顧客 WHERE 名称 = '顧客2'")
         Dim target = Path.Combine(Path.GetTempPath(), "backup_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(target)
         Ui.Act(Sub() Ui.Press(main.Button_Dataフォルダのバックアップ), Ui.FileName(target), Ui.Msg(MsgBoxResult.Ok))
@@ -33,19 +18,19 @@ Public Class DatabaseTests
         Dim dataFiles = Directory.GetFiles(Path.Combine(Ui.AppDir, "Data")).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(n) n)
         Assert.Equal(dataFiles, Directory.GetFiles(made(0)).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(n) n))
         Assert.False(File.Exists(Path.Combine(Ui.AppDir, "Data", "Temp.mdb")))
-        Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM テーブル_顧客")))
-        Assert.Equal("顧客3", Scalar("SELECT 名称 FROM テーブル_顧客 WHERE ID = 3"))
+        Assert.Equal(2L, CLng(Ui.Scalar("SELECT COUNT(*) FROM テーブル_顧客")))
+        Assert.Equal("顧客3", Ui.Scalar("SELECT 名称 FROM テーブル_顧客 WHERE ID = 3"))
     End Sub
 
     <Fact>
     Public Sub BackupWithLeftoverTempFileKeepsDatabaseAndSaysSo()
         Dim main = Ui.StartMain()
-        Scalar("INSERT INTO テーブル_顧客 (区分, 名称) VALUES ('個人', '残る顧客')")
+        Ui.Scalar("INSERT INTO テーブル_顧客 (区分, 名称) VALUES ('個人', '残る顧客')")
         File.WriteAllText(Path.Combine(Ui.AppDir, "Data", "Temp.mdb"), "")
         Dim target = Path.Combine(Path.GetTempPath(), "backup_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(target)
         Ui.Act(Sub() Ui.Press(main.Button_Dataフォルダのバックアップ), Ui.FileName(target), Ui.Msg(MsgBoxResult.Ok))
         Assert.Contains("最適化でエラーが発生しました", Ui.Seen(1))
-        Assert.Equal("残る顧客", Scalar("SELECT 名称 FROM テーブル_顧客 WHERE ID = 1"))
+        Assert.Equal("残る顧客", Ui.Scalar("SELECT 名称 FROM テーブル_顧客 WHERE ID = 1"))
     End Sub
 End Class

@@ -1,5 +1,4 @@
 Imports System.Text
-Imports NPOI.HSSF.UserModel
 
 ''' <summary>The main menu's blank quote, order and invoice, as HTML and as Excel.</summary>
 <Collection("UI")>
@@ -8,17 +7,10 @@ Public Class MainMenuTests
         Return Path.Combine(Path.GetTempPath(), "out_" & Guid.NewGuid().ToString("N") & ext)
     End Function
 
-    Private Shared Sub SetHtmlOutput(value As String)
-        Dim ini = Path.Combine(Ui.AppDir, "Data", "Settings.ini")
-        Dim sjis = Encoding.GetEncoding("Shift_JIS")
-        Dim lines = File.ReadAllLines(ini, sjis).Select(Function(l) If(l.StartsWith("HtmlOutput:"), "HtmlOutput:" & value, l))
-        File.WriteAllLines(ini, lines, sjis)
-    End Sub
-
     <Fact>
     Public Sub BlankFormsAsHtmlCarryTheShopAndSettings()
         Dim main = Ui.StartMain()
-        SetHtmlOutput("1")
+        Ui.Setting("HtmlOutput", "1")
         For Each b In {main.Button_見積書ファイル出力, main.Button_注文書ファイル出力, main.Button_請求書ファイル出力}
             Dim saved = OutFile(".htm")
             Ui.Act(Sub() Ui.Press(b), Ui.FileName(saved))
@@ -37,21 +29,15 @@ Public Class MainMenuTests
         Ui.Act(Sub() Ui.Press(main.Button_注文書ファイル出力), Ui.FileName(order))
         Ui.Act(Sub() Ui.Press(main.Button_請求書ファイル出力), Ui.FileName(invoice))
 
-        Dim q = ReadSheet(quote)
+        Dim q = Ui.ReadSheet(quote)
         Assert.Equal(10.0, q.GetRow(2).GetCell(1).NumericCellValue)
         Assert.Equal("車庫証明代行", q.GetRow(6).GetCell(1).StringCellValue)
         Assert.Contains("ObroDorオート（試用版）", q.GetRow(33).GetCell(0).StringCellValue)
-        Dim o = ReadSheet(order)
+        Dim o = Ui.ReadSheet(order)
         Assert.Contains("ObroDorオート（試用版）", o.GetRow(5).GetCell(1).StringCellValue)
         Assert.Equal("希望番号代行", o.GetRow(21).GetCell(1).StringCellValue)
-        Dim i = ReadSheet(invoice)
+        Dim i = Ui.ReadSheet(invoice)
         Assert.Equal("ObroDorオート（試用版）", i.GetRow(1).GetCell(3).StringCellValue)
         Assert.Equal(10.0, i.GetRow(9).GetCell(0).NumericCellValue)
     End Sub
-
-    Friend Shared Function ReadSheet(file As String) As NPOI.SS.UserModel.ISheet
-        Using s = System.IO.File.OpenRead(file)
-            Return New HSSFWorkbook(s).GetSheetAt(0)
-        End Using
-    End Function
 End Class

@@ -27,28 +27,11 @@ Public Class RepairTests
                     Return 0
                 End Function)
     End Sub
-    Private Shared ReadOnly ConnectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Ui.AppDir & "\Data\販売管理.mdb"
-
-    ''' <summary>Runs SQL on Data\販売管理.mdb through the program's own OleDb (the stand-in).</summary>
-    Private Shared Function Sql(text As String, ParamArray values() As Object) As DataTable
-        Dim asm = GetType(Form_Main).Assembly
-        Dim cn As Object = Activator.CreateInstance(asm.GetType("System.Data.OleDb.OleDbConnection"), ConnectionString)
-        Dim cmd As Object = cn.CreateCommand()
-        cmd.CommandText = text
-        For Each v In values
-            cmd.Parameters.AddWithValue("?", v)
-        Next
-        Dim t As New DataTable
-        Activator.CreateInstance(asm.GetType("System.Data.OleDb.OleDbDataAdapter"), cmd).Fill(t)
-        cn.Dispose()
-        Return t
-    End Function
-
     ''' <summary>A sold car (ID 1) and its buyer (customer ID 1).</summary>
     Private Shared Sub AddSoldCar()
-        Sql("INSERT INTO テーブル_顧客 (区分, 名称, 住所, 電話番号, 携帯電話) VALUES ('個人', '山田太郎', '東京都千代田区1-1', '03-1111-2222', '090-1111-2222')")
-        Dim amounts = Sql("PRAGMA table_info(テーブル_自動車)").Rows.Cast(Of DataRow).Where(Function(c) c("type").ToString() <> "TEXT" AndAlso Not c("name").ToString().EndsWith("ID") AndAlso Not c("name").ToString().EndsWith("日")).Select(Function(c) c("name").ToString())
-        Sql("INSERT INTO テーブル_自動車 (状況, 車名, 色, 型式, 年式, 売先ID, 売上時登録番号, 仕入日, 売上日, " & String.Join(",", amounts) & ") VALUES ('売約済', 'プリウス', '白', 'ZVW30', 'H22', 1, '品川500あ1234', '2024/01/10', '2024/02/01'" & String.Concat(amounts.Select(Function(a) ",0")) & ")")
+        Ui.Sql("INSERT INTO テーブル_顧客 (区分, 名称, 住所, 電話番号, 携帯電話) VALUES ('個人', '山田太郎', '東京都千代田区1-1', '03-1111-2222', '090-1111-2222')")
+        Dim amounts = Ui.Sql("PRAGMA table_info(テーブル_自動車)").Rows.Cast(Of DataRow).Where(Function(c) c("type").ToString() <> "TEXT" AndAlso Not c("name").ToString().EndsWith("ID") AndAlso Not c("name").ToString().EndsWith("日")).Select(Function(c) c("name").ToString())
+        Ui.Sql("INSERT INTO テーブル_自動車 (状況, 車名, 色, 型式, 年式, 売先ID, 売上時登録番号, 仕入日, 売上日, " & String.Join(",", amounts) & ") VALUES ('売約済', 'プリウス', '白', 'ZVW30', 'H22', 1, '品川500あ1234', '2024/01/10', '2024/02/01'" & String.Concat(amounts.Select(Function(a) ",0")) & ")")
     End Sub
 
     ''' <summary>A repair row as the program saves one: all twenty lines, unused ones "" and 0.</summary>
@@ -64,12 +47,7 @@ Public Class RepairTests
         Next
         cols.AddRange({"消費税率", "自賠責保険料", "他法定費用", "重量税", "証紙印紙代", "リサイクル税", "修理備考", "コメント"})
         vals.AddRange({10, 0, 0, 0, 0, 0, "", ""})
-        Sql("INSERT INTO テーブル_修理 (" & String.Join(",", cols) & ") VALUES (" & String.Join(",", cols.Select(Function(c) "?")) & ")", vals.ToArray())
-    End Sub
-
-    ''' <summary>A grid's cell clicked as the user clicks it.</summary>
-    Private Shared Sub ClickCell(grid As DataGridView, column As Integer, row As Integer)
-        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(column, row)})
+        Ui.Sql("INSERT INTO テーブル_修理 (" & String.Join(",", cols) & ") VALUES (" & String.Join(",", cols.Select(Function(c) "?")) & ")", vals.ToArray())
     End Sub
 
     ''' <summary>Typed as a user types: the box gets the focus, takes the text, and is left.</summary>
@@ -103,7 +81,7 @@ Public Class RepairTests
         Dim seen As New List(Of String)
         Ui.Act(Sub() main.Button_Open_CarList.PerformClick(),
                Dlg(Of Form_CarList)(Sub(l)
-                                              ClickCell(l.DataGridView_CarList, 0, 0)
+                                              Ui.ClickCell(l.DataGridView_CarList, 0, 0)
                                               l.Button_Cancel.PerformClick()
                                           End Sub),
                Dlg(Of Form_CarDetail)(Sub(c)
@@ -130,7 +108,7 @@ Public Class RepairTests
         Assert.Equal({"New", "1", "プリウス", "山田太郎", "東京都千代田区1-1", Now.ToString("yyyy/MM/dd"), "10", "受付", "False", "37400"}, seen.Take(10))
         Assert.Contains("新規作成された修理データを保存しました。", Ui.Seen(3))
         Assert.Equal("1 ￥37,400", seen(10))
-        Dim row = Sql("SELECT * FROM テーブル_修理").Rows(0)
+        Dim row = Ui.Sql("SELECT * FROM テーブル_修理").Rows(0)
         Assert.Equal({"1", "受付", "タイヤ", "8000", "4", "2000", "20000", "10"}, {row("CarID"), row("状況"), row("項目1"), row("単価1"), row("数量1"), row("工賃1"), row("原価1"), row("消費税率")}.Select(Function(v) v.ToString()))
         Assert.Equal(Now.Date, CDate(row("受付日")))
     End Sub
@@ -142,7 +120,7 @@ Public Class RepairTests
     <Fact>
     Public Sub WalkInRepairInvoiceAsHtmlCarriesTheScreen()
         Dim main = Ui.StartMain()
-        Sql("INSERT INTO テーブル_顧客 (区分, 名称, 住所, 電話番号, 携帯電話) VALUES ('個人', '佐藤花子', '大阪府大阪市2-2', '06-3333-4444', '080-5555-6666')")
+        Ui.Sql("INSERT INTO テーブル_顧客 (区分, 名称, 住所, 電話番号, 携帯電話) VALUES ('個人', '佐藤花子', '大阪府大阪市2-2', '06-3333-4444', '080-5555-6666')")
         Dim settings = Ini("Settings.ini").Select(Function(l) If(l.StartsWith("HtmlOutput:"), "HtmlOutput:1", l))
         File.WriteAllLines(Path.Combine(Ui.AppDir, "Data", "Settings.ini"), settings, Text.Encoding.GetEncoding("Shift_JIS"))
         Dim saved = Path.Combine(Path.GetTempPath(), "repair_" & Guid.NewGuid().ToString("N") & ".htm")
@@ -167,7 +145,7 @@ Public Class RepairTests
                                                         Click(m.Button_請求書作成)
                                                         Click(m.Button_Cancel)
                                                     End Sub),
-               Dlg(Of Form_CustomerList)(Sub(c) ClickCell(c.DataGridView_CustomerList, 3, 0)),
+               Dlg(Of Form_CustomerList)(Sub(c) Ui.ClickCell(c.DataGridView_CustomerList, 3, 0)),
                Dlg(Of Form_Set_WeightTax)(Sub(w)
                                                     w.ComboBox_Category.SelectedIndex = 2
                                                     CType(w.Controls("Button1"), Button).PerformClick()
@@ -209,9 +187,9 @@ Public Class RepairTests
                                                       l.TextBox_Search.Text = "プリ"
                                                       l.Button_車名検索.PerformClick()
                                                       seen.Add(lines(g) & " " & l.TextBox_Mesage.Text)
-                                                      ClickCell(g, 0, 1)
+                                                      Ui.ClickCell(g, 0, 1)
                                                       seen.Add(lines(g))
-                                                      ClickCell(g, 0, 0)
+                                                      Ui.ClickCell(g, 0, 0)
                                                       seen.Add(lines(g))
                                                       l.Button_Cancel.PerformClick()
                                                   End Sub),
@@ -231,11 +209,11 @@ Public Class RepairTests
         Assert.Equal({"2 完了 ￥14,300/1 受付 ￥3,630", "1 受付 ￥3,630", "2 完了 ￥14,300/1 受付 ￥3,630 車名「プリ」で絞り込み表示されています。",
                       "1 プリウス 山田太郎 2024/05/01 3630", "2 完了 ￥14,300/1 受付 ￥64,180", "1 受付 ￥64,180"}, seen)
         Assert.Equal({"修理データを更新しました。", "現在開いている修理データを削除しますか？", "削除しました。"}, Ui.Seen.Where(Function(x) x.StartsWith("かんたん")).Select(Function(x) x.Split({": "}, 2, StringSplitOptions.None)(1)))
-        Dim rows = Sql("SELECT ID, 項目1, 単価2, 重量税, 自賠責保険料, 完了日 FROM テーブル_修理").Rows
+        Dim rows = Ui.Sql("SELECT ID, 項目1, 単価2, 重量税, 自賠責保険料, 完了日 FROM テーブル_修理").Rows
         Assert.Equal(1, rows.Count)
         Assert.Equal({"1", "車検整備一式", "1800", "24600", "17650", ""}, rows(0).ItemArray.Select(Function(v) v.ToString()))
         ' The invoice: the screen's values, and the template's own line totals, subtotals, tax and total.
-        Dim sheet = MainMenuTests.ReadSheet(saved)
+        Dim sheet = Ui.ReadSheet(saved)
         Dim cell = Function(r As Integer, c As Integer) sheet.GetRow(r - 1).GetCell(c - 1)
         Assert.Equal({"2024/05/01", "山田太郎", "東京都千代田区1-1", "プリウス", "品川500あ1234", "ZVW30", "車検整備一式", "ブレーキフルード"},
                      {cell(2, 2), cell(6, 2), cell(7, 2), cell(6, 5), cell(7, 5), cell(9, 5), cell(12, 1), cell(13, 1)}.Select(Function(x) x.StringCellValue))
@@ -290,7 +268,7 @@ Public Class RepairTests
         Next
         Ui.Act(Sub() Ui.Press(main.Button_Open_CarList),
                Dlg(Of Form_CarList)(Sub(l)
-                                              ClickCell(l.DataGridView_CarList, 0, 0)
+                                              Ui.ClickCell(l.DataGridView_CarList, 0, 0)
                                               l.Button_Cancel.PerformClick()
                                           End Sub),
                Dlg(Of Form_CarDetail)(Sub(c)
@@ -306,7 +284,7 @@ Public Class RepairTests
         Assert.Contains("新規修理データを破棄して", Ui.Seen(4))
         Ui.Act(Sub() Ui.Press(main.Button_MaintenanceList),
                Dlg(Of Form_MaintenanceList)(Sub(l)
-                                                      ClickCell(l.DataGridView_MaintenanceList, 0, 0)
+                                                      Ui.ClickCell(l.DataGridView_MaintenanceList, 0, 0)
                                                       l.Button_Cancel.PerformClick()
                                                   End Sub),
                Dlg(Of Form_MaintenanceDetail)(Sub(m)
@@ -318,7 +296,7 @@ Public Class RepairTests
         Assert.Equal(9, Ui.Seen.Count)
         Assert.Contains("修理データは変更されていますが", Ui.Seen(7))
         Assert.Contains("修理データは変更されていますが", Ui.Seen(8))
-        Assert.Equal(10, Sql("SELECT ID FROM テーブル_修理 WHERE 状況 = '受付'").Rows.Count)
+        Assert.Equal(10, Ui.Sql("SELECT ID FROM テーブル_修理 WHERE 状況 = '受付'").Rows.Count)
     End Sub
 
     <Fact>

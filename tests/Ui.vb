@@ -78,6 +78,53 @@ Public Module Ui
         b.PerformClick()
     End Sub
 
+    ''' <summary>Clicks a cell of a grid (its button columns: 詳細, 仕入先に貼付 ...) as the user clicks it.</summary>
+    Public Sub ClickCell(grid As DataGridView, column As Integer, row As Integer)
+        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(column, row)})
+    End Sub
+
+    ''' <summary>
+    ''' Runs SQL, with values for its ? markers, on Data\販売管理.mdb through the program's own OleDb
+    ''' classes (System.Data.dll has the same names), and returns the rows it gives.
+    ''' </summary>
+    Public Function Sql(text As String, ParamArray values() As Object) As DataTable
+        Dim asm = GetType(Form_Main).Assembly
+        Dim cn As Object = Activator.CreateInstance(asm.GetType("System.Data.OleDb.OleDbConnection"), "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Data\販売管理.mdb")
+        Try
+            Dim cmd As Object = cn.CreateCommand()
+            cmd.CommandText = text
+            For Each v In values
+                cmd.Parameters.AddWithValue("?", v)
+            Next
+            Dim t As New DataTable
+            Activator.CreateInstance(asm.GetType("System.Data.OleDb.OleDbDataAdapter"), cmd).Fill(t)
+            Return t
+        Finally
+            cn.Dispose()
+        End Try
+    End Function
+
+    ''' <summary>The first value of the rows SQL gives, or Nothing.</summary>
+    Public Function Scalar(text As String) As Object
+        Dim t = Sql(text)
+        Return If(t.Rows.Count > 0, t.Rows(0)(0), Nothing)
+    End Function
+
+    ''' <summary>Sets one key of Data\Settings.ini (HtmlOutput:1 for HTML output).</summary>
+    Public Sub Setting(key As String, value As String)
+        Dim ini As String = Path.Combine(AppDir, "Data", "Settings.ini")
+        Dim sjis = System.Text.Encoding.GetEncoding("Shift_JIS")
+        Dim lines = File.ReadAllLines(ini, sjis).Select(Function(l) If(l.StartsWith(key & ":"), key & ":" & value, l))
+        File.WriteAllLines(ini, lines, sjis)
+    End Sub
+
+    ''' <summary>The first sheet of a saved .xls.</summary>
+    Public Function ReadSheet(file As String) As NPOI.SS.UserModel.ISheet
+        Using s = System.IO.File.OpenRead(file)
+            Return New NPOI.HSSF.UserModel.HSSFWorkbook(s).GetSheetAt(0)
+        End Using
+    End Function
+
     ''' <summary>Runs f on the UI thread and returns its result.</summary>
     Public Function [Call](Of T)(f As Func(Of T)) As T
         Return DirectCast(Host.Invoke(f), T)
