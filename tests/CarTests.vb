@@ -368,28 +368,19 @@ Public Class CarTests
         Dim id = AddCar("車名", "'プリウス'")
         Ui.Sql("INSERT INTO テーブル_修理 (CarID, 状況, 受付日) VALUES (" & id & ", '受付', '2024/05/01'), (" & other & ", '受付', '2024/05/02')")
         Dim seen As New List(Of String)
-        Dim repairForms As New List(Of Form)
         InCar(main, id, Sub(f)
                             Click(f.Button_修理リスト)
                             Click(f.Button_新規修理)
                             Click(f.Button_キャンセル)
                         End Sub,
               Ui.Dialog(Of Form_MaintenanceList)(Sub(ml)
-                                                     repairForms.Add(ml)
                                                      seen.Add(ml.DataGridView_MaintenanceList.Rows.Count.ToString())
                                                      ml.Button_Cancel.PerformClick()
                                                  End Sub),
               Ui.Dialog(Of Form_MaintenanceDetail)(Sub(md)
-                                                       repairForms.Add(md)
                                                        seen.Add(md.TextBox_車名.Text)
                                                        md.Button_Cancel.PerformClick()
                                                    End Sub), Ui.Msg(MsgBoxResult.Yes))
-        ' The repair screens are closed, not disposed: disposed here, as their finalizer under Mono
-        ' would lay out the disposed car screen and end the run.
-        Ui.Call(Function()
-                    repairForms.ForEach(Sub(r) r.Dispose())
-                    Return 0
-                End Function)
         Assert.Equal({"1", "プリウス"}, seen)
     End Sub
 End Class

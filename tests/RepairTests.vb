@@ -4,29 +4,6 @@ Imports NPOI.HSSF.UserModel
 ''' <summary>Repairs: the repair screen, the repair list, repair templates and the invoice.</summary>
 <Collection("UI")>
 Public Class RepairTests
-    Implements IDisposable
-
-    ''' <summary>
-    ''' The program's dialogs are closed, never disposed; left to the finalizer after Ui.Reset has
-    ''' disposed their owner, Mono's Form.Dispose fails there (GDI+) and ends the test run.
-    ''' </summary>
-    Private ReadOnly Worked As New List(Of Form)
-
-    Private Function Dlg(Of T As Form)(work As Action(Of T)) As Func(Of Form, Boolean)
-        Return Ui.Dialog(Of T)(Sub(f)
-                                   Worked.Add(f)
-                                   work(f)
-                               End Sub)
-    End Function
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Ui.Call(Function()
-                    For Each f In Enumerable.Reverse(Worked)
-                        f.Dispose()
-                    Next
-                    Return 0
-                End Function)
-    End Sub
     ''' <summary>A sold car (ID 1) and its buyer (customer ID 1).</summary>
     Private Shared Sub AddSoldCar()
         Ui.Sql("INSERT INTO テーブル_顧客 (区分, 名称, 住所, 電話番号, 携帯電話) VALUES ('個人', '山田太郎', '東京都千代田区1-1', '03-1111-2222', '090-1111-2222')")
@@ -80,17 +57,17 @@ Public Class RepairTests
         AddSoldCar()
         Dim seen As New List(Of String)
         Ui.Act(Sub() main.Button_Open_CarList.PerformClick(),
-               Dlg(Of Form_CarList)(Sub(l)
+               Ui.Dialog(Of Form_CarList)(Sub(l)
                                               Ui.ClickCell(l.DataGridView_CarList, 0, 0)
                                               l.Button_Cancel.PerformClick()
                                           End Sub),
-               Dlg(Of Form_CarDetail)(Sub(c)
+               Ui.Dialog(Of Form_CarDetail)(Sub(c)
                                                 c.Button_新規修理.PerformClick()
                                                 c.Button_修理リスト.PerformClick()
                                                 ' Closed without its own closing question, which is the car screen's.
                                                 c.DialogResult = DialogResult.Cancel
                                             End Sub),
-               Dlg(Of Form_MaintenanceDetail)(Sub(m)
+               Ui.Dialog(Of Form_MaintenanceDetail)(Sub(m)
                                                         seen.AddRange({m.TextBox_ID.Text, m.TextBox_CarID.Text, m.TextBox_車名.Text, m.TextBox_売先.Text, m.TextBox_売先住所.Text, m.TextBox_受付日.Text, m.TextBox_消費税率.Text, m.ComboBox_状況.Text, CStr(m.Button_Delete.Enabled)})
                                                         Type(Box(m, "項目", 1), "タイヤ")
                                                         Type(Box(m, "単価", 1), "8000")
@@ -101,7 +78,7 @@ Public Class RepairTests
                                                         m.Button_Save.PerformClick()
                                                     End Sub),
                Ui.Msg(MsgBoxResult.Ok),
-               Dlg(Of Form_MaintenanceList)(Sub(l)
+               Ui.Dialog(Of Form_MaintenanceList)(Sub(l)
                                                       seen.Add(l.DataGridView_MaintenanceList.Rows.Count & " " & l.DataGridView_MaintenanceList.Rows(0).Cells(13).FormattedValue)
                                                       l.Button_Cancel.PerformClick()
                                                   End Sub))
@@ -126,7 +103,7 @@ Public Class RepairTests
         Dim saved = Path.Combine(Path.GetTempPath(), "repair_" & Guid.NewGuid().ToString("N") & ".htm")
         Dim seen As New List(Of String)
         Ui.Act(Sub() Ui.Press(main.Button_NewMaintenance),
-               Dlg(Of Form_MaintenanceDetail)(Sub(m)
+               Ui.Dialog(Of Form_MaintenanceDetail)(Sub(m)
                                                         seen.AddRange({m.TextBox_ID.Text, CStr(m.Button_Save.Enabled), CStr(m.Button_Delete.Enabled), CStr(m.ComboBox_状況.Enabled)})
                                                         Type(m.TextBox_車名, "ワゴンR", m.TextBox_年式)
                                                         Type(m.TextBox_年式, "H25", m.TextBox_型式)
@@ -145,12 +122,12 @@ Public Class RepairTests
                                                         Click(m.Button_請求書作成)
                                                         Click(m.Button_Cancel)
                                                     End Sub),
-               Dlg(Of Form_CustomerList)(Sub(c) Ui.ClickCell(c.DataGridView_CustomerList, 3, 0)),
-               Dlg(Of Form_Set_WeightTax)(Sub(w)
+               Ui.Dialog(Of Form_CustomerList)(Sub(c) Ui.ClickCell(c.DataGridView_CustomerList, 3, 0)),
+               Ui.Dialog(Of Form_Set_WeightTax)(Sub(w)
                                                     w.ComboBox_Category.SelectedIndex = 2
                                                     CType(w.Controls("Button1"), Button).PerformClick()
                                                 End Sub),
-               Dlg(Of Form_Set_Insurance)(Sub(i)
+               Ui.Dialog(Of Form_Set_Insurance)(Sub(i)
                                                     i.ComboBox_Category.SelectedIndex = 0
                                                     CType(i.Controls("Button23"), Button).PerformClick()
                                                 End Sub),
@@ -179,7 +156,7 @@ Public Class RepairTests
         Dim seen As New List(Of String)
         Dim lines = Function(g As DataGridView) String.Join("/", g.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).Value & " " & r.Cells(3).Value & " " & r.Cells(13).FormattedValue))
         Ui.Act(Sub() Ui.Press(main.Button_MaintenanceList),
-               Dlg(Of Form_MaintenanceList)(Sub(l)
+               Ui.Dialog(Of Form_MaintenanceList)(Sub(l)
                                                       Dim g = l.DataGridView_MaintenanceList
                                                       seen.Add(lines(g))
                                                       l.ComboBox_状況.SelectedItem = "受付"
@@ -193,7 +170,7 @@ Public Class RepairTests
                                                       seen.Add(lines(g))
                                                       l.Button_Cancel.PerformClick()
                                                   End Sub),
-               Dlg(Of Form_MaintenanceDetail)(Sub(m)
+               Ui.Dialog(Of Form_MaintenanceDetail)(Sub(m)
                                                         seen.Add(m.TextBox_ID.Text & " " & m.TextBox_車名.Text & " " & m.TextBox_売先.Text & " " & m.TextBox_受付日.Text & " " & m.TextBox_支払総額.Text)
                                                         PickTemplate(m, "車検基本")
                                                         m.Button_テンプレートセット.PerformClick()
@@ -202,7 +179,7 @@ Public Class RepairTests
                                                     End Sub),
                Ui.FileName(saved),
                Ui.Msg(MsgBoxResult.Ok),
-               Dlg(Of Form_MaintenanceDetail)(Sub(m) Click(m.Button_Delete)),
+               Ui.Dialog(Of Form_MaintenanceDetail)(Sub(m) Click(m.Button_Delete)),
                Ui.Msg(MsgBoxResult.Yes),
                Ui.Msg(MsgBoxResult.Ok))
         ' Newest first; the 状況 filter, then a search that replaces it; 総額 with 10% tax.
@@ -227,7 +204,7 @@ Public Class RepairTests
         Dim names = Function() Ini("Maintenance.ini").Select(Function(l) l.Split(":"c)(0)).ToArray()
         Dim seen As New List(Of String)
         Ui.Act(Sub() Ui.Press(main.Button_NewMaintenance),
-               Dlg(Of Form_MaintenanceDetail)(Sub(m)
+               Ui.Dialog(Of Form_MaintenanceDetail)(Sub(m)
                                                         Type(Box(m, "項目", 1), "点検", Box(m, "単価", 1))
                                                         Type(Box(m, "単価", 1), "2000", Box(m, "数量", 1))
                                                         Type(Box(m, "数量", 1), "1.5", m.TextBox_重量税)
@@ -267,15 +244,15 @@ Public Class RepairTests
             AddRepair(1, "受付", "2024/05/01")
         Next
         Ui.Act(Sub() Ui.Press(main.Button_Open_CarList),
-               Dlg(Of Form_CarList)(Sub(l)
+               Ui.Dialog(Of Form_CarList)(Sub(l)
                                               Ui.ClickCell(l.DataGridView_CarList, 0, 0)
                                               l.Button_Cancel.PerformClick()
                                           End Sub),
-               Dlg(Of Form_CarDetail)(Sub(c)
+               Ui.Dialog(Of Form_CarDetail)(Sub(c)
                                                 c.Button_新規修理.PerformClick()
                                                 c.DialogResult = DialogResult.Cancel
                                             End Sub),
-               Dlg(Of Form_MaintenanceDetail)(Sub(m)
+               Ui.Dialog(Of Form_MaintenanceDetail)(Sub(m)
                                                         Click(m.Button_Save)
                                                         Click(m.Button_Cancel)
                                                     End Sub),
@@ -283,11 +260,11 @@ Public Class RepairTests
         Assert.Contains("試用版は新規に10件までしか保存できません。", Ui.Seen(3))
         Assert.Contains("新規修理データを破棄して", Ui.Seen(4))
         Ui.Act(Sub() Ui.Press(main.Button_MaintenanceList),
-               Dlg(Of Form_MaintenanceList)(Sub(l)
+               Ui.Dialog(Of Form_MaintenanceList)(Sub(l)
                                                       Ui.ClickCell(l.DataGridView_MaintenanceList, 0, 0)
                                                       l.Button_Cancel.PerformClick()
                                                   End Sub),
-               Dlg(Of Form_MaintenanceDetail)(Sub(m)
+               Ui.Dialog(Of Form_MaintenanceDetail)(Sub(m)
                                                         Type(m.ComboBox_状況, "作業中", m.TextBox_コメント)
                                                         Click(m.Button_Cancel)
                                                         Click(m.Button_Cancel)
@@ -303,7 +280,7 @@ Public Class RepairTests
     Public Sub WalkInClosedFromABoxAsksOnlyToDiscard()
         Dim main = Ui.StartMain()
         Ui.Act(Sub() Ui.Press(main.Button_NewMaintenance),
-               Dlg(Of Form_MaintenanceDetail)(Sub(m)
+               Ui.Dialog(Of Form_MaintenanceDetail)(Sub(m)
                                                         m.TextBox_コメント.Focus()
                                                         m.Close()
                                                     End Sub),
