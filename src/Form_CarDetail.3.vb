@@ -359,9 +359,9 @@ Partial Public Class Form_CarDetail
     ''' and leaves the row Unchanged when every box still shows the loaded value. Mono's
     ''' EndCurrentEdit takes only the boxes that were validated, not the text that code put into a
     ''' box (a customer from the list, a picker's amount, クリア), and a box that was only visited
-    ''' marks the row Modified.
+    ''' marks the row Modified. The repair screen ends its edits here too.
     ''' </summary>
-    Private Sub EndEdit(Bm As BindingManagerBase, Car As DataRow)
+    Friend Shared Sub EndEdit(Bm As BindingManagerBase, Car As DataRow)
         Bm.EndCurrentEdit()
         Dim changed As Boolean = False
         For Each b As Binding In Bm.Bindings

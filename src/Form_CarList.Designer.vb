@@ -72,7 +72,7 @@ Partial Class Form_CarList
         Me.DataGridView_CarList.ReadOnly = True
         Me.DataGridView_CarList.RowHeadersWidth = 20
         Me.DataGridView_CarList.RowHeadersWidthSizeMode = System.Windows.Forms.DataGridViewRowHeadersWidthSizeMode.DisableResizing
-        Me.DataGridView_CarList.RowTemplate.Height = 21
+        Me.DataGridView_CarList.RowTemplate.Height = 22
         Me.DataGridView_CarList.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DataGridView_CarList.Size = New System.Drawing.Size(792, 465)
         Me.DataGridView_CarList.StandardTab = True

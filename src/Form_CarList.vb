@@ -291,8 +291,9 @@ Public Class Form_CarList
         DataGridView_CarList.Columns(0).DefaultCellStyle.SelectionForeColor = SystemColors.ControlText
         DataGridView_CarList.Columns(1).Width = 30
         DataGridView_CarList.Columns(2).Width = 80
-        ' CellFormatting finds the status column by this name.
+        ' CellFormatting finds the status column by this name; Mono's Name also sets the header, so it is set back.
         DataGridView_CarList.Columns(2).Name = "Column2"
+        DataGridView_CarList.Columns(2).HeaderText = "状況"
         DataGridView_CarList.Columns(3).Width = 70
         DataGridView_CarList.Columns(4).Width = 120
         DataGridView_CarList.Columns(5).Width = 35

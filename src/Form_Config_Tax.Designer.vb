@@ -69,7 +69,7 @@ Partial Class Form_Config_Tax
         Me.DataGridView_料金表.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView_料金表.Location = New System.Drawing.Point(10, 10)
         Me.DataGridView_料金表.Name = "DataGridView_料金表"
-        Me.DataGridView_料金表.RowTemplate.Height = 21
+        Me.DataGridView_料金表.RowTemplate.Height = 22
         Me.DataGridView_料金表.Size = New System.Drawing.Size(774, 420)
         Me.DataGridView_料金表.TabIndex = 0
         '

@@ -439,7 +439,7 @@ Partial Class Form_CustomerDetail
         Me.DataGridView_Buy.Location = New System.Drawing.Point(450, 380)
         Me.DataGridView_Buy.Name = "DataGridView_Buy"
         Me.DataGridView_Buy.ReadOnly = True
-        Me.DataGridView_Buy.RowTemplate.Height = 21
+        Me.DataGridView_Buy.RowTemplate.Height = 22
         Me.DataGridView_Buy.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DataGridView_Buy.Size = New System.Drawing.Size(330, 130)
         Me.DataGridView_Buy.TabIndex = 0
@@ -455,7 +455,7 @@ Partial Class Form_CustomerDetail
         Me.DataGridView_Sell.Location = New System.Drawing.Point(110, 380)
         Me.DataGridView_Sell.Name = "DataGridView_Sell"
         Me.DataGridView_Sell.ReadOnly = True
-        Me.DataGridView_Sell.RowTemplate.Height = 21
+        Me.DataGridView_Sell.RowTemplate.Height = 22
         Me.DataGridView_Sell.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DataGridView_Sell.Size = New System.Drawing.Size(330, 130)
         Me.DataGridView_Sell.TabIndex = 0

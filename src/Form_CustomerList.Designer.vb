@@ -63,7 +63,7 @@ Partial Class Form_CustomerList
         Me.DataGridView_CustomerList.ReadOnly = True
         Me.DataGridView_CustomerList.RowHeadersWidth = 20
         Me.DataGridView_CustomerList.RowHeadersWidthSizeMode = System.Windows.Forms.DataGridViewRowHeadersWidthSizeMode.DisableResizing
-        Me.DataGridView_CustomerList.RowTemplate.Height = 21
+        Me.DataGridView_CustomerList.RowTemplate.Height = 22
         Me.DataGridView_CustomerList.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DataGridView_CustomerList.Size = New System.Drawing.Size(792, 492)
         Me.DataGridView_CustomerList.StandardTab = True

@@ -361,11 +361,11 @@ Partial Public Class Form_MaintenanceDetail
             '現在位置のデータの編集を終了する
             Dim dt As DataTable = TextBox_ID.DataBindings("Text").DataSource
             Dim bsc As BindingManagerBase = Me.BindingContext(dt)
-            ' This pushes pending control values into the row, so the RowState check below also
-            ' sees edits that have not been validated yet.
-            bsc.EndCurrentEdit()
             '現在編集中の行が変更されたかどうか調べる
             Dim currentRow As DataRow = dt.Rows(0) 'データ編集中
+            ' This pushes the boxes' text into the row, so the RowState check below also sees edits
+            ' that have not been validated yet, and a box only visited is no change.
+            Form_CarDetail.EndEdit(bsc, currentRow)
             If currentRow.RowState = DataRowState.Modified Then
                 'フォームを閉じようとしている場合
                 If e.CloseReason = CloseReason.UserClosing Then

@@ -116,15 +116,12 @@ Partial Public Class Form_MaintenanceDetail
 
         Dim changeTable As DataTable = CType(TextBox_ID.DataBindings("Text").DataSource, DataTable) '対象をDataTable変数に割り当て
         Dim bm As BindingManagerBase = Me.BindingContext(changeTable) '対象をBindingManagerBase変数に割り当て
-        ' Pending edits in the bound controls are pushed into the row first. Without this,
-        ' RowState would still read Unchanged after typing.
-        ' Mono writes a box to the row only when the box is validated, so values put in by code
-        ' (a template, 参照) are written here first.
-        For Each b As Binding In bm.Bindings : b.WriteValue() : Next
-        bm.EndCurrentEdit() '操作のコミット
         ' Only the first row is read, so the bound table is expected to hold just the record being
         ' edited.
         Dim dt As DataRow = changeTable.Rows(0) '対象レコードをDataRow変数に割り当て
+        ' The boxes' text, values put in by code (a template, 参照) included, goes into the row; it
+        ' stays Unchanged when every box still shows the loaded value.
+        Form_CarDetail.EndEdit(bm, dt) '操作のコミット
 
         ' A row in any state other than Modified or Unchanged matches neither branch, so nothing
         ' is saved and the form stays open.

@@ -62,7 +62,7 @@ Partial Class Form_MaintenanceList
         Me.DataGridView_MaintenanceList.ReadOnly = True
         Me.DataGridView_MaintenanceList.RowHeadersWidth = 20
         Me.DataGridView_MaintenanceList.RowHeadersWidthSizeMode = System.Windows.Forms.DataGridViewRowHeadersWidthSizeMode.DisableResizing
-        Me.DataGridView_MaintenanceList.RowTemplate.Height = 21
+        Me.DataGridView_MaintenanceList.RowTemplate.Height = 22
         Me.DataGridView_MaintenanceList.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.DataGridView_MaintenanceList.Size = New System.Drawing.Size(792, 490)
         Me.DataGridView_MaintenanceList.StandardTab = True

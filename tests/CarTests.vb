@@ -161,7 +161,7 @@ Public Class CarTests
         Dim opened As String = Nothing
         InList(main, Sub(l)
                          Dim names = Function() String.Join(",", Column(l.DataGridView_CarList, 4))
-                         seen.Add(names())
+                         seen.Add(names() & " " & Ui.Inked(l.DataGridView_CarList, 4, 1))
                          seen.Add(String.Join(",", Column(l.DataGridView_CarList, 14)) & "/" & String.Join(",", Column(l.DataGridView_CarList, 15)))
                          l.TextBox_Search.Text = "プリ"
                          l.Button_車名検索.PerformClick()
@@ -189,7 +189,8 @@ Public Class CarTests
                                                 opened = f.TextBox_車名.Text & " " & f.TextBox_型式.Text & " " & f.ComboBox_状況.Text
                                                 Click(f.Button_キャンセル)
                                             End Sub))
-        Assert.Equal({"カローラ,アクア,プリウス", "0,880000,1100000/0,1320000,0",
+        ' A line's text is drawn, not only held.
+        Assert.Equal({"カローラ,アクア,プリウス True", "0,880000,1100000/0,1320000,0",
                       "プリウス 車名「プリ」で絞り込み表示されています。", "カローラ,アクア,プリウス",
                       "アクア", "カローラ", "プリウス", "カローラ", "アクア "}, seen)
         Assert.Equal("アクア NHP10 商談中", opened)

@@ -199,6 +199,28 @@ Public Class RepairTests
     End Sub
 
     <Fact>
+    Public Sub UnchangedRepairClosesWithoutAskingAndSavesAsUnchanged()
+        Dim main = Ui.StartMain()
+        AddSoldCar()
+        AddRepair(1, "受付", "2024/05/01", New Object() {"ワイパー", 1500, 2, 300, 1000})
+        Ui.Act(Sub() Ui.Press(main.Button_MaintenanceList),
+               Ui.Dialog(Of Form_MaintenanceList)(Sub(l)
+                                                      Ui.ClickCell(l.DataGridView_MaintenanceList, 0, 0)
+                                                      Ui.ClickCell(l.DataGridView_MaintenanceList, 0, 0)
+                                                      l.Button_Cancel.PerformClick()
+                                                  End Sub),
+               Ui.Dialog(Of Form_MaintenanceDetail)(Sub(m)
+                                                        ' Both date boxes visited, nothing typed.
+                                                        Type(m.TextBox_受付日, m.TextBox_受付日.Text, m.TextBox_完了日)
+                                                        Type(m.TextBox_完了日, "", m.TextBox_コメント)
+                                                        Click(m.Button_Cancel)
+                                                    End Sub),
+               Ui.Dialog(Of Form_MaintenanceDetail)(Sub(m) Click(m.Button_Save)),
+               Ui.Msg(MsgBoxResult.Ok))
+        Assert.Equal({"修理データは変更されていません。"}, Ui.Seen.Where(Function(x) x.StartsWith("かんたん")).Select(Function(x) x.Split({": "}, 2, StringSplitOptions.None)(1)))
+    End Sub
+
+    <Fact>
     Public Sub TemplatesAreSavedOverwrittenDeletedAndReset()
         Dim main = Ui.StartMain()
         Dim names = Function() Ini("Maintenance.ini").Select(Function(l) l.Split(":"c)(0)).ToArray()

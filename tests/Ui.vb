@@ -83,6 +83,17 @@ Public Module Ui
         GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(column, row)})
     End Sub
 
+    ''' <summary>Whether a grid draws anything but its background inside a cell, as its text.</summary>
+    Public Function Inked(grid As DataGridView, column As Integer, row As Integer) As Boolean
+        Dim r = grid.GetCellDisplayRectangle(column, row, False)
+        r.Inflate(-2, -2)
+        Using bmp As New Drawing.Bitmap(grid.Width, grid.Height)
+            grid.DrawToBitmap(bmp, New Drawing.Rectangle(0, 0, grid.Width, grid.Height))
+            Dim background = bmp.GetPixel(r.Left, r.Top)
+            Return Enumerable.Range(r.Left, r.Width).Any(Function(x) Enumerable.Range(r.Top, r.Height).Any(Function(y) bmp.GetPixel(x, y) <> background))
+        End Using
+    End Function
+
     ''' <summary>
     ''' Runs SQL, with values for its ? markers, on Data\販売管理.mdb through the program's own OleDb
     ''' classes (System.Data.dll has the same names), and returns the rows it gives.
