@@ -325,10 +325,14 @@ Partial Public Class Form_CarDetail
                 Else
                     出力_HTML("見積書", CInt(strden))
                 End If
-            Catch ex As Exception
+            Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is OverflowException
                 If Not strden = "" Then
                     MsgBox("正の整数を入力してください。カンマは不要です。", MsgBoxStyle.Information)
                 End If
+            Catch ex As Exception
+                ' The price was read; the page could not be made (an amount on the screen is not
+                ' an integer).
+                MsgBox("ファイルを保存できませんでした。")
             End Try
 
         Else
@@ -370,10 +374,14 @@ Partial Public Class Form_CarDetail
                 Else
                     出力_HTML("注文書", CInt(strden))
                 End If
-            Catch ex As Exception
+            Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is OverflowException
                 If Not strden = "" Then
                     MsgBox("正の整数を入力してください。カンマは不要です。", MsgBoxStyle.Information)
                 End If
+            Catch ex As Exception
+                ' The price was read; the page could not be made (an amount on the screen is not
+                ' an integer).
+                MsgBox("ファイルを保存できませんでした。")
             End Try
 
         Else

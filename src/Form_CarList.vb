@@ -595,11 +595,12 @@ Public Class Form_CarList
     End Sub
 
     Private Sub レポート出力_EXCEL()
+        ' Excel is late-bound through CreateObject, so no interop reference is needed. If Excel is
+        ' not registered, CreateObject throws and the outer catch reports it; an Excel that has
+        ' started is closed there.
+        Dim excelApp = Nothing
+        Dim excelBooks = Nothing
         Try
-            ' Excel is late-bound through CreateObject, so no interop reference is needed. If
-            ' Excel is not registered, CreateObject throws and the outer catch reports it.
-            Dim excelApp = Nothing
-            Dim excelBooks = Nothing
             Dim excelSheets = Nothing
             Dim excelSheet1 = Nothing
             Dim excelSheet2 = Nothing
@@ -609,11 +610,11 @@ Public Class Form_CarList
             'For複数ワークシート用
             Dim idx As Integer
             Dim col As Integer
-            ' The totals are Integer, which holds sums up to 2,147,483,647. Each cell Value is
-            ' converted at run time when it is added.
-            Dim sum_price1 As Integer = 0
-            Dim sum_price2 As Integer = 0
-            Dim sum_price3 As Integer = 0
+            ' The totals are Long, so a long list of cars cannot overflow them. A car with no
+            ' amount (Null) adds 0.
+            Dim sum_price1 As Long = 0
+            Dim sum_price2 As Long = 0
+            Dim sum_price3 As Long = 0
 
             TextBox_Mesage.Text = "ファイルを出力しています。"
             ' Refresh repaints the message now, because the UI thread stays busy until the loop
@@ -674,15 +675,15 @@ Public Class Form_CarList
                 excelSheets.Cells(col + 2, 11).Value = DataGridView_CarList.Item(24, idx).Value & "／" & DataGridView_CarList.Item(25, idx).Value
 
                 excelSheets.Cells(col + 3, 2).Value = DataGridView_CarList.Item(14, idx).Value
-                sum_price1 += DataGridView_CarList.Item(14, idx).Value
+                sum_price1 += Val("" & DataGridView_CarList.Item(14, idx).Value)
                 excelSheets.Cells(col + 3, 5).Value = DataGridView_CarList.Item(15, idx).Value
-                sum_price2 += DataGridView_CarList.Item(15, idx).Value
+                sum_price2 += Val("" & DataGridView_CarList.Item(15, idx).Value)
                 excelSheets.Cells(col + 3, 9).Value = DataGridView_CarList.Item(8, idx).Value
                 excelSheets.Cells(col + 3, 10).Value = DataGridView_CarList.Item(9, idx).Value
                 excelSheets.Cells(col + 3, 11).Value = DataGridView_CarList.Item(26, idx).Value
 
                 excelSheets.Cells(col + 4, 2).Value = DataGridView_CarList.Item(16, idx).Value
-                sum_price3 += DataGridView_CarList.Item(16, idx).Value
+                sum_price3 += Val("" & DataGridView_CarList.Item(16, idx).Value)
                 excelSheets.Cells(col + 4, 10).Value = DataGridView_CarList.Item(22, idx).Value
                 excelSheets.Cells(col + 4, 11).Value = DataGridView_CarList.Item(27, idx).Value & "／" & DataGridView_CarList.Item(28, idx).Value
 
@@ -736,9 +737,14 @@ Public Class Form_CarList
                 MsgBox("ファイルを保存できませんでした。")
                 TextBox_Mesage.Text = "ファイルを保存できませんでした。"
             End Try
-        Catch ex As Exception
+        Catch ex As Exception When excelApp Is Nothing
             MsgBox("Microsoft Excelがインストールされていないため機能しません。")
             TextBox_Mesage.Text = "Microsoft Excelがインストールされていないため機能しません。"
+        Catch ex As Exception
+            If excelBooks IsNot Nothing Then excelBooks.Close(False)
+            excelApp.Quit()
+            MsgBox("ファイルを保存できませんでした。")
+            TextBox_Mesage.Text = "ファイルを保存できませんでした。"
         End Try
         ' This runs after both the success and failure paths, so the bar is always hidden
         ' afterwards.
@@ -861,9 +867,9 @@ Public Class Form_CarList
     ''' </summary>
     Private Sub レポート出力_HTML()
         'レポート
-        Dim sum_price1 As Integer = 0
-        Dim sum_price2 As Integer = 0
-        Dim sum_price3 As Integer = 0
+        Dim sum_price1 As Long = 0
+        Dim sum_price2 As Long = 0
+        Dim sum_price3 As Long = 0
 
         TextBox_Mesage.Text = "ファイルを出力しています。"
         TextBox_Mesage.Refresh()
@@ -884,40 +890,40 @@ Public Class Form_CarList
         For I = 0 To DataGridView_CarList.Rows.Count - 1
             html_buf = Contents
             html_buf = html_buf.Replace("#ID#", DataGridView_CarList.Item(1, I).Value)
-            html_buf = html_buf.Replace("#車名#", DataGridView_CarList.Item(4, I).Value)
-            html_buf = html_buf.Replace("#色#", DataGridView_CarList.Item(5, I).Value)
+            html_buf = html_buf.Replace("#車名#", "" & DataGridView_CarList.Item(4, I).Value)
+            html_buf = html_buf.Replace("#色#", "" & DataGridView_CarList.Item(5, I).Value)
 
             ' "#,###" adds digit grouping. For example, 1234567 becomes "1,234,567" and -50000
             ' becomes "-50,000", while 0 becomes an empty string.
-            html_buf = html_buf.Replace("#走行#", Format(Val(DataGridView_CarList.Item(17, I).Value), "#,###"))
-            html_buf = html_buf.Replace("#点#", DataGridView_CarList.Item(18, I).Value)
-            html_buf = html_buf.Replace("#仕入時車検#", DataGridView_CarList.Item(19, I).Value)
+            html_buf = html_buf.Replace("#走行#", Format(Val("" & DataGridView_CarList.Item(17, I).Value), "#,###"))
+            html_buf = html_buf.Replace("#点#", "" & DataGridView_CarList.Item(18, I).Value)
+            html_buf = html_buf.Replace("#仕入時車検#", "" & DataGridView_CarList.Item(19, I).Value)
 
             ' Prefixing "" lets a Null date or name turn into empty text before Replace.
             html_buf = html_buf.Replace("#仕入日#", "" & DataGridView_CarList.Item(3, I).Value)
             html_buf = html_buf.Replace("#仕入先#", "" & DataGridView_CarList.Item(12, I).Value)
             html_buf = html_buf.Replace("#仕入先住所#", "" & DataGridView_CarList.Item(23, I).Value)
 
-            html_buf = html_buf.Replace("#年式#", DataGridView_CarList.Item(7, I).Value)
-            html_buf = html_buf.Replace("#型式#", DataGridView_CarList.Item(6, I).Value)
-            html_buf = html_buf.Replace("#車体番号#", DataGridView_CarList.Item(20, I).Value)
-            html_buf = html_buf.Replace("#仕入時登録番号#", DataGridView_CarList.Item(21, I).Value)
+            html_buf = html_buf.Replace("#年式#", "" & DataGridView_CarList.Item(7, I).Value)
+            html_buf = html_buf.Replace("#型式#", "" & DataGridView_CarList.Item(6, I).Value)
+            html_buf = html_buf.Replace("#車体番号#", "" & DataGridView_CarList.Item(20, I).Value)
+            html_buf = html_buf.Replace("#仕入時登録番号#", "" & DataGridView_CarList.Item(21, I).Value)
             html_buf = html_buf.Replace("#仕入先電話番号#", DataGridView_CarList.Item(24, I).Value & "／" & DataGridView_CarList.Item(25, I).Value)
 
-            html_buf = html_buf.Replace("#仕入車体税込#", Format(Val(DataGridView_CarList.Item(14, I).Value), "#,###"))
+            html_buf = html_buf.Replace("#仕入車体税込#", Format(Val("" & DataGridView_CarList.Item(14, I).Value), "#,###"))
 
-            html_buf = html_buf.Replace("#売上車体税込#", Format(Val(DataGridView_CarList.Item(15, I).Value), "#,###"))
+            html_buf = html_buf.Replace("#売上車体税込#", Format(Val("" & DataGridView_CarList.Item(15, I).Value), "#,###"))
             html_buf = html_buf.Replace("#売上日#", "" & DataGridView_CarList.Item(8, I).Value)
             html_buf = html_buf.Replace("#売先#", "" & DataGridView_CarList.Item(9, I).Value)
             html_buf = html_buf.Replace("#売先住所#", "" & DataGridView_CarList.Item(26, I).Value)
 
-            html_buf = html_buf.Replace("#粗利#", Format(Val(DataGridView_CarList.Item(16, I).Value), "#,###"))
-            html_buf = html_buf.Replace("#売上時登録番号#", DataGridView_CarList.Item(22, I).Value)
+            html_buf = html_buf.Replace("#粗利#", Format(Val("" & DataGridView_CarList.Item(16, I).Value), "#,###"))
+            html_buf = html_buf.Replace("#売上時登録番号#", "" & DataGridView_CarList.Item(22, I).Value)
             html_buf = html_buf.Replace("#売先電話番号#", DataGridView_CarList.Item(27, I).Value & "／" & DataGridView_CarList.Item(28, I).Value)
 
-            sum_price1 += DataGridView_CarList.Item(14, I).Value
-            sum_price2 += DataGridView_CarList.Item(15, I).Value
-            sum_price3 += DataGridView_CarList.Item(16, I).Value
+            sum_price1 += Val("" & DataGridView_CarList.Item(14, I).Value)
+            sum_price2 += Val("" & DataGridView_CarList.Item(15, I).Value)
+            sum_price3 += Val("" & DataGridView_CarList.Item(16, I).Value)
 
             out_strings += html_buf
             ProgressBar.Value = I
@@ -991,26 +997,26 @@ Public Class Form_CarList
         For I = 0 To DataGridView_CarList.Rows.Count - 1
             html_buf = Contents
             html_buf = html_buf.Replace("#ID#", DataGridView_CarList.Item(1, I).Value)
-            html_buf = html_buf.Replace("#車名#", DataGridView_CarList.Item(4, I).Value)
-            html_buf = html_buf.Replace("#色#", DataGridView_CarList.Item(5, I).Value)
+            html_buf = html_buf.Replace("#車名#", "" & DataGridView_CarList.Item(4, I).Value)
+            html_buf = html_buf.Replace("#色#", "" & DataGridView_CarList.Item(5, I).Value)
 
-            html_buf = html_buf.Replace("#仕入時車検#", DataGridView_CarList.Item(19, I).Value)
+            html_buf = html_buf.Replace("#仕入時車検#", "" & DataGridView_CarList.Item(19, I).Value)
 
             html_buf = html_buf.Replace("#仕入日#", "" & DataGridView_CarList.Item(3, I).Value)
             html_buf = html_buf.Replace("#仕入先#", "" & DataGridView_CarList.Item(12, I).Value)
             html_buf = html_buf.Replace("#仕入先住所#", "" & DataGridView_CarList.Item(23, I).Value)
 
-            html_buf = html_buf.Replace("#年式#", DataGridView_CarList.Item(7, I).Value)
-            html_buf = html_buf.Replace("#型式#", DataGridView_CarList.Item(6, I).Value)
-            html_buf = html_buf.Replace("#車体番号#", DataGridView_CarList.Item(20, I).Value)
-            html_buf = html_buf.Replace("#仕入時登録番号#", DataGridView_CarList.Item(21, I).Value)
+            html_buf = html_buf.Replace("#年式#", "" & DataGridView_CarList.Item(7, I).Value)
+            html_buf = html_buf.Replace("#型式#", "" & DataGridView_CarList.Item(6, I).Value)
+            html_buf = html_buf.Replace("#車体番号#", "" & DataGridView_CarList.Item(20, I).Value)
+            html_buf = html_buf.Replace("#仕入時登録番号#", "" & DataGridView_CarList.Item(21, I).Value)
             html_buf = html_buf.Replace("#仕入先電話番号#", DataGridView_CarList.Item(24, I).Value & "／" & DataGridView_CarList.Item(25, I).Value)
 
             html_buf = html_buf.Replace("#売上日#", "" & DataGridView_CarList.Item(8, I).Value)
             html_buf = html_buf.Replace("#売先#", "" & DataGridView_CarList.Item(9, I).Value)
             html_buf = html_buf.Replace("#売先住所#", "" & DataGridView_CarList.Item(26, I).Value)
 
-            html_buf = html_buf.Replace("#売上時登録番号#", DataGridView_CarList.Item(22, I).Value)
+            html_buf = html_buf.Replace("#売上時登録番号#", "" & DataGridView_CarList.Item(22, I).Value)
             html_buf = html_buf.Replace("#売先電話番号#", DataGridView_CarList.Item(27, I).Value & "／" & DataGridView_CarList.Item(28, I).Value)
 
             out_strings += html_buf

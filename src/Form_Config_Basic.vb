@@ -192,6 +192,7 @@ Public Class Form_Config_Basic
         Catch ex As Exception
             ' Any failure while parsing, such as a known key without a colon, ends up here. Boxes
             ' filled before the failing line keep their new values.
+            sr.Close()
             MsgBox("iniファイルの書式が正しくありません。")
         End Try
 
@@ -498,12 +499,13 @@ Public Class Form_Config_Basic
         Catch ex As Exception
             ' As in Form_Load, boxes filled before the failing line keep the default values
             ' already copied in.
+            sr.Close()
             MsgBox("iniファイルの書式が正しくありません。")
         End Try
 
     End Sub
 
-    Private Sub TextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TextBox_車両状況01.Validating, TextBox_車両状況02.Validating, TextBox_車両状況03.Validating, TextBox_車両状況04.Validating, TextBox_車両状況05.Validating, TextBox_車両状況06.Validating, TextBox_車両状況07.Validating, TextBox_車両状況08.Validating, TextBox_車両状況09.Validating, TextBox_車両状況10.Validating, TextBox_車両状況11.Validating, TextBox_車両状況12.Validating, TextBox_車両状況13.Validating, TextBox_車両状況14.Validating, TextBox_車両状況15.Validating, TextBox_車両状況16.Validating, TextBox_車両状況17.Validating, TextBox_車両状況18.Validating, TextBox_車両状況19.Validating, TextBox_車両状況20.Validating, TextBox_顧客区分01.Validating, TextBox_顧客区分02.Validating, TextBox_顧客区分03.Validating, TextBox_顧客区分04.Validating, TextBox_顧客区分05.Validating, TextBox_顧客区分06.Validating, TextBox_顧客区分07.Validating, TextBox_顧客区分08.Validating, TextBox_顧客区分09.Validating, TextBox_顧客区分10.Validating, TextBox_顧客区分11.Validating, TextBox_顧客区分12.Validating, TextBox_顧客区分13.Validating, TextBox_顧客区分14.Validating, TextBox_顧客区分15.Validating, TextBox_顧客区分16.Validating, TextBox_顧客区分17.Validating, TextBox_顧客区分18.Validating, TextBox_顧客区分19.Validating, TextBox_顧客区分20.Validating, TextBox_諸費用1項目名.Validating, TextBox_諸費用2項目名.Validating, TextBox_諸費用3項目名.Validating, TextBox_諸費用4項目名.Validating, TextBox_諸費用5項目名.Validating, TextBox_諸費用6項目名.Validating, TextBox_諸費用7項目名.Validating, TextBox_諸費用8項目名.Validating
+    Private Sub TextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TextBox_車両状況01.Validating, TextBox_車両状況02.Validating, TextBox_車両状況03.Validating, TextBox_車両状況04.Validating, TextBox_車両状況05.Validating, TextBox_車両状況06.Validating, TextBox_車両状況07.Validating, TextBox_車両状況08.Validating, TextBox_車両状況09.Validating, TextBox_車両状況10.Validating, TextBox_車両状況11.Validating, TextBox_車両状況12.Validating, TextBox_車両状況13.Validating, TextBox_車両状況14.Validating, TextBox_車両状況15.Validating, TextBox_車両状況16.Validating, TextBox_車両状況17.Validating, TextBox_車両状況18.Validating, TextBox_車両状況19.Validating, TextBox_車両状況20.Validating, TextBox_顧客区分01.Validating, TextBox_顧客区分02.Validating, TextBox_顧客区分03.Validating, TextBox_顧客区分04.Validating, TextBox_顧客区分05.Validating, TextBox_顧客区分06.Validating, TextBox_顧客区分07.Validating, TextBox_顧客区分08.Validating, TextBox_顧客区分09.Validating, TextBox_顧客区分10.Validating, TextBox_顧客区分11.Validating, TextBox_顧客区分12.Validating, TextBox_顧客区分13.Validating, TextBox_顧客区分14.Validating, TextBox_顧客区分15.Validating, TextBox_顧客区分16.Validating, TextBox_顧客区分17.Validating, TextBox_顧客区分18.Validating, TextBox_顧客区分19.Validating, TextBox_顧客区分20.Validating, TextBox_諸費用1項目名.Validating, TextBox_諸費用2項目名.Validating, TextBox_諸費用3項目名.Validating, TextBox_諸費用4項目名.Validating, TextBox_諸費用5項目名.Validating, TextBox_諸費用6項目名.Validating, TextBox_諸費用7項目名.Validating, TextBox_諸費用8項目名.Validating, TextBox_修理状況01.Validating, TextBox_修理状況02.Validating, TextBox_修理状況03.Validating, TextBox_修理状況04.Validating, TextBox_修理状況05.Validating, TextBox_修理状況06.Validating, TextBox_修理状況07.Validating, TextBox_修理状況08.Validating, TextBox_修理状況09.Validating, TextBox_修理状況10.Validating, TextBox_修理状況11.Validating, TextBox_修理状況12.Validating, TextBox_修理状況13.Validating, TextBox_修理状況14.Validating, TextBox_修理状況15.Validating, TextBox_修理状況16.Validating, TextBox_修理状況17.Validating, TextBox_修理状況18.Validating, TextBox_修理状況19.Validating, TextBox_修理状況20.Validating
         ' Cancel has CausesValidation set to False, so when focus moves to it this check is
         ' skipped. A box holding bad text then cannot block leaving without saving.
         If ActiveControl.CausesValidation = False Then

@@ -535,15 +535,18 @@ Public Class Form_CustomerDetail
                 objOwner = CType(Me.Owner, Form_CustomerList)
                 ' Delete is enabled only in Edit_List mode, so Owner is the customer list here.
                 ' RowNo is converted to an Integer row index and must still point at this
-                ' customer's row.
-                objOwner.DataGridView_CustomerList.Rows.RemoveAt(Me.RowNo)
+                ' customer's row. The bound row itself is deleted: Mono's RemoveAt on a bound grid
+                ' takes another line off the view and keeps this one.
+                CType(objOwner.DataGridView_CustomerList.Rows(Me.RowNo).DataBoundItem, DataRowView).Delete()
 
                 '一覧画面を更新せずに閉じる
                 Me.CloseSource = "Delete"
                 Me.Close()
 
             Catch ex As Exception
-                ' Any exception in the Try block shows this message, whatever its cause.
+                ' Any exception in the Try block shows this message, whatever its cause. A refused
+                ' DELETE leaves the connection open.
+                connection.Close()
                 MsgBox(
                     "削除対象の顧客が購入／売却した車両があるため、削除できません。",
                     MsgBoxStyle.OkOnly)
@@ -728,6 +731,7 @@ Public Class Form_CustomerDetail
             Me.Close()
 
         Catch ex As Exception
+            connection.Close()
             MsgBox(
                "新規顧客データ保存SQLでエラー発生。",
                MsgBoxStyle.OkOnly)

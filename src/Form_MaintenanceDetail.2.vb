@@ -361,6 +361,8 @@ Partial Public Class Form_MaintenanceDetail
             '現在位置のデータの編集を終了する
             Dim dt As DataTable = TextBox_ID.DataBindings("Text").DataSource
             Dim bsc As BindingManagerBase = Me.BindingContext(dt)
+            ' A repair that was not found loaded no row, so there is nothing to ask about.
+            If dt.Rows.Count = 0 Then Exit Sub
             '現在編集中の行が変更されたかどうか調べる
             Dim currentRow As DataRow = dt.Rows(0) 'データ編集中
             ' This pushes the boxes' text into the row, so the RowState check below also sees edits
@@ -428,6 +430,8 @@ Partial Public Class Form_MaintenanceDetail
             CloseSource = "Delete"
             Me.Close()
         Catch ex As Exception
+            ' A failed DELETE leaves the connection open.
+            Con_SQLite3.Close()
             MsgBox("修理データ削除SQLでエラー発生。")
         End Try
     End Sub

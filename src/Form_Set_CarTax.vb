@@ -65,11 +65,12 @@ Public Class Form_Set_CarTax
                 ' Value i goes to Button i. Button0 is the annual amount, and Button1 to Button11
                 ' sit under April to February. Fewer than 12 values or a non-numeric value stops
                 ' the loop, so earlier buttons show the new category and later ones keep the old
-                ' amounts.
+                ' amounts; the user is told that the line is wrong.
                 Me.Controls(Str_ButtonName).Text = CInt(Str_Price_Data(i))
             Next
 
         Catch ex As Exception
+            MsgBox("iniファイルの書式が正しくありません。")
         End Try
     End Sub
 

@@ -39,10 +39,12 @@ Public Class Form_Set_Insurance
                 ' ButtonN shows the premium for N+1 months.
                 ControlName = "Button" & I
                 ' Fewer than 37 values or a non-number ends the loop via the catch, leaving later
-                ' buttons with their old text; e.g. 24 values fill Button0–Button23.
+                ' buttons with their old text; e.g. 24 values fill Button0–Button23. The user is
+                ' told that the line is wrong.
                 Me.Controls(ControlName).Text = CInt(Numbers(I))
             Next
         Catch ex As Exception
+            MsgBox("iniファイルの書式が正しくありません。")
             Exit Sub
         End Try
     End Sub

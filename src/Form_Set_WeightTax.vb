@@ -66,10 +66,11 @@ Public Class Form_Set_WeightTax
             For i = 0 To 2
                 Dim t As String = "Button" & i
                 ' A non-numeric amount throws, leaving the earlier buttons updated and the rest
-                ' showing old values.
+                ' showing old values; the user is told that the line is wrong.
                 Me.Controls(t).Text = CInt(Str(i))
             Next
         Catch ex As Exception
+            MsgBox("iniファイルの書式が正しくありません。")
         End Try
     End Sub
 

@@ -69,6 +69,26 @@ Public Class CarOutputTests
         Next
     End Sub
 
+    ''' <summary>A car with no オプション価格 (Null): its totals read #エラー#, so no page, and the message says so.</summary>
+    <Fact>
+    Public Sub QuoteWithAnAmountInErrorIsNotSaved()
+        Dim main = Ui.StartMain()
+        Ui.Setting("HtmlOutput", "1")
+        AddCar("車名", "'プリウス'", "オプション価格", "NULL")
+        Ui.Act(Sub() main.Button_Open_CarList.PerformClick(),
+               Ui.Dialog(Of Form_CarList)(Sub(l)
+                                              Ui.ClickCell(l.DataGridView_CarList, 0, 0)
+                                              l.Close()
+                                          End Sub),
+               Ui.Dialog(Of Form_CarDetail)(Sub(f)
+                                                Assert.Equal("#エラー#", f.TextBox_支払総額.Text)
+                                                Click(f.Button_見積書作成)
+                                                Click(f.Button_キャンセル)
+                                            End Sub),
+               Ui.Input("0"), Ui.Msg(MsgBoxResult.Ok))
+        Assert.EndsWith("ファイルを保存できませんでした。", Ui.Seen.Last())
+    End Sub
+
     <Fact>
     Public Sub OrderAsHtml()
         Dim text = Page(Export(True, Function(f) f.Button_注文書作成))
@@ -96,12 +116,16 @@ Public Class CarOutputTests
         Assert.Equal(1727400.0, Cell(s, 40, 4).NumericCellValue)
     End Sub
 
-    ''' <summary>Presses レポート or 古物台帳 on the list of the cars given and saves the file.</summary>
+    ''' <summary>
+    ''' Presses レポート or 古物台帳 on the list of the cars given and saves the file. The cars are unsold,
+    ''' with no sale price, grade, model year or sale registration in the database (Null).
+    ''' </summary>
     Private Shared Function ListExport(html As Boolean, ledger As Boolean, cars As Integer) As String
         Dim main = Ui.StartMain()
         If html Then Ui.Setting("HtmlOutput", "1")
         For i = 1 To cars
-            AddCar("車名", "'車" & i & "'", "仕入日", "'2024/01/" & i.ToString("00") & "'", "仕入車体価格", (i * 100000).ToString())
+            AddCar("車名", "'車" & i & "'", "仕入日", "'2024/01/" & i.ToString("00") & "'", "仕入車体価格", (i * 100000).ToString(),
+                   "売上車体価格", "NULL", "仕入時評価点", "NULL", "年式", "NULL", "売上時登録番号", "NULL")
         Next
         Dim saved = NewFile(If(html, ".htm", ".xls"))
         Dim message As String = Nothing

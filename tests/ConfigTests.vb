@@ -45,6 +45,25 @@ Public Class ConfigTests
         Assert.Equal("12345", picked)
     End Sub
 
+    ''' <summary>A price line edited by hand to two amounts: the picker says that the line is wrong.</summary>
+    <Fact>
+    Public Sub PickerSaysWhenAPriceLineIsShort()
+        Dim main = Ui.StartMain()
+        File.AppendAllText(Path.Combine(Ui.AppDir, "Data", "Insurance.ini"), "短期:7500,8000" & vbCrLf, Encoding.GetEncoding("Shift_JIS"))
+        Ui.Act(Sub() Ui.Press(main.Button_NewCar),
+               Ui.Dialog(Of Form_CarDetail)(Sub(car)
+                                                Ui.Press(car.Button_売上自賠責保険料参照)
+                                                car.Dispose()
+                                            End Sub),
+               Function(picker)
+                   Find(Of ComboBox)(picker, "ComboBox_Category").SelectedIndex = 3
+                   picker.Close()
+                   Return True
+               End Function,
+               Ui.Msg(MsgBoxResult.Ok), Ui.Msg(MsgBoxResult.Yes))
+        Assert.Contains("iniファイルの書式が正しくありません。", Ui.Seen(2))
+    End Sub
+
     <Fact>
     Public Sub PriceTableRefusesFractionsAndSeparatorsInNames()
         Dim main = Ui.StartMain()
@@ -65,16 +84,23 @@ Public Class ConfigTests
         Assert.Equal(before, File.ReadAllBytes(Path.Combine(Ui.AppDir, "Data", "WeightTax.ini")))
     End Sub
 
+    ''' <summary>The file's last line has lost its colon: the screen says so, and its Save still writes the file.</summary>
     <Fact>
     Public Sub BasicSettingsSavedAreWhatANewCarReads()
         Dim main = Ui.StartMain()
+        Dim ini = Path.Combine(Ui.AppDir, "Data", "Settings.ini")
+        Dim sjis = Encoding.GetEncoding("Shift_JIS")
+        File.WriteAllText(ini, File.ReadAllText(ini, sjis).Replace("HtmlOutput:0", "HtmlOutput"), sjis)
         Ui.Act(Sub() Ui.Press(main.Button_Config_Basic),
+               Ui.Msg(MsgBoxResult.Ok),
                Ui.Dialog(Of Form_Config_Basic)(Sub(f)
                                                    Fill(f.TextBox_消費税率, "8", f.TextBox_諸費用1項目名)
                                                    Fill(f.TextBox_諸費用1項目名, "陸送費用", f.TextBox_消費税率)
                                                    f.Button_Save.PerformClick()
                                                End Sub),
                Ui.Msg(MsgBoxResult.Yes))
+        Assert.Contains("iniファイルの書式が正しくありません。", Ui.Seen(0))
+        Assert.Contains("HtmlOutput:0", File.ReadAllText(ini, sjis))
         Dim rate As String = Nothing, fee As String = Nothing
         Ui.Act(Sub() Ui.Press(main.Button_NewCar),
                Ui.Dialog(Of Form_CarDetail)(Sub(car)
@@ -87,15 +113,19 @@ Public Class ConfigTests
         Assert.Equal("陸送費用", fee)
     End Sub
 
+    ''' <summary>A repair status with a colon would load back cut at it, so it is refused as the other names are.</summary>
     <Fact>
-    Public Sub BasicSettingsRefuseATaxRateOutsidePercent()
+    Public Sub BasicSettingsRefuseATaxRateOutsidePercentAndAColonInAStatus()
         Dim main = Ui.StartMain()
         Ui.Act(Sub() Ui.Press(main.Button_Config_Basic),
                Ui.Dialog(Of Form_Config_Basic)(Sub(f)
+                                                   Fill(f.TextBox_修理状況01, "部品:待ち", f.TextBox_諸費用1項目名)
+                                                   f.TextBox_修理状況01.Text = "部品待ち"
                                                    Fill(f.TextBox_消費税率, "-1", f.TextBox_諸費用1項目名)
                                                    f.Dispose()
                                                End Sub),
-               Ui.Msg(MsgBoxResult.Ok), Ui.Msg(MsgBoxResult.Yes))
-        Assert.Contains("0から99まで", Ui.Seen(1))
+               Ui.Msg(MsgBoxResult.Ok), Ui.Msg(MsgBoxResult.Ok), Ui.Msg(MsgBoxResult.Yes))
+        Assert.Contains("「:」", Ui.Seen(1))
+        Assert.Contains("0から99まで", Ui.Seen(2))
     End Sub
 End Class

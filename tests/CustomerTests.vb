@@ -151,15 +151,17 @@ Public Class CustomerTests
         Dim main = Ui.StartMain()
         NewCustomer(main, "個人", "山田太郎", "ヤマダタロウ", "")
         NewCustomer(main, "法人", "鈴木商会", "スズキショウカイ", "")
+        NewCustomer(main, "法人", "佐藤商店", "サトウショウテン", "")
+        ' The middle line goes, and only it.
         WithList(main, Sub(l)
                            Ui.ClickCell(l.DataGridView_CustomerList, 0, 1)
-                           Assert.Equal("鈴木商会", Names(l))
+                           Assert.Equal("佐藤商店,山田太郎", Names(l))
                        End Sub,
                Ui.Dialog(Of Form_CustomerDetail)(Sub(f) Click(f.Button_Delete)),
                Ui.Msg(MsgBoxResult.Yes),
                Ui.Msg(MsgBoxResult.Ok))
         Assert.Contains("削除しました。", Ui.Seen.Last())
-        Assert.Equal("鈴木商会", Ui.Scalar("SELECT group_concat(名称) FROM テーブル_顧客"))
+        Assert.Equal("山田太郎,佐藤商店", Ui.Scalar("SELECT group_concat(名称) FROM テーブル_顧客"))
     End Sub
 
     ''' <summary>The customer screen's two lookups, on a line of Data\ZipCode.csv and on none.</summary>
