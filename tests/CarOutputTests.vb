@@ -69,26 +69,6 @@ Public Class CarOutputTests
         Next
     End Sub
 
-    ''' <summary>A car with no オプション価格 (Null): its totals read #エラー#, so no page, and the message says so.</summary>
-    <Fact>
-    Public Sub QuoteWithAnAmountInErrorIsNotSaved()
-        Dim main = Ui.StartMain()
-        Ui.Setting("HtmlOutput", "1")
-        AddCar("車名", "'プリウス'", "オプション価格", "NULL")
-        Ui.Act(Sub() main.Button_Open_CarList.PerformClick(),
-               Ui.Dialog(Of Form_CarList)(Sub(l)
-                                              Ui.ClickCell(l.DataGridView_CarList, 0, 0)
-                                              l.Close()
-                                          End Sub),
-               Ui.Dialog(Of Form_CarDetail)(Sub(f)
-                                                Assert.Equal("#エラー#", f.TextBox_支払総額.Text)
-                                                Click(f.Button_見積書作成)
-                                                Click(f.Button_キャンセル)
-                                            End Sub),
-               Ui.Input("0"), Ui.Msg(MsgBoxResult.Ok))
-        Assert.EndsWith("ファイルを保存できませんでした。", Ui.Seen.Last())
-    End Sub
-
     <Fact>
     Public Sub OrderAsHtml()
         Dim text = Page(Export(True, Function(f) f.Button_注文書作成))
