@@ -17,7 +17,7 @@ Partial Public Class Form_CarDetail
             Dim Dt As DataTable
             Dim Sql As String = ""
 
-            Cn = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Data\販売管理.mdb")
+            Cn = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Data\" & MdbFileName)
             Cm = Cn.CreateCommand()
             Da = New System.Data.OleDb.OleDbDataAdapter(Cm)
             Dt = New DataTable
@@ -394,7 +394,7 @@ Partial Public Class Form_CarDetail
                 Dim CN As System.Data.OleDb.OleDbConnection
                 Dim CM As System.Data.OleDb.OleDbCommand
 
-                CN = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Data\販売管理.mdb")
+                CN = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Data\" & MdbFileName)
                 CM = CN.CreateCommand()
 
                 SQL_STR = "DELETE FROM テーブル_自動車 WHERE ID = ?"
@@ -447,7 +447,7 @@ Partial Public Class Form_CarDetail
                 '新規の場合は登録件数チェック
                 Try
 
-                    Dim CN As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Data\販売管理.mdb")
+                    Dim CN As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Data\" & MdbFileName)
                     Dim CM As System.Data.OleDb.OleDbCommand
                     Dim NumOfRecord As String
 

@@ -6,7 +6,7 @@ Partial Public Class Form_CarDetail
         ' The settings file is opened by a relative path, so it is looked up under the current
         ' working directory and must exist there. It is read as Shift-JIS, so it must be saved in
         ' that encoding for Japanese names to come through intact.
-        Dim sr As StreamReader = New StreamReader("Data\Settings.ini", System.Text.Encoding.GetEncoding("Shift-JIS"))
+        Dim sr As StreamReader = New StreamReader("Data\" & SettingFileName, System.Text.Encoding.GetEncoding("Shift-JIS"))
         Dim inA As String
         Dim inBuf As String
         inA = sr.ReadLine

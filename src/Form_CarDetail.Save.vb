@@ -17,9 +17,8 @@ Partial Public Class Form_CarDetail
             Dim mCon As OleDbConnection
             Dim sqlSTR As String = ""
             ' The database path is fixed relative to the executable, Data\販売管理.mdb under
-            ' Application.StartupPath. Save_ExistRecord repeats the same string, so both must be
-            ' changed together.
-            mCon = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Data\販売管理.mdb")
+            ' Application.StartupPath.
+            mCon = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Data\" & MdbFileName)
             Dim cmd As OleDbCommand = mCon.CreateCommand()
 
             'INSERT文を作成
@@ -260,7 +259,7 @@ Partial Public Class Form_CarDetail
                 Try
                     Dim mCon As OleDbConnection
                     Dim sqlSTR As String = ""
-                    mCon = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Data\販売管理.mdb")
+                    mCon = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Data\" & MdbFileName)
                     Dim cmd As OleDbCommand = mCon.CreateCommand()
 
                     'UPDATE文作成

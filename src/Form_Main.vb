@@ -409,7 +409,7 @@ Public Class Form_Main
                     Dim SourceProvider As String
                     Dim TemporaryProvider As String
 
-                    MDB_Source = CurDir() & "\Data\販売管理.mdb"
+                    MDB_Source = CurDir() & "\Data\" & MdbFileName
                     MDB_Temporary = CurDir() & "\Data\Temp.mdb"
 
                     db = New JRO.JetEngine

@@ -10,7 +10,7 @@ Partial Public Class Form_MaintenanceDetail
 
         'Setting.iniの読み込み
         Dim FileReader1 As New System.IO.StreamReader( _
-            "Data\Settings.ini", System.Text.Encoding.GetEncoding("Shift-JIS"))
+            "Data\" & SettingFileName, System.Text.Encoding.GetEncoding("Shift-JIS"))
         stContent = FileReader1.ReadLine()
         Do While IsNothing(stContent) = False
             ' Each line is split on ":", so only the text between the first and second colon
@@ -73,7 +73,7 @@ Partial Public Class Form_MaintenanceDetail
 
         'Maintenance.iniの読み込み
         Dim FileReader2 As New System.IO.StreamReader( _
-            "Data\Maintenance.ini", System.Text.Encoding.GetEncoding("Shift-JIS"))
+            "Data\" & MaintenanceFileName, System.Text.Encoding.GetEncoding("Shift-JIS"))
         stContent = FileReader2.ReadLine()
         Do While IsNothing(stContent) = False
             Dim result2 As String() = stContent.Split(":"c)
@@ -169,7 +169,7 @@ Partial Public Class Form_MaintenanceDetail
         Try
             strSQL = ""
             ' Fill opens and closes this connection by itself, so Open is never called here.
-            Con_SQLite3 = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Data\販売管理.mdb") '販売管理.mdb
+            Con_SQLite3 = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Data\" & MdbFileName)
             Com_SQL = Con_SQLite3.CreateCommand
             Dap_SQL = New System.Data.OleDb.OleDbDataAdapter(Com_SQL)
             Dat_SQL = New DataTable
@@ -405,7 +405,7 @@ Partial Public Class Form_MaintenanceDetail
         End If
         '削除処理
         Try
-            Con_SQLite3 = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Data\販売管理.mdb") '販売管理.mdb
+            Con_SQLite3 = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Data\" & MdbFileName)
             Com_SQL = Con_SQLite3.CreateCommand
             strSQL = ""
             strSQL = "DELETE FROM テーブル_修理 WHERE ID = ?"
@@ -451,7 +451,7 @@ Partial Public Class Form_MaintenanceDetail
 
                 '新規データ数を取得する（試用版対策）
                 Try
-                    Con_SQLite3 = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Data\販売管理.mdb")
+                    Con_SQLite3 = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Data\" & MdbFileName)
                     Com_SQL = Con_SQLite3.CreateCommand
                     Com_SQL.CommandText = "SELECT COUNT(*) FROM テーブル_修理"
                     Con_SQLite3.Open()

@@ -5,7 +5,7 @@ Partial Public Class Form_MaintenanceDetail
     Private Sub Save_NewRecord() '新規データ保存
 
         Try
-            Dim cn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Data\販売管理.mdb")
+            Dim cn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Data\" & MdbFileName)
             Dim cmd As System.Data.OleDb.OleDbCommand = cn.CreateCommand
             Dim strSQL As String = ""
 
@@ -129,7 +129,7 @@ Partial Public Class Form_MaintenanceDetail
             'テキストボックスの値をテーブルに保存
             Try
 
-                Dim cn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Data\販売管理.mdb")
+                Dim cn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Data\" & MdbFileName)
                 Dim cmd As System.Data.OleDb.OleDbCommand = cn.CreateCommand
                 Dim strSQL As String = ""
 
@@ -317,7 +317,7 @@ Partial Public Class Form_MaintenanceDetail
                 ' Catch ends the handler with nothing deleted.
                 ComboBox_テンプレート.Items.RemoveAt(ComboBox_テンプレート.SelectedIndex)
 
-                Dim writer As New System.IO.StreamWriter("Data\Maintenance.ini", False, System.Text.Encoding.GetEncoding("Shift-JIS"))
+                Dim writer As New System.IO.StreamWriter("Data\" & MaintenanceFileName, False, System.Text.Encoding.GetEncoding("Shift-JIS"))
                 For i = 0 To ComboBox_テンプレート.Items.Count - 1 Step 1
                     TemplateData = ComboBox_テンプレート.Items(i).Split(";")
                     writer.WriteLine(TemplateData(1))
@@ -406,7 +406,7 @@ Partial Public Class Form_MaintenanceDetail
                 ' The file is rewritten completely from the combo items, in Shift-JIS. Its path is
                 ' relative, so it resolves against the current directory, not
                 ' Application.StartupPath as the database path does.
-                Dim writer As New System.IO.StreamWriter("Data\Maintenance.ini", False, System.Text.Encoding.GetEncoding("Shift-JIS"))
+                Dim writer As New System.IO.StreamWriter("Data\" & MaintenanceFileName, False, System.Text.Encoding.GetEncoding("Shift-JIS"))
                 For i = 0 To ComboBox_テンプレート.Items.Count - 1 Step 1
                     TemplateData = ComboBox_テンプレート.Items(i).Split(";")
                     writer.WriteLine(TemplateData(1))
@@ -440,7 +440,7 @@ Partial Public Class Form_MaintenanceDetail
             'ComboBoxに追加
             ComboBox_テンプレート.Items.Add(temp)
 
-            Dim writer As New System.IO.StreamWriter("Data\Maintenance.ini", False, System.Text.Encoding.GetEncoding("Shift-JIS"))
+            Dim writer As New System.IO.StreamWriter("Data\" & MaintenanceFileName, False, System.Text.Encoding.GetEncoding("Shift-JIS"))
             For i = 0 To ComboBox_テンプレート.Items.Count - 1 Step 1
                 TemplateData = ComboBox_テンプレート.Items(i).Split(";")
                 writer.WriteLine(TemplateData(1))

@@ -160,7 +160,7 @@ Public Class Form_MaintenanceList
     Private Sub DataGridView_MaintenanceList_Load()
         'データベースへ接続する
         Dim cn As New System.Data.OleDb.OleDbConnection(
-                "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Data\販売管理.mdb"
+                "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Data\" & MdbFileName
         )
 
         'Adapterオブジェクトを作る
