@@ -567,12 +567,11 @@ Public Class Form_Main
         Else
             html = My.Resources.雛形_注文書
         End If
-        Dim keyword_本体 As String = "#車名#"
 
         ' Every placeholder is wrapped in # on both sides, so one token cannot match inside a
         ' longer one such as #税抜合計#. A token in the template that is not listed here stays in the
         ' saved page as it is.
-        html = html.Replace(keyword_本体, "")                            '車名
+        html = html.Replace("#車名#", "")                            '車名
         html = html.Replace("#色#", "")                                 '色
         html = html.Replace("#年式#", "")                                 '年式
         html = html.Replace("#型式#", "")                                '型式
@@ -671,10 +670,10 @@ Public Class Form_Main
 
 
             Dim ObjXls As Object
-            Dim ObjCls As Object
+            Dim ObjBook As Object
             Dim WSht As Object
             ObjXls = Nothing
-            ObjCls = Nothing
+            ObjBook = Nothing
             WSht = Nothing
             ObjXls = CreateObject("Excel.Application")
 
@@ -686,10 +685,10 @@ Public Class Form_Main
 
             ' Workbooks.Add opens a new unsaved workbook based on the file. The temporary file can
             ' therefore be deleted on the next line, and SaveAs never touches it.
-            ObjCls = ObjXls.Workbooks.Add(xlsTempName)
+            ObjBook = ObjXls.Workbooks.Add(xlsTempName)
             System.IO.File.Delete(xlsTempName)
 
-            WSht = ObjCls.Worksheets(1)
+            WSht = ObjBook.Worksheets(1)
 
 
             ' Cells(row, column) are fixed to the layout of the embedded template: B3 is the tax
@@ -722,19 +721,19 @@ Public Class Form_Main
                 sfDlg.CheckPathExists = True
 
                 If sfDlg.ShowDialog() = DialogResult.OK Then
-                    ObjCls.SaveAs(sfDlg.FileName)
+                    ObjBook.SaveAs(sfDlg.FileName)
                     ' Close(False) discards the workbook without a prompt, and Quit ends the Excel
                     ' instance. Every branch below repeats the pair so no Excel process is left
                     ' running.
-                    ObjCls.Close(False)
+                    ObjBook.Close(False)
                     ObjXls.Quit()
                 Else
-                    ObjCls.Close(False)
+                    ObjBook.Close(False)
                     ObjXls.Quit()
                 End If
 
             Catch ex As Exception
-                ObjCls.Close(False)
+                ObjBook.Close(False)
                 ObjXls.Quit()
                 MsgBox("ファイルを保存できませんでした。")
 
@@ -757,10 +756,10 @@ Public Class Form_Main
         Try
 
             Dim ObjXls As Object
-            Dim ObjCls As Object
+            Dim ObjBook As Object
             Dim WSht As Object
             ObjXls = Nothing
-            ObjCls = Nothing
+            ObjBook = Nothing
             WSht = Nothing
             ObjXls = CreateObject("Excel.Application")
 
@@ -768,9 +767,9 @@ Public Class Form_Main
             xlsTempName = Path.GetTempFileName()
             System.IO.File.WriteAllBytes(xlsTempName, My.Resources.雛形_注文書EXCEL)
 
-            ObjCls = ObjXls.Workbooks.Add(xlsTempName)
+            ObjBook = ObjXls.Workbooks.Add(xlsTempName)
             System.IO.File.Delete(xlsTempName)
-            WSht = ObjCls.Worksheets(1)
+            WSht = ObjBook.Worksheets(1)
 
             ' On the order sheet the shop details sit in B5, B6 and B8, the tax rate in B10 and
             ' the fees in B15 to B22. These cells differ from the quote sheet.
@@ -800,16 +799,16 @@ Public Class Form_Main
                 sfDlg.CheckPathExists = True
 
                 If sfDlg.ShowDialog() = DialogResult.OK Then
-                    ObjCls.SaveAs(sfDlg.FileName)
-                    ObjCls.Close(False)
+                    ObjBook.SaveAs(sfDlg.FileName)
+                    ObjBook.Close(False)
                     ObjXls.Quit()
                 Else
-                    ObjCls.Close(False)
+                    ObjBook.Close(False)
                     ObjXls.Quit()
                 End If
 
             Catch ex As Exception
-                ObjCls.Close(False)
+                ObjBook.Close(False)
                 ObjXls.Quit()
                 MsgBox("ファイルを保存できませんでした。")
 
@@ -940,16 +939,16 @@ Public Class Form_Main
         Try
 
             Dim ObjXls As Object
-            Dim ObjCls As Object
+            Dim ObjBook As Object
             Dim WSht As Object
             ObjXls = Nothing
-            ObjCls = Nothing
+            ObjBook = Nothing
             WSht = Nothing
             ObjXls = CreateObject("Excel.Application")
 
-            Dim title1 As String = ""
+            Dim TaxRate As String = ""
 
-            ' The tax rate is read from Settings.ini again here into title1 and written to A10.
+            ' The tax rate is read from Settings.ini again here into TaxRate and written to A10.
             ' This sheet does not use Str_TaxRate.
             Dim _file As System.IO.StreamReader = New System.IO.StreamReader("Data\" & SettingFileName, System.Text.Encoding.GetEncoding("Shift-JIS"))
             Dim _ln As String = _file.ReadLine()
@@ -958,7 +957,7 @@ Public Class Form_Main
                 _str = _ln.Split(":")
                 Select Case _str(0)
                     Case "TaxRate"
-                        title1 = _str(1)
+                        TaxRate = _str(1)
                 End Select
                 _ln = _file.ReadLine()
             Loop
@@ -968,15 +967,15 @@ Public Class Form_Main
             xlsTempName = Path.GetTempFileName()
             System.IO.File.WriteAllBytes(xlsTempName, My.Resources.雛形_請求書EXCEL)
 
-            ObjCls = ObjXls.Workbooks.Add(xlsTempName)
+            ObjBook = ObjXls.Workbooks.Add(xlsTempName)
             System.IO.File.Delete(xlsTempName)
-            WSht = ObjCls.Worksheets(1)
+            WSht = ObjBook.Worksheets(1)
             ' On the invoice sheet D2 to D5 hold the shop name, address, TEL and FAX.
             WSht.Cells(2, 4) = CorpName
             WSht.Cells(3, 4) = CorpAddress
             WSht.Cells(4, 4) = " TEL：" & CorpTEL
             WSht.Cells(5, 4) = " FAX：" & CorpFAX
-            WSht.Cells(10, 1) = title1
+            WSht.Cells(10, 1) = TaxRate
 
             Try
                 Dim sfDlg As New SaveFileDialog()
@@ -991,16 +990,16 @@ Public Class Form_Main
                 sfDlg.CheckPathExists = True
 
                 If sfDlg.ShowDialog() = DialogResult.OK Then
-                    ObjCls.SaveAs(sfDlg.FileName)
-                    ObjCls.Close(False)
+                    ObjBook.SaveAs(sfDlg.FileName)
+                    ObjBook.Close(False)
                     ObjXls.Quit()
                 Else
-                    ObjCls.Close(False)
+                    ObjBook.Close(False)
                     ObjXls.Quit()
                 End If
 
             Catch ex As Exception
-                ObjCls.Close(False)
+                ObjBook.Close(False)
                 ObjXls.Quit()
                 MsgBox("ファイルを保存できませんでした。")
 
