@@ -351,15 +351,15 @@ Public Class Form_CarList
     ''' </summary>
     Private Sub DataGridView_CarList_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView_CarList.CellContentClick
         Dim dgv As DataGridView = CType(sender, DataGridView)
-        If dgv.Columns(e.ColumnIndex).Name = "Button0" And e.RowIndex.ToString >= 0 Then
+        If dgv.Columns(e.ColumnIndex).Name = "Button0" And e.RowIndex >= 0 Then
             ' Column 1 holds the table ID, which is passed to the detail form together with the
             ' row index.
             Dim id As Integer = DataGridView_CarList.Item(1, e.RowIndex).Value
-            Dim rowId As String = e.RowIndex
+            Dim rowNo As String = e.RowIndex
             Dim carDetail As New Form_CarDetail
             '別ウィンドウを起動
             carDetail.ShowInTaskbar = False
-            carDetail.ShowDialog(Me, id, rowId)
+            carDetail.ShowDialog(Me, id, rowNo)
         End If
     End Sub
 
@@ -599,17 +599,17 @@ Public Class Form_CarList
         ' not registered, CreateObject throws and the outer catch reports it; an Excel that has
         ' started is closed there.
         Dim excelApp = Nothing
-        Dim excelBooks = Nothing
+        Dim excelBook = Nothing
         Try
-            Dim excelSheets = Nothing
-            Dim excelSheet1 = Nothing
-            Dim excelSheet2 = Nothing
+            Dim excelSheet = Nothing
+            Dim reportSheet = Nothing
+            Dim ledgerSheet = Nothing
 
             excelApp = CreateObject("Excel.Application")
 
             'For複数ワークシート用
             Dim idx As Integer
-            Dim col As Integer
+            Dim row As Integer
             ' The totals are Long, so a long list of cars cannot overflow them. A car with no
             ' amount (Null) adds 0.
             Dim sum_price1 As Long = 0
@@ -632,14 +632,14 @@ Public Class Form_CarList
             Dim newFilePath As String = System.IO.Path.GetTempFileName()
             System.IO.File.WriteAllBytes(newFilePath, My.Resources.雛形_レポートEXCEL)
 
-            excelBooks = excelApp.Workbooks.Add(newFilePath)
+            excelBook = excelApp.Workbooks.Add(newFilePath)
             System.IO.File.Delete(newFilePath)
 
             ' The template holds three sheets: 1 is the output, 2 is the report block and 3 is the
             ' ledger block. Both block sheets are deleted before saving.
-            excelSheets = excelBooks.Worksheets(1)
-            excelSheet1 = excelBooks.Worksheets(2)
-            excelSheet2 = excelBooks.Worksheets(3)
+            excelSheet = excelBook.Worksheets(1)
+            reportSheet = excelBook.Worksheets(2)
+            ledgerSheet = excelBook.Worksheets(3)
 
             For idx = 0 To DataGridView_CarList.Rows.Count - 1
                 '10台ごとに雛形をコピー
@@ -647,51 +647,51 @@ Public Class Form_CarList
                     ' Every 10 vehicles a fresh 44-row block is pasted: 4 header rows plus 10
                     ' vehicles of 4 rows each. Block n starts at row n*44+1. The division idx / 10
                     ' is exact here because this only runs when idx is a multiple of 10.
-                    excelSheet1.Rows("1:44").Copy(excelSheets.Cells((idx / 10) * 44 + 1, 1))
+                    reportSheet.Rows("1:44").Copy(excelSheet.Cells((idx / 10) * 44 + 1, 1))
                 End If
-                ' This is the first sheet row of each vehicle's four-row slot. Each 10-vehicle
+                ' This is the row just above each vehicle's four-row slot. Each 10-vehicle
                 ' block adds 4 header rows on top of 4 rows per vehicle. For example, idx 0 gives
                 ' 4 (rows 5 to 8), idx 9 gives 40 (rows 41 to 44), and idx 10 gives 48 (rows 49 to
                 ' 52), which is just past the second block's header rows 45 to 48.
-                col = CInt((idx + 1) * 4 + Fix(idx / 10) * 4)
+                row = CInt((idx + 1) * 4 + Fix(idx / 10) * 4)
 
                 ' Each vehicle fills four rows at fixed template columns. Moving a cell in the
                 ' template means changing these numbers to match.
-                excelSheets.Cells(col + 1, 1).Value = DataGridView_CarList.Item(1, idx).Value
-                excelSheets.Cells(col + 1, 2).Value = DataGridView_CarList.Item(4, idx).Value
-                excelSheets.Cells(col + 1, 5).Value = DataGridView_CarList.Item(5, idx).Value
-                excelSheets.Cells(col + 1, 6).Value = DataGridView_CarList.Item(17, idx).Value
-                excelSheets.Cells(col + 1, 7).Value = DataGridView_CarList.Item(18, idx).Value
-                excelSheets.Cells(col + 1, 8).Value = DataGridView_CarList.Item(19, idx).Value
+                excelSheet.Cells(row + 1, 1).Value = DataGridView_CarList.Item(1, idx).Value
+                excelSheet.Cells(row + 1, 2).Value = DataGridView_CarList.Item(4, idx).Value
+                excelSheet.Cells(row + 1, 5).Value = DataGridView_CarList.Item(5, idx).Value
+                excelSheet.Cells(row + 1, 6).Value = DataGridView_CarList.Item(17, idx).Value
+                excelSheet.Cells(row + 1, 7).Value = DataGridView_CarList.Item(18, idx).Value
+                excelSheet.Cells(row + 1, 8).Value = DataGridView_CarList.Item(19, idx).Value
 
-                excelSheets.Cells(col + 1, 9).Value = DataGridView_CarList.Item(3, idx).Value
-                excelSheets.Cells(col + 1, 10).Value = DataGridView_CarList.Item(12, idx).Value
-                excelSheets.Cells(col + 1, 11).Value = DataGridView_CarList.Item(23, idx).Value
+                excelSheet.Cells(row + 1, 9).Value = DataGridView_CarList.Item(3, idx).Value
+                excelSheet.Cells(row + 1, 10).Value = DataGridView_CarList.Item(12, idx).Value
+                excelSheet.Cells(row + 1, 11).Value = DataGridView_CarList.Item(23, idx).Value
 
-                excelSheets.Cells(col + 2, 2).Value = DataGridView_CarList.Item(7, idx).Value
-                excelSheets.Cells(col + 2, 3).Value = DataGridView_CarList.Item(6, idx).Value
-                excelSheets.Cells(col + 2, 5).Value = DataGridView_CarList.Item(20, idx).Value
-                excelSheets.Cells(col + 2, 10).Value = DataGridView_CarList.Item(21, idx).Value
-                excelSheets.Cells(col + 2, 11).Value = DataGridView_CarList.Item(24, idx).Value & "／" & DataGridView_CarList.Item(25, idx).Value
+                excelSheet.Cells(row + 2, 2).Value = DataGridView_CarList.Item(7, idx).Value
+                excelSheet.Cells(row + 2, 3).Value = DataGridView_CarList.Item(6, idx).Value
+                excelSheet.Cells(row + 2, 5).Value = DataGridView_CarList.Item(20, idx).Value
+                excelSheet.Cells(row + 2, 10).Value = DataGridView_CarList.Item(21, idx).Value
+                excelSheet.Cells(row + 2, 11).Value = DataGridView_CarList.Item(24, idx).Value & "／" & DataGridView_CarList.Item(25, idx).Value
 
-                excelSheets.Cells(col + 3, 2).Value = DataGridView_CarList.Item(14, idx).Value
+                excelSheet.Cells(row + 3, 2).Value = DataGridView_CarList.Item(14, idx).Value
                 sum_price1 += Val("" & DataGridView_CarList.Item(14, idx).Value)
-                excelSheets.Cells(col + 3, 5).Value = DataGridView_CarList.Item(15, idx).Value
+                excelSheet.Cells(row + 3, 5).Value = DataGridView_CarList.Item(15, idx).Value
                 sum_price2 += Val("" & DataGridView_CarList.Item(15, idx).Value)
-                excelSheets.Cells(col + 3, 9).Value = DataGridView_CarList.Item(8, idx).Value
-                excelSheets.Cells(col + 3, 10).Value = DataGridView_CarList.Item(9, idx).Value
-                excelSheets.Cells(col + 3, 11).Value = DataGridView_CarList.Item(26, idx).Value
+                excelSheet.Cells(row + 3, 9).Value = DataGridView_CarList.Item(8, idx).Value
+                excelSheet.Cells(row + 3, 10).Value = DataGridView_CarList.Item(9, idx).Value
+                excelSheet.Cells(row + 3, 11).Value = DataGridView_CarList.Item(26, idx).Value
 
-                excelSheets.Cells(col + 4, 2).Value = DataGridView_CarList.Item(16, idx).Value
+                excelSheet.Cells(row + 4, 2).Value = DataGridView_CarList.Item(16, idx).Value
                 sum_price3 += Val("" & DataGridView_CarList.Item(16, idx).Value)
-                excelSheets.Cells(col + 4, 10).Value = DataGridView_CarList.Item(22, idx).Value
-                excelSheets.Cells(col + 4, 11).Value = DataGridView_CarList.Item(27, idx).Value & "／" & DataGridView_CarList.Item(28, idx).Value
+                excelSheet.Cells(row + 4, 10).Value = DataGridView_CarList.Item(22, idx).Value
+                excelSheet.Cells(row + 4, 11).Value = DataGridView_CarList.Item(27, idx).Value & "／" & DataGridView_CarList.Item(28, idx).Value
 
                 ProgressBar.Value = idx
             Next
 
             'フッターに件数を表示
-            excelSheets.PageSetup.LeftFooter = "合計台数：" & DataGridView_CarList.Rows.Count & _
+            excelSheet.PageSetup.LeftFooter = "合計台数：" & DataGridView_CarList.Rows.Count & _
                     ",　仕入車体価格計(消費税込)：" & sum_price1 & _
                     ",　売上車体価格計(消費税込)：" & sum_price2 & _
                     ",　粗利計：" & sum_price3
@@ -701,8 +701,8 @@ Public Class Form_CarList
             ' overwrites without asking, since the save dialog has already confirmed the
             ' overwrite.
             excelApp.Application.DisplayAlerts = False
-            excelSheet1.Delete()
-            excelSheet2.Delete()
+            reportSheet.Delete()
+            ledgerSheet.Delete()
 
             Try
                 ' ダイアログボックスの作成
@@ -718,21 +718,21 @@ Public Class Form_CarList
                 newFile.CheckPathExists = True
                 If newFile.ShowDialog() = DialogResult.OK Then
                     ' OKボタンがクリックされたとき
-                    excelBooks.SaveAs(newFile.FileName)
+                    excelBook.SaveAs(newFile.FileName)
                     ' Close(False) drops the workbook without a save prompt. Quit has to run on
                     ' every path, or the hidden Excel process stays open.
-                    excelBooks.Close(False)
+                    excelBook.Close(False)
                     excelApp.Quit()
                     TextBox_Mesage.Text = newFile.FileName & "としてファイルを保存しました。" & "計" & DataGridView_CarList.Rows.Count & "台"
                 Else
                     'キャンセルされる
-                    excelBooks.Close(False)
+                    excelBook.Close(False)
                     excelApp.Quit()
                     TextBox_Mesage.Text = "ファイルの保存を中止しました。"
                 End If
             Catch ex As Exception
                 ' A failed save also closes the workbook and quits Excel.
-                excelBooks.Close(False)
+                excelBook.Close(False)
                 excelApp.Quit()
                 MsgBox("ファイルを保存できませんでした。")
                 TextBox_Mesage.Text = "ファイルを保存できませんでした。"
@@ -741,7 +741,7 @@ Public Class Form_CarList
             MsgBox("Microsoft Excelがインストールされていないため機能しません。")
             TextBox_Mesage.Text = "Microsoft Excelがインストールされていないため機能しません。"
         Catch ex As Exception
-            If excelBooks IsNot Nothing Then excelBooks.Close(False)
+            If excelBook IsNot Nothing Then excelBook.Close(False)
             excelApp.Quit()
             MsgBox("ファイルを保存できませんでした。")
             TextBox_Mesage.Text = "ファイルを保存できませんでした。"
@@ -755,10 +755,10 @@ Public Class Form_CarList
     Private Sub 古物台帳出力_EXCEL()
         Try
             Dim excelApp = Nothing
-            Dim excelBooks = Nothing
-            Dim excelSheets = Nothing
-            Dim excelSheet1 = Nothing
-            Dim excelSheet2 = Nothing
+            Dim excelBook = Nothing
+            Dim excelSheet = Nothing
+            Dim reportSheet = Nothing
+            Dim ledgerSheet = Nothing
 
             excelApp = CreateObject("Excel.Application")
 
@@ -771,58 +771,58 @@ Public Class Form_CarList
             Dim newFilePath As String = System.IO.Path.GetTempFileName()
             System.IO.File.WriteAllBytes(newFilePath, My.Resources.雛形_レポートEXCEL)
 
-            excelBooks = excelApp.Workbooks.Add(newFilePath)
+            excelBook = excelApp.Workbooks.Add(newFilePath)
             System.IO.File.Delete(newFilePath)
 
-            excelSheets = excelBooks.Worksheets(1)
-            excelSheet1 = excelBooks.Worksheets(2)
-            excelSheet2 = excelBooks.Worksheets(3)
+            excelSheet = excelBook.Worksheets(1)
+            reportSheet = excelBook.Worksheets(2)
+            ledgerSheet = excelBook.Worksheets(3)
 
             'For複数ワークシート用
             Dim idx As Integer
-            Dim col As Integer
+            Dim row As Integer
             For idx = 0 To DataGridView_CarList.Rows.Count - 1
                 '10台ごとに雛形をコピー
                 If idx Mod 10 = 0 Then
                     ' The ledger copies only A1:K44 from the third sheet, but it uses the same
                     ' 44-row block spacing as the report.
-                    excelSheet2.Range("A1:K44").Copy(excelSheets.Cells((idx / 10) * 44 + 1, 1))
+                    ledgerSheet.Range("A1:K44").Copy(excelSheet.Cells((idx / 10) * 44 + 1, 1))
                 End If
-                col = CInt((idx + 1) * 4 + Fix(idx / 10) * 4)
+                row = CInt((idx + 1) * 4 + Fix(idx / 10) * 4)
 
                 ' The ledger writes the same cells as the report, except that mileage and grade
                 ' (columns 6 and 7) and the whole price row are left empty.
-                excelSheets.Cells(col + 1, 1).Value = DataGridView_CarList.Item(1, idx).Value
-                excelSheets.Cells(col + 1, 2).Value = DataGridView_CarList.Item(4, idx).Value
-                excelSheets.Cells(col + 1, 5).Value = DataGridView_CarList.Item(5, idx).Value
+                excelSheet.Cells(row + 1, 1).Value = DataGridView_CarList.Item(1, idx).Value
+                excelSheet.Cells(row + 1, 2).Value = DataGridView_CarList.Item(4, idx).Value
+                excelSheet.Cells(row + 1, 5).Value = DataGridView_CarList.Item(5, idx).Value
 
-                excelSheets.Cells(col + 1, 8).Value = DataGridView_CarList.Item(19, idx).Value
-                excelSheets.Cells(col + 1, 9).Value = DataGridView_CarList.Item(3, idx).Value
-                excelSheets.Cells(col + 1, 10).Value = DataGridView_CarList.Item(12, idx).Value
-                excelSheets.Cells(col + 1, 11).Value = DataGridView_CarList.Item(23, idx).Value
+                excelSheet.Cells(row + 1, 8).Value = DataGridView_CarList.Item(19, idx).Value
+                excelSheet.Cells(row + 1, 9).Value = DataGridView_CarList.Item(3, idx).Value
+                excelSheet.Cells(row + 1, 10).Value = DataGridView_CarList.Item(12, idx).Value
+                excelSheet.Cells(row + 1, 11).Value = DataGridView_CarList.Item(23, idx).Value
 
-                excelSheets.Cells(col + 2, 2).Value = DataGridView_CarList.Item(7, idx).Value
-                excelSheets.Cells(col + 2, 3).Value = DataGridView_CarList.Item(6, idx).Value
-                excelSheets.Cells(col + 2, 5).Value = DataGridView_CarList.Item(20, idx).Value
-                excelSheets.Cells(col + 2, 10).Value = DataGridView_CarList.Item(21, idx).Value
-                excelSheets.Cells(col + 2, 11).Value = DataGridView_CarList.Item(24, idx).Value & "／" & DataGridView_CarList.Item(25, idx).Value
+                excelSheet.Cells(row + 2, 2).Value = DataGridView_CarList.Item(7, idx).Value
+                excelSheet.Cells(row + 2, 3).Value = DataGridView_CarList.Item(6, idx).Value
+                excelSheet.Cells(row + 2, 5).Value = DataGridView_CarList.Item(20, idx).Value
+                excelSheet.Cells(row + 2, 10).Value = DataGridView_CarList.Item(21, idx).Value
+                excelSheet.Cells(row + 2, 11).Value = DataGridView_CarList.Item(24, idx).Value & "／" & DataGridView_CarList.Item(25, idx).Value
 
-                excelSheets.Cells(col + 3, 9).Value = DataGridView_CarList.Item(8, idx).Value
-                excelSheets.Cells(col + 3, 10).Value = DataGridView_CarList.Item(9, idx).Value
-                excelSheets.Cells(col + 3, 11).Value = DataGridView_CarList.Item(26, idx).Value
+                excelSheet.Cells(row + 3, 9).Value = DataGridView_CarList.Item(8, idx).Value
+                excelSheet.Cells(row + 3, 10).Value = DataGridView_CarList.Item(9, idx).Value
+                excelSheet.Cells(row + 3, 11).Value = DataGridView_CarList.Item(26, idx).Value
 
-                excelSheets.Cells(col + 4, 10).Value = DataGridView_CarList.Item(22, idx).Value
-                excelSheets.Cells(col + 4, 11).Value = DataGridView_CarList.Item(27, idx).Value & "／" & DataGridView_CarList.Item(28, idx).Value
+                excelSheet.Cells(row + 4, 10).Value = DataGridView_CarList.Item(22, idx).Value
+                excelSheet.Cells(row + 4, 11).Value = DataGridView_CarList.Item(27, idx).Value & "／" & DataGridView_CarList.Item(28, idx).Value
 
                 ProgressBar.Value = idx
             Next
 
             'フッターに件数を表示
-            excelSheets.PageSetup.LeftFooter = "合計台数：" & DataGridView_CarList.Rows.Count
+            excelSheet.PageSetup.LeftFooter = "合計台数：" & DataGridView_CarList.Rows.Count
 
             excelApp.Application.DisplayAlerts = False
-            excelSheet1.Delete()
-            excelSheet2.Delete()
+            reportSheet.Delete()
+            ledgerSheet.Delete()
 
             Try
                 ' ダイアログボックスの作成
@@ -836,18 +836,18 @@ Public Class Form_CarList
                 newFile.CheckPathExists = True
                 If newFile.ShowDialog() = DialogResult.OK Then
                     ' OKボタンがクリックされたとき
-                    excelBooks.SaveAs(newFile.FileName)
-                    excelBooks.Close(False)
+                    excelBook.SaveAs(newFile.FileName)
+                    excelBook.Close(False)
                     excelApp.Quit()
                     TextBox_Mesage.Text = newFile.FileName & "としてファイルを保存しました。" & "計" & DataGridView_CarList.Rows.Count & "台"
                 Else
                     'キャンセルされる
-                    excelBooks.Close(False)
+                    excelBook.Close(False)
                     excelApp.Quit()
                     TextBox_Mesage.Text = "ファイルの保存を中止しました。"
                 End If
             Catch ex As Exception
-                excelBooks.Close(False)
+                excelBook.Close(False)
                 excelApp.Quit()
                 MsgBox("ファイルを保存できませんでした。")
                 TextBox_Mesage.Text = "ファイルを保存できませんでした。"
