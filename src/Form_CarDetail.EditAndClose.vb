@@ -307,7 +307,7 @@ Partial Public Class Form_CarDetail
             Exit Sub
         End If
 
-        'もし新規ボタンを使用して新規顧客として入力を開始している場合は、
+        'もし新規ボタンを使用して新規車両データとして入力を開始している場合は、
         If TextBox_ID.Text = "New" Then
             ' Only a close started by the user is confirmed. Other reasons, such as the owner or
             ' the application closing, discard the new data without asking.
@@ -361,17 +361,17 @@ Partial Public Class Form_CarDetail
     ''' box (a customer from the list, a picker's amount, クリア), and a box that was only visited
     ''' marks the row Modified. The repair screen ends its edits here too.
     ''' </summary>
-    Friend Shared Sub EndEdit(Bm As BindingManagerBase, Car As DataRow)
+    Friend Shared Sub EndEdit(Bm As BindingManagerBase, Row As DataRow)
         Bm.EndCurrentEdit()
         Dim changed As Boolean = False
         For Each b As Binding In Bm.Bindings
             Dim field As String = b.BindingMemberInfo.BindingField
-            If b.Control.Text <> String.Format("{0:" & b.FormatString & "}", Car(field, DataRowVersion.Original)) Then
-                Car(field) = If(b.Control.Text = "", CObj(DBNull.Value), b.Control.Text)
+            If b.Control.Text <> String.Format("{0:" & b.FormatString & "}", Row(field, DataRowVersion.Original)) Then
+                Row(field) = If(b.Control.Text = "", CObj(DBNull.Value), b.Control.Text)
                 changed = True
             End If
         Next
-        If Not changed Then Car.RejectChanges()
+        If Not changed Then Row.RejectChanges()
     End Sub
 
     Private Sub Button_Delete_Click(sender As Object, e As System.EventArgs) Handles Button_削除.Click

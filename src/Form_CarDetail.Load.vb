@@ -8,16 +8,14 @@ Partial Public Class Form_CarDetail
         ' that encoding for Japanese names to come through intact.
         Dim sr As StreamReader = New StreamReader("Data\" & SettingFileName, System.Text.Encoding.GetEncoding("Shift-JIS"))
         Dim inA As String
-        Dim inBuf As String
         inA = sr.ReadLine
         Do Until IsNothing(inA)
             '項目：値の場合、:を区切りとして配列(分離)に代入
-            inBuf = inA
             Dim inSplit() As String
             ' Only the text between the first and second colon is kept, so a value that contains a
             ' colon is cut short. A recognised key with no colon after it leaves no second
             ' element, and reading it throws.
-            inSplit = inBuf.Split(":")
+            inSplit = inA.Split(":")
             ' Keys match exactly and are case-sensitive, with no trimming. Blank lines and unknown
             ' keys fall through untouched. If a key repeats, the last value wins.
             Select Case inSplit(0)

@@ -37,7 +37,7 @@ Partial Public Class Form_CarDetail
         ' resolve only at run time and need Option Strict Off.
         Dim objWorkbook As Object           ' Book
         Dim objExcel As Object              ' アプリケーション
-        Dim objWorksheets_1 As Object       ' Sheet
+        Dim objWorksheet As Object       ' Sheet
         Dim SourcePath As String
         Dim Dsp_GetPath As SaveFileDialog   '   名前を付けて保存ダイアログ
 
@@ -46,7 +46,7 @@ Partial Public Class Form_CarDetail
         Try
             objExcel = Nothing
             objWorkbook = Nothing
-            objWorksheets_1 = Nothing
+            objWorksheet = Nothing
 
             'ExcelOBJの生成
             objExcel = CreateObject("Excel.Application")
@@ -65,64 +65,64 @@ Partial Public Class Form_CarDetail
             System.IO.File.Delete(SourcePath)
 
             ' シートを定義
-            objWorksheets_1 = objWorkbook.Worksheets(1)
+            objWorksheet = objWorkbook.Worksheets(1)
 
             ' 宛先欄
-            objWorksheets_1.Cells(5, 2) = "〒" & Form_Main.CorpZipCode & " " & Form_Main.CorpAddress
+            objWorksheet.Cells(5, 2) = "〒" & Form_Main.CorpZipCode & " " & Form_Main.CorpAddress
             ' Cells is (row, column) and 1-based, so Cells(6, 2) is B6 and Cells(15, 4) is D15.
             ' These positions must match the embedded template's layout.
-            objWorksheets_1.Cells(6, 2) = Form_Main.CorpName
-            objWorksheets_1.Cells(8, 2) = "TEL：" & Form_Main.CorpTEL & "／FAX：" & Form_Main.CorpFAX
+            objWorksheet.Cells(6, 2) = Form_Main.CorpName
+            objWorksheet.Cells(8, 2) = "TEL：" & Form_Main.CorpTEL & "／FAX：" & Form_Main.CorpFAX
 
             ' 車両ヘッダー
-            objWorksheets_1.Cells(3, 8) = TextBox_車名.Text
-            objWorksheets_1.Cells(3, 9) = TextBox_色.Text
-            objWorksheets_1.Cells(3, 10) = TextBox_年式.Text
-            objWorksheets_1.Cells(3, 11) = TextBox_型式.Text
+            objWorksheet.Cells(3, 8) = TextBox_車名.Text
+            objWorksheet.Cells(3, 9) = TextBox_色.Text
+            objWorksheet.Cells(3, 10) = TextBox_年式.Text
+            objWorksheet.Cells(3, 11) = TextBox_型式.Text
             ' Cells(6, 8) is H6 and Cells(9, 9) is I9.
-            objWorksheets_1.Cells(6, 8) = TextBox_車体番号.Text
-            objWorksheets_1.Cells(9, 8) = TextBox_売上時走行距離.Text
-            objWorksheets_1.Cells(9, 9) = TextBox_売上時車検期限.Text
+            objWorksheet.Cells(6, 8) = TextBox_車体番号.Text
+            objWorksheet.Cells(9, 8) = TextBox_売上時走行距離.Text
+            objWorksheet.Cells(9, 9) = TextBox_売上時車検期限.Text
 
             ' 消費税率・車両価格
-            objWorksheets_1.Cells(10, 2) = TextBox_売上消費税率.Text
+            objWorksheet.Cells(10, 2) = TextBox_売上消費税率.Text
             ' Prices and fees go in column D, and labels for the extra fee items go in column B of
             ' the same row.
-            objWorksheets_1.Cells(11, 4) = TextBox_売上車体価格.Text
-            objWorksheets_1.Cells(12, 4) = TextBox_オプション価格.Text
+            objWorksheet.Cells(11, 4) = TextBox_売上車体価格.Text
+            objWorksheet.Cells(12, 4) = TextBox_オプション価格.Text
 
             ' 諸費用項目
-            objWorksheets_1.Cells(15, 2) = TextBox_諸費用1項目名.Text
-            objWorksheets_1.Cells(15, 4) = TextBox_諸費用1.Text
-            objWorksheets_1.Cells(16, 2) = TextBox_諸費用2項目名.Text
-            objWorksheets_1.Cells(16, 4) = TextBox_諸費用2.Text
-            objWorksheets_1.Cells(17, 2) = TextBox_諸費用3項目名.Text
-            objWorksheets_1.Cells(17, 4) = TextBox_諸費用3.Text
-            objWorksheets_1.Cells(18, 2) = TextBox_諸費用4項目名.Text
-            objWorksheets_1.Cells(18, 4) = TextBox_諸費用4.Text
-            objWorksheets_1.Cells(19, 2) = TextBox_諸費用5項目名.Text
-            objWorksheets_1.Cells(19, 4) = TextBox_諸費用5.Text
-            objWorksheets_1.Cells(20, 2) = TextBox_諸費用6項目名.Text
-            objWorksheets_1.Cells(20, 4) = TextBox_諸費用6.Text
-            objWorksheets_1.Cells(21, 2) = TextBox_諸費用7項目名.Text
-            objWorksheets_1.Cells(21, 4) = TextBox_諸費用7.Text
-            objWorksheets_1.Cells(22, 2) = TextBox_諸費用8項目名.Text
-            objWorksheets_1.Cells(22, 4) = TextBox_諸費用8.Text
+            objWorksheet.Cells(15, 2) = TextBox_諸費用1項目名.Text
+            objWorksheet.Cells(15, 4) = TextBox_諸費用1.Text
+            objWorksheet.Cells(16, 2) = TextBox_諸費用2項目名.Text
+            objWorksheet.Cells(16, 4) = TextBox_諸費用2.Text
+            objWorksheet.Cells(17, 2) = TextBox_諸費用3項目名.Text
+            objWorksheet.Cells(17, 4) = TextBox_諸費用3.Text
+            objWorksheet.Cells(18, 2) = TextBox_諸費用4項目名.Text
+            objWorksheet.Cells(18, 4) = TextBox_諸費用4.Text
+            objWorksheet.Cells(19, 2) = TextBox_諸費用5項目名.Text
+            objWorksheet.Cells(19, 4) = TextBox_諸費用5.Text
+            objWorksheet.Cells(20, 2) = TextBox_諸費用6項目名.Text
+            objWorksheet.Cells(20, 4) = TextBox_諸費用6.Text
+            objWorksheet.Cells(21, 2) = TextBox_諸費用7項目名.Text
+            objWorksheet.Cells(21, 4) = TextBox_諸費用7.Text
+            objWorksheet.Cells(22, 2) = TextBox_諸費用8項目名.Text
+            objWorksheet.Cells(22, 4) = TextBox_諸費用8.Text
 
             ' 法定費用
-            objWorksheets_1.Cells(25, 4) = TextBox_売上自動車税.Text
-            objWorksheets_1.Cells(26, 4) = TextBox_売上重量税.Text
-            objWorksheets_1.Cells(27, 4) = TextBox_売上自賠責保険料.Text
-            objWorksheets_1.Cells(28, 4) = TextBox_売上取得税.Text
-            objWorksheets_1.Cells(29, 4) = TextBox_売上リサイクル税.Text
-            objWorksheets_1.Cells(30, 4) = TextBox_売上検査登録代.Text
-            objWorksheets_1.Cells(31, 4) = TextBox_売上車庫証紙代.Text
-            objWorksheets_1.Cells(32, 4) = TextBox_売上ナンバー代.Text
-            objWorksheets_1.Cells(33, 4) = TextBox_売上他法定費用.Text
+            objWorksheet.Cells(25, 4) = TextBox_売上自動車税.Text
+            objWorksheet.Cells(26, 4) = TextBox_売上重量税.Text
+            objWorksheet.Cells(27, 4) = TextBox_売上自賠責保険料.Text
+            objWorksheet.Cells(28, 4) = TextBox_売上取得税.Text
+            objWorksheet.Cells(29, 4) = TextBox_売上リサイクル税.Text
+            objWorksheet.Cells(30, 4) = TextBox_売上検査登録代.Text
+            objWorksheet.Cells(31, 4) = TextBox_売上車庫証紙代.Text
+            objWorksheet.Cells(32, 4) = TextBox_売上ナンバー代.Text
+            objWorksheet.Cells(33, 4) = TextBox_売上他法定費用.Text
 
             ' 下取り・値引き
-            objWorksheets_1.Cells(38, 4) = TradeInPrice     ' プロシージャの入力を使用する
-            objWorksheets_1.Cells(39, 4) = TextBox_割引.Text
+            objWorksheet.Cells(38, 4) = TradeInPrice     ' プロシージャの入力を使用する
+            objWorksheet.Cells(39, 4) = TextBox_割引.Text
 
             ' The default name keeps at most 30 characters of the car name and 10 of the colour,
             ' with no separator between them. The timestamp goes down to seconds so repeated

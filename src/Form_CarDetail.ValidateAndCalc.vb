@@ -314,19 +314,19 @@ Partial Public Class Form_CarDetail
 
             ' InputBox returns "" on Cancel. The empty check in the Catch lets Cancel close
             ' quietly without an error message.
-            Dim strden As String = InputBox("下取車がある場合は、その下取り価格を入力すると、見積書に反映することができます。", "下取車価格", "0")
+            Dim strTradeIn As String = InputBox("下取車がある場合は、その下取り価格を入力すると、見積書に反映することができます。", "下取車価格", "0")
             Try
                 Dim i As Integer
-                i = Integer.Parse(strden)
+                i = Integer.Parse(strTradeIn)
 
                 ' Zero means no trade-in and is passed through.
                 If i < 0 Then
                     MsgBox("正の数を入力してください。", MsgBoxStyle.Information)
                 Else
-                    出力_HTML("見積書", CInt(strden))
+                    出力_HTML("見積書", CInt(strTradeIn))
                 End If
             Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is OverflowException
-                If Not strden = "" Then
+                If Not strTradeIn = "" Then
                     MsgBox("正の整数を入力してください。カンマは不要です。", MsgBoxStyle.Information)
                 End If
             Catch ex As Exception
@@ -336,18 +336,18 @@ Partial Public Class Form_CarDetail
             End Try
 
         Else
-            Dim strden As String = InputBox("下取車がある場合は、その下取り価格を入力すると、見積書に反映することができます。", "下取車価格", "0")
+            Dim strTradeIn As String = InputBox("下取車がある場合は、その下取り価格を入力すると、見積書に反映することができます。", "下取車価格", "0")
             Try
                 Dim i As Integer
-                i = Integer.Parse(strden)
+                i = Integer.Parse(strTradeIn)
 
                 If i < 0 Then
                     MsgBox("正の数を入力してください。", MsgBoxStyle.Information)
                 Else
-                    見積書出力_EXCEL(CInt(strden))
+                    見積書出力_EXCEL(CInt(strTradeIn))
                 End If
             Catch ex As Exception
-                If Not strden = "" Then
+                If Not strTradeIn = "" Then
                     MsgBox("正の整数を入力してください。カンマは不要です。", MsgBoxStyle.Information)
                 End If
             End Try
@@ -363,19 +363,19 @@ Partial Public Class Form_CarDetail
         ' non-integer input shows a message and creates nothing.
         If Str_HtmlOutput = "1" Then
 
-            Dim strden As String = InputBox("下取車がある場合は、その下取り価格を入力すると、注文書に反映することができます。", "下取車価格", "0")
+            Dim strTradeIn As String = InputBox("下取車がある場合は、その下取り価格を入力すると、注文書に反映することができます。", "下取車価格", "0")
 
             Try
                 Dim i As Integer
-                i = Integer.Parse(strden)
+                i = Integer.Parse(strTradeIn)
 
                 If i < 0 Then
                     MsgBox("正の数を入力してください。", MsgBoxStyle.Information)
                 Else
-                    出力_HTML("注文書", CInt(strden))
+                    出力_HTML("注文書", CInt(strTradeIn))
                 End If
             Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is OverflowException
-                If Not strden = "" Then
+                If Not strTradeIn = "" Then
                     MsgBox("正の整数を入力してください。カンマは不要です。", MsgBoxStyle.Information)
                 End If
             Catch ex As Exception
@@ -385,19 +385,19 @@ Partial Public Class Form_CarDetail
             End Try
 
         Else
-            Dim strden As String = InputBox("下取車がある場合は、その下取り価格を入力すると、注文書に反映することができます。", "下取車価格", "0")
+            Dim strTradeIn As String = InputBox("下取車がある場合は、その下取り価格を入力すると、注文書に反映することができます。", "下取車価格", "0")
 
             Try
                 Dim i As Integer
-                i = Integer.Parse(strden)
+                i = Integer.Parse(strTradeIn)
 
                 If i < 0 Then
                     MsgBox("正の数を入力してください。", MsgBoxStyle.Information)
                 Else
-                    注文書出力_EXCEL(CInt(strden))
+                    注文書出力_EXCEL(CInt(strTradeIn))
                 End If
             Catch ex As Exception
-                If Not strden = "" Then
+                If Not strTradeIn = "" Then
                     MsgBox("正の整数を入力してください。カンマは不要です。", MsgBoxStyle.Information)
                 End If
             End Try

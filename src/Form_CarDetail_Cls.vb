@@ -3,8 +3,7 @@ Imports VB = Microsoft.VisualBasic
 Partial Public Class Form_CarDetail
     Inherits System.Windows.Forms.Form
 
-    'Windows フォーム デザイナーで必要です。
-
+    'Settings.iniから読み込む設定値
     Dim Str_TaxRate As String = ""
     Dim Str_Fee1 As String = ""
     Dim Str_Fee2 As String = ""
