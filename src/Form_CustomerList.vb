@@ -166,25 +166,25 @@ Public Class Form_CustomerList
 
         DataGridView_CustomerList.RowHeadersVisible = False
 
-        Dim Button_106 As New DataGridViewButtonColumn
-        Button_106.UseColumnTextForButtonValue = True
-        Button_106.Text = "詳細"
-        DataGridView_CustomerList.Columns.Add(Button_106)
+        Dim ButtonColumn_詳細 As New DataGridViewButtonColumn
+        ButtonColumn_詳細.UseColumnTextForButtonValue = True
+        ButtonColumn_詳細.Text = "詳細"
+        DataGridView_CustomerList.Columns.Add(ButtonColumn_詳細)
 
-        Dim Button_107 As New DataGridViewButtonColumn
-        Button_107.UseColumnTextForButtonValue = True
-        Button_107.Text = "仕入先に貼付"
-        DataGridView_CustomerList.Columns.Add(Button_107)
+        Dim ButtonColumn_仕入先貼付 As New DataGridViewButtonColumn
+        ButtonColumn_仕入先貼付.UseColumnTextForButtonValue = True
+        ButtonColumn_仕入先貼付.Text = "仕入先に貼付"
+        DataGridView_CustomerList.Columns.Add(ButtonColumn_仕入先貼付)
 
-        Dim Button_108 As New DataGridViewButtonColumn
-        Button_108.UseColumnTextForButtonValue = True
-        Button_108.Text = "売先に貼付"
-        DataGridView_CustomerList.Columns.Add(Button_108)
+        Dim ButtonColumn_売先貼付 As New DataGridViewButtonColumn
+        ButtonColumn_売先貼付.UseColumnTextForButtonValue = True
+        ButtonColumn_売先貼付.Text = "売先に貼付"
+        DataGridView_CustomerList.Columns.Add(ButtonColumn_売先貼付)
 
-        Dim Button_109 As New DataGridViewButtonColumn
-        Button_109.UseColumnTextForButtonValue = True
-        Button_109.Text = "修理に貼付"
-        DataGridView_CustomerList.Columns.Add(Button_109)
+        Dim ButtonColumn_修理貼付 As New DataGridViewButtonColumn
+        ButtonColumn_修理貼付.UseColumnTextForButtonValue = True
+        ButtonColumn_修理貼付.Text = "修理に貼付"
+        DataGridView_CustomerList.Columns.Add(ButtonColumn_修理貼付)
 
         ' The four button columns are added before DataSource is set, so they take indexes 0 to 3
         ' and the query's columns start at 4: ID 4, 区分 5, 名称 6, フリガナ 7, 電話番号 8, 携帯電話 9, 住所 10,
@@ -272,16 +272,15 @@ Public Class Form_CustomerList
 
     End Sub
 
-    Private Sub DataGridView_CarList_CellContentClick(ByVal sender As Object,
+    Private Sub DataGridView_CustomerList_CellContentClick(ByVal sender As Object,
                                                       ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) _
                                                       Handles DataGridView_CustomerList.CellContentClick
-        Dim DataGridView As DataGridView = CType(sender, DataGridView)
+        Dim dgv As DataGridView = CType(sender, DataGridView)
         Dim ID_Customer As Integer
         Dim RowNumber_Customer As String
 
-        ' Header clicks have RowIndex -1 and are excluded. Under Option Strict Off the string from
-        ' ToString is converted back to a number for the comparison.
-        If DataGridView.Columns(e.ColumnIndex).Name = "Button0" And e.RowIndex.ToString >= 0 Then
+        ' Header clicks have RowIndex -1 and are excluded.
+        If dgv.Columns(e.ColumnIndex).Name = "Button0" And e.RowIndex >= 0 Then
 
             ID_Customer = CInt(DataGridView_CustomerList.Item(4, e.RowIndex).Value)
             RowNumber_Customer = CStr(e.RowIndex)
@@ -294,7 +293,7 @@ Public Class Form_CustomerList
 
         End If
 
-        If DataGridView.Columns(e.ColumnIndex).Name = "Button1" And e.RowIndex.ToString >= 0 Then
+        If dgv.Columns(e.ColumnIndex).Name = "Button1" And e.RowIndex >= 0 Then
 
             ' Owner must be a Form_CarDetail. The cast sits outside the Try, so any other owner
             ' throws before anything is pasted.
@@ -319,7 +318,7 @@ Public Class Form_CustomerList
             Me.Close()
         End If
 
-        If DataGridView.Columns(e.ColumnIndex).Name = "Button2" And e.RowIndex.ToString >= 0 Then
+        If dgv.Columns(e.ColumnIndex).Name = "Button2" And e.RowIndex >= 0 Then
 
             ' Owner must be a Form_CarDetail here too, and the cast is likewise outside the Try.
             Dim frm As Form_CarDetail = DirectCast(Me.Owner, Form_CarDetail)
@@ -339,7 +338,7 @@ Public Class Form_CustomerList
             Me.Close()
         End If
 
-        If DataGridView.Columns(e.ColumnIndex).Name = "Button3" And e.RowIndex.ToString >= 0 Then
+        If dgv.Columns(e.ColumnIndex).Name = "Button3" And e.RowIndex >= 0 Then
 
             ' Owner must be a Form_MaintenanceDetail, and the cast is outside the Try.
             Dim frm As Form_MaintenanceDetail = DirectCast(Me.Owner, Form_MaintenanceDetail)
@@ -553,26 +552,26 @@ Public Class Form_CustomerList
 
             Try
                 '保存先を選択する。この手順は保存時に毎回行う。
-                Dim fileNames As New SaveFileDialog
+                Dim dialog As New SaveFileDialog
                 ' The time parts are separated by dots because a colon is not allowed in a Windows
                 ' file name.
-                fileNames.FileName = "宛名リスト_" & DateAndTime.Now.ToString("yyyy.MM.dd.HH.mm.ss") & ".xls"
-                fileNames.InitialDirectory =
+                dialog.FileName = "宛名リスト_" & DateAndTime.Now.ToString("yyyy.MM.dd.HH.mm.ss") & ".xls"
+                dialog.InitialDirectory =
                 [Environment].GetFolderPath([Environment].SpecialFolder.DesktopDirectory)
-                fileNames.Filter =
+                dialog.Filter =
                     "Microsoft Excel ブック (*.xls)|*.xls|すべてのファイル(*.*)|*.*"
-                fileNames.Title = "保存先のファイルを選択してください"
-                fileNames.RestoreDirectory = True
-                fileNames.OverwritePrompt = True
-                fileNames.CheckPathExists = True
+                dialog.Title = "保存先のファイルを選択してください"
+                dialog.RestoreDirectory = True
+                dialog.OverwritePrompt = True
+                dialog.CheckPathExists = True
 
                 ' Every path closes the book with Close(False), so no save prompt appears, and
                 ' then calls Quit to end the Excel instance started by CreateObject.
-                If fileNames.ShowDialog() = DialogResult.OK Then
-                    objBook.SaveAs(fileNames.FileName)
+                If dialog.ShowDialog() = DialogResult.OK Then
+                    objBook.SaveAs(dialog.FileName)
                     objBook.Close(False)
                     App_Excel.Quit()
-                    TextBox_Mesage.Text = fileNames.FileName & "としてファイルを保存しました。計" & DataGridView_CustomerList.Rows.Count & "件"
+                    TextBox_Mesage.Text = dialog.FileName & "としてファイルを保存しました。計" & DataGridView_CustomerList.Rows.Count & "件"
                 Else
                     objBook.Close(False)
                     App_Excel.Quit()
@@ -650,26 +649,26 @@ Public Class Form_CustomerList
 
         Try
             '保存先を選択する。この手順は保存時に毎回行う。
-            Dim fileNames As New SaveFileDialog
-            fileNames.FileName = "宛名リスト_" & DateAndTime.Now.ToString("yyyy.MM.dd.HH.mm.ss") & ".htm"
-            fileNames.InitialDirectory =
+            Dim dialog As New SaveFileDialog
+            dialog.FileName = "宛名リスト_" & DateAndTime.Now.ToString("yyyy.MM.dd.HH.mm.ss") & ".htm"
+            dialog.InitialDirectory =
                 [Environment].GetFolderPath([Environment].SpecialFolder.DesktopDirectory)
-            fileNames.Filter =
+            dialog.Filter =
                 "Webページ (*.htm)|*.htm|すべてのファイル(*.*)|*.*"
-            fileNames.Title = "保存先のファイルを選択してください"
-            fileNames.RestoreDirectory = True
-            fileNames.OverwritePrompt = True
-            fileNames.CheckPathExists = True
+            dialog.Title = "保存先のファイルを選択してください"
+            dialog.RestoreDirectory = True
+            dialog.OverwritePrompt = True
+            dialog.CheckPathExists = True
 
-            If fileNames.ShowDialog() = DialogResult.OK Then
+            If dialog.ShowDialog() = DialogResult.OK Then
                 Dim writer As StreamWriter
                 ' Passing False overwrites an existing file, which the dialog has already
                 ' confirmed through OverwritePrompt. Characters Shift_JIS cannot encode are
                 ' replaced in the output.
-                writer = New StreamWriter(fileNames.FileName, False, System.Text.Encoding.GetEncoding("Shift_JIS"))
+                writer = New StreamWriter(dialog.FileName, False, System.Text.Encoding.GetEncoding("Shift_JIS"))
                 writer.Write(Contents)
                 writer.Close()
-                TextBox_Mesage.Text = fileNames.FileName & "としてファイルを保存しました。計" & DataGridView_CustomerList.Rows.Count & "件"
+                TextBox_Mesage.Text = dialog.FileName & "としてファイルを保存しました。計" & DataGridView_CustomerList.Rows.Count & "件"
             Else
                 TextBox_Mesage.Text = "ファイルの保存を中止しました。"
             End If

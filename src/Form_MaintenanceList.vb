@@ -275,18 +275,18 @@ Public Class Form_MaintenanceList
 
         ' The Name "Button0" marks the button column. Header clicks arrive with RowIndex -1.
         If dgv.Columns(e.ColumnIndex).Name = "Button0" _
-        And e.RowIndex.ToString >= 0 Then
+        And e.RowIndex >= 0 Then
             'クリックされた行のキーコード（ID）を取得する
 
-            Dim nIndex = CInt(DataGridView_MaintenanceList(1, e.RowIndex).Value)
+            Dim nID = CInt(DataGridView_MaintenanceList(1, e.RowIndex).Value)
             ' Column 1 holds the repair ID. The ID and the row index are both passed to the detail
             ' form as strings.
             Dim StrRowIndex As String = e.RowIndex
 
 
-            Dim Form = New Form_MaintenanceDetail()
-            Form.ShowInTaskbar = False
-            Form.ShowDialog(Me, CStr(nIndex), (StrRowIndex))
+            Dim f = New Form_MaintenanceDetail()
+            f.ShowInTaskbar = False
+            f.ShowDialog(Me, CStr(nID), StrRowIndex)
 
         End If
     End Sub
