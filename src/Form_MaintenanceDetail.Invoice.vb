@@ -87,13 +87,13 @@ Partial Public Class Form_MaintenanceDetail
                     NewExcel.Quit()
                     Exit Sub
                 End If
-            Catch expect As Exception
+            Catch ex As Exception
                 NewBook.Close(False)
                 NewExcel.Quit()
                 MsgBox("ファイルを保存できませんでした。")
             End Try
 
-        Catch expect As Exception
+        Catch ex As Exception
             MsgBox("Microsoft Office Excelがインストールされていないため機能しません。")
         End Try
     End Sub
@@ -165,7 +165,7 @@ Partial Public Class Form_MaintenanceDetail
                 writer.Write(Html)
                 writer.Close()
             End If
-        Catch expect As Exception
+        Catch ex As Exception
             MsgBox("ファイルを保存できませんでした。")
         End Try
     End Sub
@@ -174,8 +174,8 @@ Partial Public Class Form_MaintenanceDetail
     ''' Stores the maintenance ID and row number before the modal dialog opens, so they are set for
     ''' as long as the form is shown.
     ''' </summary>
-    Overloads Function ShowDialog(ByVal Owner As System.Windows.Forms.IWin32Window, ByVal Str_MentenanceID As String, ByVal Str_RowNo As String) As System.Windows.Forms.DialogResult
-        MaintenanceID = Str_MentenanceID
+    Overloads Function ShowDialog(ByVal Owner As System.Windows.Forms.IWin32Window, ByVal Str_MaintenanceID As String, ByVal Str_RowNo As String) As System.Windows.Forms.DialogResult
+        MaintenanceID = Str_MaintenanceID
         RowNo = Str_RowNo
 
         ShowDialog = ShowDialog(Owner)

@@ -159,7 +159,7 @@ Partial Public Class Form_MaintenanceDetail
     End Sub
     Private Sub Form_MaintenanceDetail_Edit()
         Dim Dap_SQL As System.Data.OleDb.OleDbDataAdapter
-        Dim Con_SQLite3 As System.Data.OleDb.OleDbConnection
+        Dim Con_SQL As System.Data.OleDb.OleDbConnection
         Dim strSQL As String
         Dim Com_SQL As System.Data.OleDb.OleDbCommand
         Dim Dat_SQL As DataTable
@@ -169,8 +169,8 @@ Partial Public Class Form_MaintenanceDetail
         Try
             strSQL = ""
             ' Fill opens and closes this connection by itself, so Open is never called here.
-            Con_SQLite3 = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Data\" & MdbFileName)
-            Com_SQL = Con_SQLite3.CreateCommand
+            Con_SQL = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Data\" & MdbFileName)
+            Com_SQL = Con_SQL.CreateCommand
             Dap_SQL = New System.Data.OleDb.OleDbDataAdapter(Com_SQL)
             Dat_SQL = New DataTable
 
@@ -299,7 +299,7 @@ Partial Public Class Form_MaintenanceDetail
             Dat_SQL.Dispose()
             Dap_SQL.Dispose()
             Com_SQL.Dispose()
-            Con_SQLite3.Dispose()
+            Con_SQL.Dispose()
         Catch ex As Exception
             MsgBox("修理データ読み込みSQLでエラー発生。")
             ' "Error" makes FormClosing_Handler skip every prompt.
@@ -386,7 +386,7 @@ Partial Public Class Form_MaintenanceDetail
     End Sub
     Private Sub Button_Delete_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button_Delete.Click
         Dim stResult As MsgBoxResult
-        Dim Con_SQLite3 As System.Data.OleDb.OleDbConnection
+        Dim Con_SQL As System.Data.OleDb.OleDbConnection
         Dim strSQL As String
         Dim Com_SQL As System.Data.OleDb.OleDbCommand
         Dim f_Maintenance As Form_MaintenanceList
@@ -405,20 +405,20 @@ Partial Public Class Form_MaintenanceDetail
         End If
         '削除処理
         Try
-            Con_SQLite3 = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Data\" & MdbFileName)
-            Com_SQL = Con_SQLite3.CreateCommand
+            Con_SQL = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Data\" & MdbFileName)
+            Com_SQL = Con_SQL.CreateCommand
             strSQL = ""
             strSQL = "DELETE FROM テーブル_修理 WHERE ID = ?"
             Com_SQL.CommandText = strSQL
             ' CLng throws for non-numeric ID text, and the catch below then shows the SQL error
             ' message.
             Com_SQL.Parameters.AddWithValue("@ID", CLng(TextBox_ID.Text))
-            Con_SQLite3.Open()
+            Con_SQL.Open()
 
             Com_SQL.ExecuteNonQuery()
-            Con_SQLite3.Close()
+            Con_SQL.Close()
             Com_SQL.Dispose()
-            Con_SQLite3.Dispose()
+            Con_SQL.Dispose()
             MsgBox("削除しました。")
 
             f_Maintenance = Owner
@@ -431,7 +431,7 @@ Partial Public Class Form_MaintenanceDetail
             Me.Close()
         Catch ex As Exception
             ' A failed DELETE leaves the connection open.
-            Con_SQLite3.Close()
+            Con_SQL.Close()
             MsgBox("修理データ削除SQLでエラー発生。")
         End Try
     End Sub
@@ -445,26 +445,26 @@ Partial Public Class Form_MaintenanceDetail
             If Form_Main.RegistState = True Then
                 Save_NewRecord()
             Else
-                Dim Con_SQLite3 As System.Data.OleDb.OleDbConnection
+                Dim Con_SQL As System.Data.OleDb.OleDbConnection
                 Dim Com_SQL As System.Data.OleDb.OleDbCommand
-                Dim MaxRecord As String
+                Dim RecordCount As String
 
                 '新規データ数を取得する（試用版対策）
                 Try
-                    Con_SQLite3 = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Data\" & MdbFileName)
-                    Com_SQL = Con_SQLite3.CreateCommand
+                    Con_SQL = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Data\" & MdbFileName)
+                    Com_SQL = Con_SQL.CreateCommand
                     Com_SQL.CommandText = "SELECT COUNT(*) FROM テーブル_修理"
-                    Con_SQLite3.Open()
+                    Con_SQL.Open()
                     ' COUNT(*) counts every row in the table, not only rows saved in this session.
-                    ' MaxRecord is a String, so the comparison below converts it to a number.
-                    MaxRecord = Com_SQL.ExecuteScalar()
-                    Con_SQLite3.Close()
+                    ' RecordCount is a String, so the comparison below converts it to a number.
+                    RecordCount = Com_SQL.ExecuteScalar()
+                    Con_SQL.Close()
                     Com_SQL.Dispose()
-                    Con_SQLite3.Dispose()
+                    Con_SQL.Dispose()
 
                     ' Example: 9 rows allows the save, which makes 10 rows. With 10 rows, "10" > 9
                     ' blocks any further save.
-                    If MaxRecord > 9 Then
+                    If RecordCount > 9 Then
                         MsgBox("試用版は新規に10件までしか保存できません。")
                     Else
                         Call Save_NewRecord()

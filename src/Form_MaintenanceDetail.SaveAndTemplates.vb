@@ -118,14 +118,14 @@ Partial Public Class Form_MaintenanceDetail
         Dim bm As BindingManagerBase = Me.BindingContext(changeTable) '対象をBindingManagerBase変数に割り当て
         ' Only the first row is read, so the bound table is expected to hold just the record being
         ' edited.
-        Dim dt As DataRow = changeTable.Rows(0) '対象レコードをDataRow変数に割り当て
+        Dim currentRow As DataRow = changeTable.Rows(0) '対象レコードをDataRow変数に割り当て
         ' The boxes' text, values put in by code (a template, 参照) included, goes into the row; it
         ' stays Unchanged when every box still shows the loaded value.
-        Form_CarDetail.EndEdit(bm, dt) '操作のコミット
+        Form_CarDetail.EndEdit(bm, currentRow) '操作のコミット
 
         ' A row in any state other than Modified or Unchanged matches neither branch, so nothing
         ' is saved and the form stays open.
-        If dt.RowState = Data.DataRowState.Modified Then ''対象に変更がある場合
+        If currentRow.RowState = Data.DataRowState.Modified Then ''対象に変更がある場合
             'テキストボックスの値をテーブルに保存
             Try
 
@@ -219,7 +219,7 @@ Partial Public Class Form_MaintenanceDetail
                 MsgBox("既存修理データ更新SQLでエラー発生。")
             End Try
 
-        ElseIf dt.RowState = Data.DataRowState.Unchanged Then ''対象に変更がない場合
+        ElseIf currentRow.RowState = Data.DataRowState.Unchanged Then ''対象に変更がない場合
 
             MsgBox("修理データは変更されていません。")
 

@@ -161,11 +161,11 @@ TextBox_原価5.Validated, TextBox_原価10.Validated, TextBox_原価11.Validate
                 ' with these exact names, because they are found by name. CInt rounds halves to
                 ' the nearest even number: 単価 3 × 数量 0.5 = 1.5 gives 2, and 単価 5 × 数量 0.5 = 2.5
                 ' also gives 2.
-                TableLayoutPanel_Maintenance.Controls("TextBox_計" & CStr(Int_num)).Text = CStr(CInt(CDbl(TableLayoutPanel_Maintenance.Controls("TextBox_単価" & CStr(Int_num)).Text) * CDbl(TableLayoutPanel_Maintenance.Controls("TextBox_数量" & CStr(Int_num)).Text)))
+                TableLayoutPanel_Maintenance.Controls("TextBox_計" & Int_num).Text = CStr(CInt(CDbl(TableLayoutPanel_Maintenance.Controls("TextBox_単価" & Int_num).Text) * CDbl(TableLayoutPanel_Maintenance.Controls("TextBox_数量" & Int_num).Text)))
             Catch ex As Exception
                 ' "#エラー#" passes down the chain. CInt fails on it later, so every total that
                 ' depends on this line also shows "#エラー#".
-                TableLayoutPanel_Maintenance.Controls("TextBox_計" & CStr(Int_num)).Text = "#エラー#"
+                TableLayoutPanel_Maintenance.Controls("TextBox_計" & Int_num).Text = "#エラー#"
             End Try
         Next
 
@@ -179,7 +179,7 @@ TextBox_原価5.Validated, TextBox_原価10.Validated, TextBox_原価11.Validate
             For Int_num = 1 To 20
                 ' Any 計 box that holds "#エラー#" or is empty makes the whole subtotal an error. A
                 ' sum larger than Integer overflows and also ends in the error text.
-                buhin = buhin + CInt(TableLayoutPanel_Maintenance.Controls("TextBox_計" & CStr(Int_num)).Text)
+                buhin = buhin + CInt(TableLayoutPanel_Maintenance.Controls("TextBox_計" & Int_num).Text)
             Next
             TextBox_部品小計.Text = CStr(buhin)
         Catch ex As Exception
@@ -190,13 +190,13 @@ TextBox_原価5.Validated, TextBox_原価10.Validated, TextBox_原価11.Validate
     Private Sub Calc工賃小計()
 
         Dim Int_num As Integer
-        Dim buhin As Integer = 0
+        Dim kouchin As Integer = 0
 
         Try
             For Int_num = 1 To 20
-                buhin = buhin + CInt(TableLayoutPanel_Maintenance.Controls("TextBox_工賃" & CStr(Int_num)).Text)
+                kouchin = kouchin + CInt(TableLayoutPanel_Maintenance.Controls("TextBox_工賃" & Int_num).Text)
             Next
-            TextBox_工賃小計.Text = CStr(buhin)
+            TextBox_工賃小計.Text = CStr(kouchin)
         Catch ex As Exception
             TextBox_工賃小計.Text = "#エラー#"
         End Try
@@ -205,13 +205,13 @@ TextBox_原価5.Validated, TextBox_原価10.Validated, TextBox_原価11.Validate
     Private Sub Calc原価概算()
 
         Dim Int_num As Integer
-        Dim buhin As Integer = 0
+        Dim genka As Integer = 0
 
         Try
             For Int_num = 1 To 20
-                buhin = buhin + CInt(TableLayoutPanel_Maintenance.Controls("TextBox_原価" & CStr(Int_num)).Text)
+                genka = genka + CInt(TableLayoutPanel_Maintenance.Controls("TextBox_原価" & Int_num).Text)
             Next
-            TextBox_原価概算.Text = CStr(buhin)
+            TextBox_原価概算.Text = CStr(genka)
         Catch ex As Exception
             TextBox_原価概算.Text = "#エラー#"
         End Try
