@@ -47,20 +47,8 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  Looks up a localized string similar to  &lt;?xml version=&quot;1.0&quot; encoding=&quot;shift_jis&quot; ?&gt;
-        '''&lt;xsl:stylesheet version=&quot;1.0&quot; 
-        '''                xmlns:xsl=&quot;http://www.w3.org/1999/XSL/Transform&quot;
-        '''                xmlns:msxsl=&quot;urn:schemas-microsoft-com:xslt&quot; exclude-result-prefixes=&quot;msxsl&quot;
-        '''                xmlns:rds=&quot;urn:www-successfactors-com:schemas:reportcm:20060321&quot;
-        '''    &lt;msxsl:script language=&quot;VBScript&quot; implements-prefix=&quot;dt&quot;&gt;
-        '''        &lt;![CDATA[ Function GMT()
-        '''    Dim n
-        '''    n = Now
-        '''    GMT = 9
-        '''    If n &gt; #4/3/2004# Then
-        '''        GMT = 8
-        '''    End If
-        '''    If n &gt;   [残りは切り捨て]&quot;; に類似しているローカライズされた文字列を検索します。
+        '''  Looks up a localized string similar to &lt;tr&gt;&lt;td&gt;#ID#&lt;/td&gt;&lt;td&gt;#車名#&lt;/td&gt;&lt;td&gt;#色#&lt;/td&gt;&lt;td&gt;#走行#&lt;/td&gt;&lt;td&gt;#点#&lt;/td&gt;&lt;td&gt;#仕入時車検#&lt;/td&gt;&lt;td&gt;#仕入日#&lt;/td&gt;&lt;td&gt;#仕入先#&lt;/td&gt;&lt;td&gt;#仕入先住所#&lt;/td&gt;&lt;td&gt;#年式#&lt;/td&gt;&lt;td&gt;#型式#&lt;/td&gt;&lt;td&gt;#車体番号#&lt;/td&gt;&lt;td&gt;#仕入時登録番号#&lt;/td&gt;&lt;td&gt;#仕入先電話番号#&lt;/td&gt;&lt;td&gt;#仕入車体税込#&lt;/td&gt;&lt;td&gt;#売上車体税込#&lt;/td&gt;&lt;td&gt;#売上日#&lt;/td&gt;&lt;td&gt;#売先#&lt;/td&gt;&lt;td&gt;#売先住所#&lt;/td&gt;&lt;td&gt;#粗利#&lt;/td&gt;&lt;td&gt;#売上時登録番号#&lt;/td&gt;&lt;td&gt;#売先電話番号#&lt;/td&gt;&lt;/tr&gt;
+        '''.
         '''</summary>
         Public ReadOnly Property 雛形_レポート_Contents() As String
             Get
@@ -69,20 +57,11 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  Looks up a localized string similar to  &lt;?xml version=&quot;1.0&quot; encoding=&quot;shift_jis&quot; ?&gt;
-        '''&lt;xsl:stylesheet version=&quot;1.0&quot; 
-        '''                xmlns:xsl=&quot;http://www.w3.org/1999/XSL/Transform&quot; xmlns:fn=&quot;http://www.w3.org/2004/10/xpath-functions&quot;
-        '''                xmlns:msxsl=&quot;urn:schemas-microsoft-com:xslt&quot; exclude-result-prefixes=&quot;msxsl&quot;
-        '''                xmlns:rds=&quot;urn:www-successfactors-com:schemas:reportcm:20060321&quot;
-        '''    &lt;msxsl:script language=&quot;VBScript&quot; implements-prefix=&quot;dt&quot;&gt;
-        '''        &lt;![CDATA[ Function GMT()
-        '''    Dim n
-        '''    n = Now
-        '''    GMT = 9
-        '''    If n &gt; #4/3/2004# Then
-        '''        GMT = 8
-        '''    End If
-        '''    If n &gt; #9/5/CStr(ye [残りは切り捨て]&quot;; に類似しているローカライズされた文字列を検索します。
+        '''  Looks up a localized string similar to &lt;/table&gt;
+        '''&lt;p&gt;#フッター#&lt;/p&gt;
+        '''&lt;/body&gt;
+        '''&lt;/html&gt;
+        '''.
         '''</summary>
         Public ReadOnly Property 雛形_レポート_Footer() As String
             Get
@@ -91,20 +70,16 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  Looks up a localized string similar to  &lt;?xml version=&quot;1.0&quot; encoding=&quot;shift_jis&quot; ?&gt;
-        '''&lt;xsl:stylesheet version=&quot;1.0&quot; 
-        '''                xmlns:xsl=&quot;http://www.w3.org/1999/XSL/Transform&quot; xmlns:fn=&quot;http://www.w3.org/2004/10/xpath-functions&quot;
-        '''                xmlns:msxsl=&quot;urn:schemas-microsoft-com:xslt&quot; exclude-result-prefixes=&quot;msxsl&quot;
-        '''                xmlns:rds=&quot;urn:www-successfactors-com:schemas:reportcm:20060321&quot;
-        '''    &lt;msxsl:script language=&quot;VBScript&quot; implements-prefix=&quot;dt&quot;&gt;
-        '''        &lt;![CDATA[ Function GMT()
-        '''    Dim n
-        '''    n = Now
-        '''    GMT = 9
-        '''    If n &gt; #4/3/2004# Then
-        '''        GMT = 8
-        '''    End If
-        '''    If n &gt; #9/5/CStr(ye [残りは切り捨て]&quot;; に類似しているローカライズされた文字列を検索します。
+        '''  Looks up a localized string similar to &lt;html&gt;
+        '''&lt;head&gt;
+        '''&lt;meta http-equiv=&quot;Content-Type&quot; content=&quot;text/html; charset=Shift_JIS&quot;&gt;
+        '''&lt;title&gt;レポート&lt;/title&gt;
+        '''&lt;/head&gt;
+        '''&lt;body&gt;
+        '''&lt;h1&gt;レポート&lt;/h1&gt;
+        '''&lt;table border=&quot;1&quot;&gt;
+        '''&lt;tr&gt;&lt;th&gt;ID&lt;/th&gt;&lt;th&gt;車名&lt;/th&gt;&lt;th&gt;色&lt;/th&gt;&lt;th&gt;走行&lt;/th&gt;&lt;th&gt;点&lt;/th&gt;&lt;th&gt;仕入時車検&lt;/th&gt;&lt;th&gt;仕入日&lt;/th&gt;&lt;th&gt;仕入先&lt;/th&gt;&lt;th&gt;仕入先住所&lt;/th&gt;&lt;th&gt;年式&lt;/th&gt;&lt;th&gt;型式&lt;/th&gt;&lt;th&gt;車体番号&lt;/th&gt;&lt;th&gt;仕入時登録番号&lt;/th&gt;&lt;th&gt;仕入先電話番号&lt;/th&gt;&lt;th&gt;仕入車体税込&lt;/th&gt;&lt;th&gt;売上車体税込&lt;/th&gt;&lt;th&gt;売上日&lt;/th&gt;&lt;th&gt;売先&lt;/th&gt;&lt;th&gt;売先住所&lt;/th&gt;&lt;th&gt;粗利&lt;/th&gt;&lt;th&gt;売上時登録番号&lt;/th&gt;&lt;th&gt;売先電話番号&lt;/th&gt;&lt;/tr&gt;
+        '''.
         '''</summary>
         Public ReadOnly Property 雛形_レポート_Header() As String
             Get
@@ -123,20 +98,8 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  Looks up a localized string similar to  &lt;?xml version=&quot;1.0&quot; encoding=&quot;shift_jis&quot; ?&gt;
-        '''&lt;xsl:stylesheet version=&quot;1.0&quot; 
-        '''                xmlns:xsl=&quot;http://www.w3.org/1999/XSL/Transform&quot; xmlns:fn=&quot;http://www.w3.org/2004/10/xpath-functions&quot;
-        '''                xmlns:msxsl=&quot;urn:schemas-microsoft-com:xslt&quot; exclude-result-prefixes=&quot;msxsl&quot;
-        '''                xmlns:rds=&quot;urn:www-successfactors-com:schemas:reportcm:20060321&quot;
-        '''    &lt;msxsl:script language=&quot;VBScript&quot; implements-prefix=&quot;dt&quot;&gt;
-        '''        &lt;![CDATA[ Function GMT()
-        '''    Dim n
-        '''    n = Now
-        '''    GMT = 9
-        '''    If n &gt; #4/3/2004# Then
-        '''        GMT = 8
-        '''    End If
-        '''    If n &gt; #8/1/CStr(ye [残りは切り捨て]&quot;; に類似しているローカライズされた文字列を検索します。
+        '''  Looks up a localized string similar to &lt;tr&gt;&lt;td&gt;#ID#&lt;/td&gt;&lt;td&gt;#車名#&lt;/td&gt;&lt;td&gt;#色#&lt;/td&gt;&lt;td&gt;#仕入時車検#&lt;/td&gt;&lt;td&gt;#仕入日#&lt;/td&gt;&lt;td&gt;#仕入先#&lt;/td&gt;&lt;td&gt;#仕入先住所#&lt;/td&gt;&lt;td&gt;#年式#&lt;/td&gt;&lt;td&gt;#型式#&lt;/td&gt;&lt;td&gt;#車体番号#&lt;/td&gt;&lt;td&gt;#仕入時登録番号#&lt;/td&gt;&lt;td&gt;#仕入先電話番号#&lt;/td&gt;&lt;td&gt;#売上日#&lt;/td&gt;&lt;td&gt;#売先#&lt;/td&gt;&lt;td&gt;#売先住所#&lt;/td&gt;&lt;td&gt;#売上時登録番号#&lt;/td&gt;&lt;td&gt;#売先電話番号#&lt;/td&gt;&lt;/tr&gt;
+        '''.
         '''</summary>
         Public ReadOnly Property 雛形_古物台帳_Contents() As String
             Get
@@ -145,20 +108,11 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  Looks up a localized string similar to  &lt;?xml version=&quot;1.0&quot; encoding=&quot;shift_jis&quot; ?&gt;
-        '''&lt;xsl:stylesheet version=&quot;1.0&quot; 
-        '''                xmlns:xsl=&quot;http://www.w3.org/1999/XSL/Transform&quot; xmlns:fn=&quot;http://www.w3.org/2004/10/xpath-functions&quot;
-        '''                xmlns:msxsl=&quot;urn:schemas-microsoft-com:xslt&quot; exclude-result-prefixes=&quot;msxsl&quot;
-        '''                xmlns:rds=&quot;urn:www-successfactors-com:schemas:reportcm:20060321&quot;
-        '''    &lt;msxsl:script language=&quot;VBScript&quot; implements-prefix=&quot;dt&quot;&gt;
-        '''        &lt;![CDATA[ Function GMT()
-        '''    Dim n
-        '''    n = Now
-        '''    GMT = 9
-        '''    If n &gt; #4/3/2004# Then
-        '''        GMT = 8
-        '''    End If
-        '''    If n &gt; #8/1/CStr(ye [残りは切り捨て]&quot;; に類似しているローカライズされた文字列を検索します。
+        '''  Looks up a localized string similar to &lt;/table&gt;
+        '''&lt;p&gt;#フッター#&lt;/p&gt;
+        '''&lt;/body&gt;
+        '''&lt;/html&gt;
+        '''.
         '''</summary>
         Public ReadOnly Property 雛形_古物台帳_Footer() As String
             Get
@@ -167,20 +121,16 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  Looks up a localized string similar to  &lt;?xml version=&quot;1.0&quot; encoding=&quot;shift_jis&quot; ?&gt;
-        '''&lt;xsl:stylesheet version=&quot;1.0&quot; 
-        '''                xmlns:xsl=&quot;http://www.w3.org/1999/XSL/Transform&quot; xmlns:fn=&quot;http://www.w3.org/2004/10/xpath-functions&quot;
-        '''                xmlns:msxsl=&quot;urn:schemas-microsoft-com:xslt&quot; exclude-result-prefixes=&quot;msxsl&quot;
-        '''                xmlns:rds=&quot;urn:www-successfactors-com:schemas:reportcm:20060321&quot;
-        '''    &lt;msxsl:script language=&quot;VBScript&quot; implements-prefix=&quot;dt&quot;&gt;
-        '''        &lt;![CDATA[ Function GMT()
-        '''    Dim n
-        '''    n = Now
-        '''    GMT = 9
-        '''    If n &gt; #4/3/2004# Then
-        '''        GMT = 8
-        '''    End If
-        '''    If n &gt; #8/1/CStr(ye [残りは切り捨て]&quot;; に類似しているローカライズされた文字列を検索します。
+        '''  Looks up a localized string similar to &lt;html&gt;
+        '''&lt;head&gt;
+        '''&lt;meta http-equiv=&quot;Content-Type&quot; content=&quot;text/html; charset=Shift_JIS&quot;&gt;
+        '''&lt;title&gt;古物台帳&lt;/title&gt;
+        '''&lt;/head&gt;
+        '''&lt;body&gt;
+        '''&lt;h1&gt;古物台帳&lt;/h1&gt;
+        '''&lt;table border=&quot;1&quot;&gt;
+        '''&lt;tr&gt;&lt;th&gt;ID&lt;/th&gt;&lt;th&gt;車名&lt;/th&gt;&lt;th&gt;色&lt;/th&gt;&lt;th&gt;仕入時車検&lt;/th&gt;&lt;th&gt;仕入日&lt;/th&gt;&lt;th&gt;仕入先&lt;/th&gt;&lt;th&gt;仕入先住所&lt;/th&gt;&lt;th&gt;年式&lt;/th&gt;&lt;th&gt;型式&lt;/th&gt;&lt;th&gt;車体番号&lt;/th&gt;&lt;th&gt;仕入時登録番号&lt;/th&gt;&lt;th&gt;仕入先電話番号&lt;/th&gt;&lt;th&gt;売上日&lt;/th&gt;&lt;th&gt;売先&lt;/th&gt;&lt;th&gt;売先住所&lt;/th&gt;&lt;th&gt;売上時登録番号&lt;/th&gt;&lt;th&gt;売先電話番号&lt;/th&gt;&lt;/tr&gt;
+        '''.
         '''</summary>
         Public ReadOnly Property 雛形_古物台帳_Header() As String
             Get
@@ -189,20 +139,8 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  Looks up a localized string similar to  &lt;?xml version=&quot;1.0&quot; encoding=&quot;shift_jis&quot; ?&gt;
-        '''&lt;xsl:stylesheet version=&quot;1.0&quot; 
-        '''                xmlns:xsl=&quot;http://www.w3.org/1999/XSL/Transform&quot; xmlns:fn=&quot;http://www.w3.org/2004/10/xpath-functions&quot;
-        '''                xmlns:msxsl=&quot;urn:schemas-microsoft-com:xslt&quot; exclude-result-prefixes=&quot;msxsl&quot;
-        '''                xmlns:rds=&quot;urn:www-successfactors-com:schemas:reportcm:20060321&quot;
-        '''    &lt;msxsl:script language=&quot;VBScript&quot; implements-prefix=&quot;dt&quot;&gt;
-        '''        &lt;![CDATA[ Function GMT()
-        '''    Dim n
-        '''    n = Now
-        '''    GMT = 9
-        '''    If n &gt; #4/3/2004# Then
-        '''        GMT = 8
-        '''    End If
-        '''    If n &gt; #8/1/CStr(ye [残りは切り捨て]&quot;; に類似しているローカライズされた文字列を検索します。
+        '''  Looks up a localized string similar to &lt;tr&gt;&lt;td&gt;#ID#&lt;/td&gt;&lt;td&gt;#区分#&lt;/td&gt;&lt;td&gt;#名称#&lt;/td&gt;&lt;td&gt;#敬称#&lt;/td&gt;&lt;td&gt;#連名1#&lt;/td&gt;&lt;td&gt;#1敬称#&lt;/td&gt;&lt;td&gt;#連名2#&lt;/td&gt;&lt;td&gt;#2敬称#&lt;/td&gt;&lt;td&gt;#郵便番号#&lt;/td&gt;&lt;td&gt;#住所#&lt;/td&gt;&lt;/tr&gt;
+        '''.
         '''</summary>
         Public ReadOnly Property 雛形_宛名リスト_Contents() As String
             Get
@@ -211,20 +149,11 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  Looks up a localized string similar to  &lt;?xml version=&quot;1.0&quot; encoding=&quot;shift_jis&quot; ?&gt;
-        '''&lt;xsl:stylesheet version=&quot;1.0&quot; 
-        '''                xmlns:xsl=&quot;http://www.w3.org/1999/XSL/Transform&quot; xmlns:fn=&quot;http://www.w3.org/2004/10/xpath-functions&quot;
-        '''                xmlns:msxsl=&quot;urn:schemas-microsoft-com:xslt&quot; exclude-result-prefixes=&quot;msxsl&quot;
-        '''                xmlns:rds=&quot;urn:www-successfactors-com:schemas:reportcm:20060321&quot;
-        '''    &lt;msxsl:script language=&quot;VBScript&quot; implements-prefix=&quot;dt&quot;&gt;
-        '''        &lt;![CDATA[ Function GMT()
-        '''    Dim n
-        '''    n = Now
-        '''    GMT = 9
-        '''    If n &gt; #4/3/2004# Then
-        '''        GMT = 8
-        '''    End If
-        '''    If n &gt; #8/1/CStr(ye [残りは切り捨て]&quot;; に類似しているローカライズされた文字列を検索します。
+        '''  Looks up a localized string similar to &lt;/table&gt;
+        '''&lt;p&gt;#フッター#&lt;/p&gt;
+        '''&lt;/body&gt;
+        '''&lt;/html&gt;
+        '''.
         '''</summary>
         Public ReadOnly Property 雛形_宛名リスト_Footer() As String
             Get
@@ -233,20 +162,16 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  Looks up a localized string similar to  &lt;?xml version=&quot;1.0&quot; encoding=&quot;shift_jis&quot; ?&gt;
-        '''&lt;xsl:stylesheet version=&quot;1.0&quot; 
-        '''                xmlns:xsl=&quot;http://www.w3.org/1999/XSL/Transform&quot; xmlns:fn=&quot;http://www.w3.org/2004/10/xpath-functions&quot;
-        '''                xmlns:msxsl=&quot;urn:schemas-microsoft-com:xslt&quot; exclude-result-prefixes=&quot;msxsl&quot;
-        '''                xmlns:rds=&quot;urn:www-successfactors-com:schemas:reportcm:20060321&quot;
-        '''    &lt;msxsl:script language=&quot;VBScript&quot; implements-prefix=&quot;dt&quot;&gt;
-        '''        &lt;![CDATA[ Function GMT()
-        '''    Dim n
-        '''    n = Now
-        '''    GMT = 9
-        '''    If n &gt; #4/3/2004# Then
-        '''        GMT = 8
-        '''    End If
-        '''    If n &gt; #8/1/CStr(ye [残りは切り捨て]&quot;; に類似しているローカライズされた文字列を検索します。
+        '''  Looks up a localized string similar to &lt;html&gt;
+        '''&lt;head&gt;
+        '''&lt;meta http-equiv=&quot;Content-Type&quot; content=&quot;text/html; charset=Shift_JIS&quot;&gt;
+        '''&lt;title&gt;宛名リスト&lt;/title&gt;
+        '''&lt;/head&gt;
+        '''&lt;body&gt;
+        '''&lt;h1&gt;宛名リスト&lt;/h1&gt;
+        '''&lt;table border=&quot;1&quot;&gt;
+        '''&lt;tr&gt;&lt;th&gt;ID&lt;/th&gt;&lt;th&gt;区分&lt;/th&gt;&lt;th&gt;名称&lt;/th&gt;&lt;th&gt;敬称&lt;/th&gt;&lt;th&gt;連名1&lt;/th&gt;&lt;th&gt;1敬称&lt;/th&gt;&lt;th&gt;連名2&lt;/th&gt;&lt;th&gt;2敬称&lt;/th&gt;&lt;th&gt;郵便番号&lt;/th&gt;&lt;th&gt;住所&lt;/th&gt;&lt;/tr&gt;
+        '''.
         '''</summary>
         Public ReadOnly Property 雛形_宛名リスト_Header() As String
             Get
@@ -265,28 +190,24 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  Looks up a localized string similar to &lt;HTML&gt;
-        '''&lt;HEAD&gt;
-        '''&lt;Title&gt;注文書&lt;/Title&gt;
-        '''&lt;/HEAD&gt;
-        '''&lt;BODY&gt;
-        '''株式会社&lt;br&gt;
-        '''TEL：000-0000&lt;br&gt;&lt;br&gt;
-        '''　タイトル　　：{title}&lt;br&gt;
-        '''　会社名　　　：{company_name}&lt;br&gt;
-        '''　氏名　　　　：{staff_name_C} {staff_name_F}&lt;br&gt;&lt;br&gt;&lt;br&gt;
-        '''　車名　　　　：{car_name}&lt;br&gt;
-        '''　型式　　　　：{car_type}&lt;br&gt;
-        '''　年式　　　　：{car_year_info}&lt;br&gt;
-        '''　車台番号　　：{car_frame_number}&lt;br&gt;
-        '''　車両本体価格：{price_sell}&lt;br&gt;&lt;br&gt;
-        '''　合計金額　　：{total}&lt;br&gt;
-        '''　消費税　　　：{tax}&lt;br&gt;
-        '''　金額　　　　：{sell}&lt;br&gt;&lt;br&gt;&lt;br&gt;&lt;br&gt;
-        '''　発注日　　　：{date_sell}&lt;br&gt;&lt;br&gt;&lt;br&gt;&lt;br&gt;&lt;br&gt;
-        '''　(株)
-        '''&lt;/BODY&gt;
-        '''&lt;/HTML&gt;&quot;; に類似しているローカライズされた文字列を検索します。
+        '''  Looks up a localized string similar to &lt;html&gt;
+        '''&lt;head&gt;
+        '''&lt;meta http-equiv=&quot;Content-Type&quot; content=&quot;text/html; charset=Shift_JIS&quot;&gt;
+        '''&lt;title&gt;注文書&lt;/title&gt;
+        '''&lt;/head&gt;
+        '''&lt;body&gt;
+        '''&lt;h1&gt;注文書&lt;/h1&gt;
+        '''&lt;table border=&quot;1&quot;&gt;
+        '''&lt;tr&gt;&lt;th&gt;車名&lt;/th&gt;&lt;td&gt;#車名#&lt;/td&gt;&lt;/tr&gt;
+        '''&lt;tr&gt;&lt;th&gt;色&lt;/th&gt;&lt;td&gt;#色#&lt;/td&gt;&lt;/tr&gt;
+        '''&lt;tr&gt;&lt;th&gt;年式&lt;/th&gt;&lt;td&gt;#年式#&lt;/td&gt;&lt;/tr&gt;
+        '''&lt;tr&gt;&lt;th&gt;型式&lt;/th&gt;&lt;td&gt;#型式#&lt;/td&gt;&lt;/tr&gt;
+        '''&lt;tr&gt;&lt;th&gt;車体番号&lt;/th&gt;&lt;td&gt;#車体番号#&lt;/td&gt;&lt;/tr&gt;
+        '''&lt;tr&gt;&lt;th&gt;走行距離&lt;/th&gt;&lt;td&gt;#走行距離#&lt;/td&gt;&lt;/tr&gt;
+        '''&lt;tr&gt;&lt;th&gt;車検有効期限&lt;/th&gt;&lt;td&gt;#車検有効期限#&lt;/td&gt;&lt;/tr&gt;
+        '''&lt;tr&gt;&lt;th&gt;消費税率&lt;/th&gt;&lt;td&gt;#消費税率#%&lt;/td&gt;&lt;/tr&gt;
+        '''&lt;tr&gt;&lt;th&gt;車体価格&lt;/th&gt;&lt;td&gt;#車体価格#&lt;/td&gt;&lt;/tr&gt;
+        '''&lt;tr&gt;&lt;th&gt;車体消費税&lt;/th&gt;&lt;td&gt;#車体消費税#&lt;/ [rest of string was truncated]&quot;;.
         '''</summary>
         Public ReadOnly Property 雛形_注文書() As String
             Get
@@ -305,28 +226,24 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  Looks up a localized string similar to &lt;HTML&gt;
-        '''&lt;HEAD&gt;
-        '''&lt;Title&gt;見積書&lt;/Title&gt;
-        '''&lt;/HEAD&gt;
-        '''&lt;BODY&gt;
-        '''株式会社&lt;br&gt;
-        '''TEL：000-0000&lt;br&gt;&lt;br&gt;
-        '''　タイトル　　：{title}&lt;br&gt;
-        '''　会社名　　　：{company_name}&lt;br&gt;
-        '''　氏名　　　　：{staff_name_C} {staff_name_F}&lt;br&gt;&lt;br&gt;&lt;br&gt;
-        '''　車名　　　　：{car_name}&lt;br&gt;
-        '''　型式　　　　：{car_type}&lt;br&gt;
-        '''　年式　　　　：{car_year_info}&lt;br&gt;
-        '''　車台番号　　：{car_frame_number}&lt;br&gt;
-        '''　車両本体価格：{price_sell}&lt;br&gt;&lt;br&gt;
-        '''　合計金額　　：{total}&lt;br&gt;
-        '''　消費税　　　：{tax}&lt;br&gt;
-        '''　金額　　　　：{sell}&lt;br&gt;&lt;br&gt;&lt;br&gt;&lt;br&gt;
-        '''　発注日　　　：{date_sell}&lt;br&gt;&lt;br&gt;&lt;br&gt;&lt;br&gt;&lt;br&gt;
-        '''　(株)
-        '''&lt;/BODY&gt;
-        '''&lt;/HTML&gt;&quot;; に類似しているローカライズされた文字列を検索します。
+        '''  Looks up a localized string similar to &lt;html&gt;
+        '''&lt;head&gt;
+        '''&lt;meta http-equiv=&quot;Content-Type&quot; content=&quot;text/html; charset=Shift_JIS&quot;&gt;
+        '''&lt;title&gt;見積書&lt;/title&gt;
+        '''&lt;/head&gt;
+        '''&lt;body&gt;
+        '''&lt;h1&gt;見積書&lt;/h1&gt;
+        '''&lt;table border=&quot;1&quot;&gt;
+        '''&lt;tr&gt;&lt;th&gt;車名&lt;/th&gt;&lt;td&gt;#車名#&lt;/td&gt;&lt;/tr&gt;
+        '''&lt;tr&gt;&lt;th&gt;色&lt;/th&gt;&lt;td&gt;#色#&lt;/td&gt;&lt;/tr&gt;
+        '''&lt;tr&gt;&lt;th&gt;年式&lt;/th&gt;&lt;td&gt;#年式#&lt;/td&gt;&lt;/tr&gt;
+        '''&lt;tr&gt;&lt;th&gt;型式&lt;/th&gt;&lt;td&gt;#型式#&lt;/td&gt;&lt;/tr&gt;
+        '''&lt;tr&gt;&lt;th&gt;車体番号&lt;/th&gt;&lt;td&gt;#車体番号#&lt;/td&gt;&lt;/tr&gt;
+        '''&lt;tr&gt;&lt;th&gt;走行距離&lt;/th&gt;&lt;td&gt;#走行距離#&lt;/td&gt;&lt;/tr&gt;
+        '''&lt;tr&gt;&lt;th&gt;車検有効期限&lt;/th&gt;&lt;td&gt;#車検有効期限#&lt;/td&gt;&lt;/tr&gt;
+        '''&lt;tr&gt;&lt;th&gt;消費税率&lt;/th&gt;&lt;td&gt;#消費税率#%&lt;/td&gt;&lt;/tr&gt;
+        '''&lt;tr&gt;&lt;th&gt;車体価格&lt;/th&gt;&lt;td&gt;#車体価格#&lt;/td&gt;&lt;/tr&gt;
+        '''&lt;tr&gt;&lt;th&gt;車体消費税&lt;/th&gt;&lt;td&gt;#車体消費税#&lt;/ [rest of string was truncated]&quot;;.
         '''</summary>
         Public ReadOnly Property 雛形_見積書() As String
             Get
@@ -345,28 +262,24 @@ Namespace My.Resources
         End Property
         
         '''<summary>
-        '''  Looks up a localized string similar to &lt;HTML&gt;
-        '''&lt;HEAD&gt;
-        '''&lt;Title&gt;請求書&lt;/Title&gt;
-        '''&lt;/HEAD&gt;
-        '''&lt;BODY&gt;
-        '''株式会社&lt;br&gt;
-        '''TEL：000-0000&lt;br&gt;&lt;br&gt;
-        '''　タイトル　　：{title}&lt;br&gt;
-        '''　会社名　　　：{company_name}&lt;br&gt;
-        '''　氏名　　　　：{staff_name_C} {staff_name_F}&lt;br&gt;&lt;br&gt;&lt;br&gt;
-        '''　車名　　　　：{car_name}&lt;br&gt;
-        '''　型式　　　　：{car_type}&lt;br&gt;
-        '''　年式　　　　：{car_year_info}&lt;br&gt;
-        '''　車台番号　　：{car_frame_number}&lt;br&gt;
-        '''　車両本体価格：{price_sell}&lt;br&gt;&lt;br&gt;
-        '''　合計金額　　：{total}&lt;br&gt;
-        '''　消費税　　　：{tax}&lt;br&gt;
-        '''　金額　　　　：{sell}&lt;br&gt;&lt;br&gt;&lt;br&gt;&lt;br&gt;
-        '''　発注日　　　：{date_sell}&lt;br&gt;&lt;br&gt;&lt;br&gt;&lt;br&gt;&lt;br&gt;
-        '''　(株)
-        '''&lt;/BODY&gt;
-        '''&lt;/HTML&gt;&quot;; に類似しているローカライズされた文字列を検索します。
+        '''  Looks up a localized string similar to &lt;html&gt;
+        '''&lt;head&gt;
+        '''&lt;meta http-equiv=&quot;Content-Type&quot; content=&quot;text/html; charset=Shift_JIS&quot;&gt;
+        '''&lt;title&gt;請求書&lt;/title&gt;
+        '''&lt;/head&gt;
+        '''&lt;body&gt;
+        '''&lt;h1&gt;請求書&lt;/h1&gt;
+        '''&lt;table border=&quot;1&quot;&gt;
+        '''&lt;tr&gt;&lt;th&gt;受付日&lt;/th&gt;&lt;td&gt;#受付日#&lt;/td&gt;&lt;/tr&gt;
+        '''&lt;tr&gt;&lt;th&gt;完了日&lt;/th&gt;&lt;td&gt;#完了日#&lt;/td&gt;&lt;/tr&gt;
+        '''&lt;tr&gt;&lt;th&gt;社名&lt;/th&gt;&lt;td&gt;#社名#&lt;/td&gt;&lt;/tr&gt;
+        '''&lt;tr&gt;&lt;th&gt;会社住所&lt;/th&gt;&lt;td&gt;#会社住所#&lt;/td&gt;&lt;/tr&gt;
+        '''&lt;tr&gt;&lt;th&gt;会社TEL&lt;/th&gt;&lt;td&gt;#会社TEL#&lt;/td&gt;&lt;/tr&gt;
+        '''&lt;tr&gt;&lt;th&gt;会社FAX&lt;/th&gt;&lt;td&gt;#会社FAX#&lt;/td&gt;&lt;/tr&gt;
+        '''&lt;tr&gt;&lt;th&gt;売先&lt;/th&gt;&lt;td&gt;#売先#&lt;/td&gt;&lt;/tr&gt;
+        '''&lt;tr&gt;&lt;th&gt;売先住所&lt;/th&gt;&lt;td&gt;#売先住所#&lt;/td&gt;&lt;/tr&gt;
+        '''&lt;tr&gt;&lt;th&gt;売先電話番号&lt;/th&gt;&lt;td&gt;#売先電話番号#&lt;/td&gt;&lt;/tr&gt;
+        '''&lt;tr&gt;&lt;th&gt;売先携帯電話&lt;/th&gt;&lt;td [rest of string was truncated]&quot;;.
         '''</summary>
         Public ReadOnly Property 雛形_請求書() As String
             Get
