@@ -1,7 +1,7 @@
 Partial Public Class Form_CarDetail
     Inherits System.Windows.Forms.Form
 
-#Region "Process-Form: Detail Check"
+#Region "既存車両データの読み込み"
 
     ''' <summary>
     ''' Loads the car whose ID is CarID, together with its supplier and buyer, and binds every field
@@ -285,7 +285,7 @@ Partial Public Class Form_CarDetail
 
 #End Region
 
-#Region "Process-Form: Close"
+#Region "フォーム終了時の処理"
 
     ''' <summary>
     ''' Closes caused by delete, save or a load error skip all checks. Otherwise a new car or a

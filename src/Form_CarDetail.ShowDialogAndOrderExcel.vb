@@ -5,8 +5,8 @@ Partial Public Class Form_CarDetail
 
     '*===============================================
     '   Name  : ShowDialog
-    '   Input : Owner   AS WIn32Window ｵｰﾅｰｳｨﾝﾄﾞｳ
-    '   Output: RtnVal  AS DialogResult モーダス結果
+    '   Input : Owner   AS IWin32Window ｵｰﾅｰｳｨﾝﾄﾞｳ
+    '   Output: RtnVal  AS DialogResult モーダル結果
     '   Desc  : CarIDと行番号を受け取りダイアログを表示する
     '*===============================================
     Public Overloads Function ShowDialog(ByVal Owner As System.Windows.Forms.IWin32Window, ByVal Str_CarID As String, ByVal Str_RowNo As String) As DialogResult

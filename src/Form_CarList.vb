@@ -791,7 +791,7 @@ Public Class Form_CarList
                 row = CInt((idx + 1) * 4 + Fix(idx / 10) * 4)
 
                 ' The ledger writes the same cells as the report, except that mileage and grade
-                ' (columns 6 and 7) and the whole price row are left empty.
+                ' (columns 6 and 7), the two prices and the profit are left empty.
                 excelSheet.Cells(row + 1, 1).Value = DataGridView_CarList.Item(1, idx).Value
                 excelSheet.Cells(row + 1, 2).Value = DataGridView_CarList.Item(4, idx).Value
                 excelSheet.Cells(row + 1, 5).Value = DataGridView_CarList.Item(5, idx).Value

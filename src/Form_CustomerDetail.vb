@@ -1005,7 +1005,7 @@ Public Class Form_CustomerDetail
                 ' Split on commas assumes no field contains a comma. Fields 7 and 8 joined, with
                 ' quotes removed, must appear somewhere in the entered address. The first matching
                 ' line wins, so a match is only as fine as those two fields.
-                TempAddress = Splitline(7) & Splitline(8)   '都道府県と市区町村を取り出し
+                TempAddress = Splitline(7) & Splitline(8)   '市区町村と町域を取り出し
                 TempAddress = TempAddress.Replace("""", "")
                 If InStr(Me.TextBox_住所.Text, TempAddress) > 0 Then    '住所の一致検索
                     TempString = Splitline(2)                           '一致した時の郵便番号を取り出し

@@ -13,7 +13,7 @@ Public Class Form_CustomerList
     ''' This is reloaded from Settings.ini on every address-list click and keeps its value between
     ''' clicks.
     ''' </summary>
-    Dim Str_HtmlOutput As String = "0"                  '固定値、HTML出力
+    Dim Str_HtmlOutput As String = "0"                  'HTML出力
 
 
     Private Sub Form_CustomerList_Load(ByVal sender As System.Object,

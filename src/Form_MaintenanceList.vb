@@ -219,11 +219,11 @@ Public Class Form_MaintenanceList
 
         'ボタン列を追加する
         Dim buttonColumn As New DataGridViewButtonColumn()
-        'ボタンの表示文字として、列ヘッダーテキストを使用する設定にする
+        'ボタンの表示文字として、列のTextを使用する設定にする
         buttonColumn.UseColumnTextForButtonValue = True
         'ボタンの表示文字を設定する
         buttonColumn.Text = "詳細"
-        'DataGridView1にbuttonColumnを追加する
+        'DataGridView_MaintenanceListにbuttonColumnを追加する
         DataGridView_MaintenanceList.Columns.Add(buttonColumn)
 
         'データグリッドビューにデータをセット
